@@ -1,0 +1,181 @@
+Public Class CaveNet_Comment
+    Dim Profanity As New List(Of String)("anal,anus,arse,ass,ballsack,balls,bitch,biatch,blowjob,blow job,boner,boob,buttplug,clitoris,cock,coon,cunt,dick,dildo,dyke,fag,feck,fellate,fellatio,felching,fuck,f u c k,flange,homo,jerk,jizz,knobend,knob end,labia,muff,nigger,nigga,prick,pube,pussy,queer,scrotum,sex,shit,s hit,sh1t,slut,smegma,spunk,tit,tosser,turd,twat,vagina,wank,whore".Split(",").ToList)
+    Private Sub btn_Post_Click(sender As Object, e As EventArgs) Handles btn_Post.Click
+
+        ' The form opens with the current cave's ID prefilled.
+        System.Diagnostics.Process.Start("https://docs.google.com/forms/d/e/YOUR_FORM_ID/viewform?usp=pp_url&entry.566928092=" & P2CC2.CaveNet_CaveInfo.CaveID)
+    End Sub
+
+    Private Sub CaveNet_Comment_Load(sender As Object, e As EventArgs) Handles Me.Load
+        cmb_Sort.SelectedIndex = 0
+    End Sub
+
+    Dim wc As Net.WebClient
+    Dim firsttime As Boolean = False
+    Public Sub RefreshComments(ByVal sorting As Integer)
+        sortingvalue = sorting
+        ' The combo stays disabled while a download runs. Refresh clicks are ignored until the
+        ' download completes or fails.
+        cmb_Sort.Enabled = False
+        Try
+            FlowLayoutPanel1.Controls.Clear()
+            btn_Refresh.Image = My.Resources.win10_white_refresh_animated
+            wc = New Net.WebClient
+            wc.DownloadFileAsync(New Uri("https://docs.google.com/spreadsheets/d/YOUR_SPREADSHEET_ID/export?format=csv"), AppDomain.CurrentDomain.BaseDirectory & "\DELETE_ME_CC_NewOnlineCaveComments.data")
+            AddHandler wc.DownloadFileCompleted, AddressOf CommentsDownloaded
+        Catch ex As Exception
+            MsgBox("An error occured while trying to obtain the latest comments.")
+            cmb_Sort.Enabled = True
+        End Try
+    End Sub
+    Private Sub btn_Refresh_Click(sender As Object, e As EventArgs) Handles btn_Refresh.Click
+        If cmb_Sort.Enabled Then
+            RefreshComments(cmb_Sort.SelectedIndex)
+        End If
+    End Sub
+    Public count As Integer = 0
+    Private sortingvalue As Integer = -1
+    Public Sub CommentsDownloaded()
+        Dim lines As New List(Of String)(IO.File.ReadAllLines(AppDomain.CurrentDomain.BaseDirectory & "\DELETE_ME_CC_NewOnlineCaveComments.data").ToList)
+        IO.File.Delete(AppDomain.CurrentDomain.BaseDirectory & "\DELETE_ME_CC_NewOnlineCaveComments.data")
+        ' This drops the CSV header row. An empty download makes this throw.
+        lines.RemoveAt(0)
+        ' Index 0 is "Newest first", so only that choice reverses the rows from sheet order.
+        If sortingvalue = 0 Then lines.Reverse()
+        For Each line In lines
+            ' Every comma splits a field, so the columns (0 timestamp, 2 cave ID, 3 name, 4 text)
+            ' line up only when no earlier field holds a comma.
+            Dim ln As List(Of String) = line.Split(",").ToList
+            If ln(2) = CaveNet_CaveInfo.CaveID Then
+                Dim pro As Boolean = False
+                For Each word In Profanity
+                    ' Matching is a case-sensitive substring test, so a listed word inside a
+                    ' longer word also hides the comment.
+                    If ln(4).Contains(word) Then pro = True
+                Next
+                Dim userwidth As Integer = FlowLayoutPanel1.Width - 23
+                If pro = False Then
+                    Dim CaveName As New Label
+                    CaveName.AutoSize = True
+                    CaveName.Font = New Font(FontFamily.GenericSansSerif, 12, FontStyle.Bold)
+                    CaveName.ForeColor = Color.White
+                    CaveName.Text = ln(3)
+                    CaveName.BackColor = Color.Transparent
+                    Dim CaveText As New Label
+                    CaveText.Text = ln(4)
+                    CaveText.AutoSize = True
+                    CaveText.MaximumSize = New Size(userwidth, 0)
+                    CaveText.Font = New Font(FontFamily.GenericSansSerif, 10)
+                    CaveText.ForeColor = Color.White
+                    CaveText.BackColor = Color.Transparent
+                    CaveText.Visible = False
+                    Controls.Add(CaveText)
+                    ' The label is briefly added, hidden, to the form so AutoSize can measure its
+                    ' wrapped height under MaximumSize. It is then removed so that height can size
+                    ' the comment's panel.
+                    Dim CaveTextSize As Integer = Controls(Controls.Count - 1).Size.Height
+                    Controls.RemoveAt(Controls.Count - 1)
+                    CaveText.Visible = True
+                    CaveText.AutoSize = True
+                    CaveText.Size = New Size(userwidth, CaveTextSize)
+                    Dim CaveDate As New Label
+
+                    Dim timedate As String = ""
+                    ' The timestamp is split at its first space into date and time. The time must
+                    ' have three colon parts. For example, "14:05:09" reversed gives hour "14" at
+                    ' index 2 and minutes "05" at index 1, shown as "2:05 PM".
+                    Dim timedate1 As String = ln(0).Substring(0, ln(0).IndexOf(" ") + 1)
+                    Dim timedate2 As String = ln(0).Substring(ln(0).IndexOf(" ") + 1)
+                    Dim DateList As New List(Of String)(timedate2.Split(":").ToList)
+                    DateList.Reverse()
+                    If Integer.Parse(DateList(2)) > 12 Then
+                        timedate2 = (Integer.Parse(DateList(2)) - 12).ToString & ":" & DateList(1) & " PM"
+                    Else
+                        timedate2 = Integer.Parse(DateList(2)).ToString & ":" & DateList(1) & " AM"
+                    End If
+                    CaveDate.Text = timedate1 & " at " & timedate2 & " (Eastern Time)"
+                    CaveDate.Width = userwidth
+                    CaveDate.Font = New Font(FontFamily.GenericSansSerif, 8, FontStyle.Underline)
+                    CaveDate.ForeColor = Color.White
+                    CaveDate.BackColor = Color.Transparent
+                    Dim fp As New FlowLayoutPanel
+                    fp.AutoSize = True
+                    fp.AutoSizeMode = AutoSizeMode.GrowAndShrink
+                    fp.Height = CaveName.Height + CaveTextSize + CaveDate.Height + 11
+                    fp.BackColor = Color.FromArgb(64, 64, 64)
+                    Dim spacer As New Label
+                    spacer.Text = ""
+                    spacer.AutoSize = True
+                    spacer.Font = New Font(FontFamily.GenericSansSerif, 8)
+                    FlowLayoutPanel1.Controls.Add(fp)
+                    fp.Controls.Add(CaveName)
+                    fp.Controls.Add(CaveDate)
+                    fp.Controls.Add(CaveText)
+                    fp.Controls.Add(spacer)
+                End If
+            End If
+        Next
+        btn_Refresh.Image = My.Resources.win10_WHITE_Refresh_64px
+        cmb_Sort.Enabled = True
+    End Sub
+
+    Private Sub cmb_Sort_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_Sort.SelectedIndexChanged
+        ' This skips the -1 used only to force a reload.
+        If cmb_Sort.SelectedIndex > -1 Then
+            RefreshComments(cmb_Sort.SelectedIndex)
+        End If
+
+    End Sub
+
+    Private Sub btn_Close_Click(sender As Object, e As EventArgs) Handles btn_Close.Click
+        CaveNet_MainMenu.SetAllSizes(Me.Size, Me.WindowState, Me.Location)
+
+        CaveNet_CaveInfo.ShowInTaskbar = True
+        CaveNet_CaveInfo.Show()
+        CaveNet_CaveInfo.Select()
+        Me.Hide()
+    End Sub
+
+    Private Sub CaveNet_Comment_Move(sender As Object, e As EventArgs) Handles Me.Move
+        ' The info window follows this one, so switching back does not jump.
+        CaveNet_CaveInfo.Location = Me.Location
+    End Sub
+
+    Private Sub CaveNet_Comment_Closing(sender As Object, e As ComponentModel.CancelEventArgs) Handles Me.Closing
+
+    End Sub
+
+    Private Sub CaveNet_Comment_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        ' The first Shown is skipped because Load has already triggered a load by selecting index
+        ' 0.
+        If firsttime Then
+            FlowLayoutPanel1.Height = Me.ClientSize.Height - (FlowLayoutPanel1.Location.Y + 10)
+            ' Setting 0 when already 0 raises no change event. Passing through -1 forces a reload
+            ' each time the form is shown again.
+            cmb_Sort.SelectedIndex = -1
+            cmb_Sort.SelectedIndex = 0
+        Else
+            firsttime = True
+        End If
+
+    End Sub
+
+    Private Sub CaveNet_Comment_Closed(sender As Object, e As EventArgs) Handles Me.Closed
+        End
+    End Sub
+
+    Private Sub CaveNet_Comment_Resize(sender As Object, e As EventArgs) Handles Me.Resize
+        For Each lbl In FlowLayoutPanel1.Controls
+            lbl.width = Me.FlowLayoutPanel1.Width - 24
+            ' Index 2 is the comment text, because each panel's children are added as name, date,
+            ' text, spacer. Changing that order breaks resizing.
+            lbl.controls(2).minimumsize = New Size(FlowLayoutPanel1.Width - 50, 0)
+            lbl.controls(2).maximumsize = New Size(FlowLayoutPanel1.Width - 50, 0)
+        Next
+    End Sub
+
+    Private Sub FlowLayoutPanel1_Paint(sender As Object, e As PaintEventArgs) Handles FlowLayoutPanel1.Paint
+
+    End Sub
+
+End Class

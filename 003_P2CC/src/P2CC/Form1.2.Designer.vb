@@ -1,0 +1,70 @@
+Namespace P2CC
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents PictureBox1 As PictureBox
+    Friend WithEvents Label1 As Label
+    Friend WithEvents cmb_cavename As ComboBox
+    Friend WithEvents opt_custom As RadioButton
+    Friend WithEvents opt_original As RadioButton
+    Friend WithEvents txt_cavename As TextBox
+    Friend WithEvents txtCave As TextBox
+    Friend WithEvents lst_Enemies As ListBox
+    Friend WithEvents lbldis3 As Label
+    Friend WithEvents lbldis5 As Label
+    Friend WithEvents lbldis6 As Label
+    Friend WithEvents lst_Gates As ListBox
+    Friend WithEvents ListBox4 As ListBox
+    Friend WithEvents lbl_exportname As Label
+    Friend WithEvents Panel1 As Panel
+    Friend WithEvents btn_AddEnemy As Button
+    Friend WithEvents Label8 As Label
+    Friend WithEvents lbldis1 As Label
+    Friend WithEvents btn_AddSublevel As Button
+    Friend WithEvents lbl_enemycounts As Label
+    Friend WithEvents btn_RemoveEnemy As Button
+    Friend WithEvents PictureBox2 As PictureBox
+    Friend WithEvents lbldis20 As Label
+    Friend WithEvents lbl_SublevelCount As Label
+    Friend WithEvents txtCaveMain As TextBox
+    Friend WithEvents txt_FullCave As TextBox
+    Friend WithEvents Label11 As Label
+    Friend WithEvents btn_EnemyClear As Button
+    Friend WithEvents chk_editcode As CheckBox
+    Friend WithEvents btn_GateClear As Button
+    Friend WithEvents btn_AddGate As Button
+    Friend WithEvents btn_ODEClear As Button
+    Friend WithEvents btn_AddODE As Button
+    Friend WithEvents btn_TreasureClear As Button
+    Friend WithEvents btn_AddTreasure As Button
+    Friend WithEvents lbldis18 As Label
+    Friend WithEvents btn_EditCodeNote As Button
+    Friend WithEvents lbl_gatecount As Label
+    Friend WithEvents lbl_treasurecount As Label
+    Private WithEvents SaveFileDialog1 As SaveFileDialog
+    Friend WithEvents Label2 As Label
+    Friend WithEvents txt_totaka As TextBox
+    Friend WithEvents txt_subcounted As TextBox
+    Friend WithEvents txt_song As TextBox
+    Friend WithEvents btn_SubProperties As Button
+    Friend WithEvents btn_gateHelp As Button
+    Friend WithEvents cmb_treasurelist As ComboBox
+    Friend WithEvents btn_treasureHelp As Button
+    Friend WithEvents lst_treasures As ListBox
+    Friend WithEvents lbldis4 As Label
+    Friend WithEvents lbl_ODEcounts As Label
+    Friend WithEvents num_enemycountTotal As NumericUpDown
+    Friend WithEvents btn_EnemyCountHelp As Button
+    Friend WithEvents lst_sublevels As ListBox
+    Friend WithEvents btn_RemoveSelSub As Button
+    Friend WithEvents txt_selectedSub As TextBox
+    Friend WithEvents Panel2 As Panel
+    Friend WithEvents chk_customEnemyCount As CheckBox
+    Friend WithEvents btn_prevSub As Button
+    Friend WithEvents btn_nextSub As Button
+    Friend WithEvents Panel3 As Panel
+    Friend WithEvents opt_fullcaveOption As RadioButton
+    Friend WithEvents opt_selSubOption As RadioButton
+    Friend WithEvents Panel4 As Panel
+End Class
+End Namespace
