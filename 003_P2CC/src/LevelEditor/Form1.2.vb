@@ -3,79 +3,10 @@ Imports System.IO
 Imports System.Runtime.InteropServices
 Imports Microsoft.Win32
 
-Namespace LevelEditor
+Namespace P2CC
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
-    Private FirstTimeCheck As Integer
-    Private UnlimitedMsgBox As String
-    Private FirstTimeCheckSP As Integer
-    Private SPtop As Integer
-    Private SPleft As Integer
-    Public enemyCountType As Integer
-    Public enemyCountTotal As Integer
-    Public enemyCountFinal As Integer
-    Public DropTreasureCount As Integer
-    Public TreasureCount As Integer
-    Public TreasureCountTotal As Integer
-    Public GateCount As Integer
-    Public ODEcount As Integer
-    Private searchString As String
-    Private SublevelCounter As Integer
-    Private RealSublevelCounter As Integer
-    Private FirstTimeTest As Integer
-    Private FirstTimeEditTest As Integer
-    Private FirstTimeWraithTest As Integer
-    Public GeyserCheck As Integer
-    Private MusicCheck As Integer
-    Public SkyboxCheck As String
-    Public CloggedCheck As Integer
-    Public SolidPCheck As Integer
-    Public SeesawCheck As Integer
-    Public Enemy As String
-    Public DEenemy As String
-    Public DEcount As Integer
-    Public Gate As String
-    Public Treasure As String
-    Private GateCode As String
-    Private NewGate As String
-    Private treasurename As String
-    Public CaveMusicName As String
-    Private SaveAsCheck As Integer
-    Private Totaka As String
-    Private Main As String
-    Private Sublevel As String
-    Private SettingsFile As String
-
-    Friend WithEvents txtCave As System.Windows.Forms.TextBox
-    Friend WithEvents lst_Enemies As System.Windows.Forms.ListBox
-    Friend WithEvents lst_Gates As System.Windows.Forms.ListBox
-    Friend WithEvents lbl_enemycounts As System.Windows.Forms.Label
-    Friend WithEvents btn_RemoveEnemy As System.Windows.Forms.Button
-    Friend WithEvents lbl_SublevelCount As System.Windows.Forms.Label
-    Friend WithEvents txtCaveMain As System.Windows.Forms.TextBox
-    Friend WithEvents txt_FullCave As System.Windows.Forms.TextBox
-    Friend WithEvents btn_AddTreasure As System.Windows.Forms.Button
-    Friend WithEvents lbl_gatecount As System.Windows.Forms.Label
-    Friend WithEvents lbl_treasurecount As System.Windows.Forms.Label
-    Private WithEvents SaveFileDialog1 As System.Windows.Forms.SaveFileDialog
-    Friend WithEvents txt_totaka As System.Windows.Forms.TextBox
-    Friend WithEvents txt_subcounted As System.Windows.Forms.TextBox
-    Friend WithEvents cmb_treasurelist As System.Windows.Forms.ComboBox
-    Friend WithEvents lst_treasures As System.Windows.Forms.ListBox
-    Friend WithEvents num_enemycountTotal As System.Windows.Forms.NumericUpDown
-    Friend WithEvents lst_sublevels As System.Windows.Forms.ListBox
-    Friend WithEvents btn_RemoveSelSub As System.Windows.Forms.Button
-    Friend WithEvents txt_selectedSub As System.Windows.Forms.TextBox
-    Friend WithEvents chk_customEnemyCount As System.Windows.Forms.CheckBox
-    Friend WithEvents opt_fullcaveOption As System.Windows.Forms.RadioButton
-    Friend WithEvents lst_DEenemies As ListBox
-    Friend WithEvents lst_enemyCount As ListBox
-    Friend WithEvents lst_DEenemyCount As ListBox
-    Friend WithEvents lbl_WhySeperate As Label
-    Friend WithEvents lst_Songs As ListBox
-    Private WithEvents SaveFileDialog2 As SaveFileDialog
-    Friend WithEvents lbl_enemytotal As Label
 
     Private Sub btn_AddTreasure_Click(sender As Object, e As EventArgs) Handles btn_AddTreasure.Click
 

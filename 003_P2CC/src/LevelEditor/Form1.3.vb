@@ -1,4 +1,4 @@
-Namespace LevelEditor
+Namespace P2CC
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -36,7 +36,7 @@ Partial Public Class Form1
             txtCave.Text = ""
             txt_selectedSub.Text = ""
             btn_RemoveSelSub.Text = "Nothing to Remove"
-            Dim varA As String = Replace("varSubCount", lst_sublevels.Items.Count)
+            Dim varA As String = Main.Replace("varSubCount", lst_sublevels.Items.Count)
             txtCaveMain.Text = varA
             txt_FullCave.Text = txtCaveMain.Text & vbCrLf & txtCave.Text
             txt_subcounted.Text = "{" & vbCrLf & vbTab & CStr(0)
@@ -51,7 +51,7 @@ Partial Public Class Form1
         ' file.
         SaveAsCheck = 1
 
-        Dim myProjectSettings As Dictionary(Of String, String) = LoadAllSettings(OpenFileDialog1.FileName, Me)
+        Dim myProjectSettings As Dictionary(Of String, String) = FileSaveTools.LoadAllSettings(OpenFileDialog1.FileName, Me)
 
 
         ' Each key is read in its own Try. A missing key throws KeyNotFoundException and a
@@ -335,7 +335,7 @@ Partial Public Class Form1
             txtCave.Text = ""
             txt_selectedSub.Text = ""
             btn_RemoveSelSub.Text = "Nothing to Remove"
-            Dim varA As String = Replace("varSubCount", lst_sublevels.Items.Count)
+            Dim varA As String = Main.Replace("varSubCount", lst_sublevels.Items.Count)
             txtCaveMain.Text = varA
             txt_FullCave.Text = txtCaveMain.Text & vbCrLf & txtCave.Text
             txt_subcounted.Text = "{" & vbCrLf & vbTab & CStr(0)

@@ -1,4 +1,4 @@
-Namespace LevelEditor
+Namespace P2CC
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

@@ -9,8 +9,9 @@ Module CustomFont
             If _pfc Is Nothing Then
                 LoadFont()
             End If
-            ' Each call builds a new Font that the caller owns and should dispose.
-            Return New System.Drawing.Font(_pfc.Families(0), Size, style)
+            ' Each call builds a new Font that the caller owns and should dispose. It is made by the
+            ' family's name: libgdiplus cannot measure a Font made from a private family.
+            Return New System.Drawing.Font(_pfc.Families(0).Name, Size, style)
         End Get
     End Property
 

@@ -108,7 +108,7 @@ Partial Public Class Form1
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim dict As Dictionary(Of String, String)
-        dict = LoadAllSettings("settings.txt", Me)
+        dict = FileSaveTools.LoadAllSettings("settings.txt", Me)
         SublevelProperties.cmb_unit.SelectedIndex = 0
         SublevelProperties.cmb_lightTranslated.SelectedIndex = 0
         SublevelProperties.cmb_light.SelectedIndex = 0
