@@ -19,6 +19,25 @@ Public Module Editor
         Return form
     End Function
 
+    ''' <summary>Presses a shortcut on the form, as the keyboard does.</summary>
+    Public Sub Press(form As Form, keys As Keys)
+        GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(form, {New KeyEventArgs(keys)})
+        Pump()
+    End Sub
+
+    Public Function Field(form As Object, name As String) As Object
+        Return form.GetType().GetField(name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Public).GetValue(form)
+    End Function
+
+    ''' <summary>Waits until the fade of the AddEnemy window or of Sublevel Properties is over.</summary>
+    Public Function WaitUntil(condition As Func(Of Boolean), Optional seconds As Integer = 10) As Boolean
+        Dim until As Date = Now.AddSeconds(seconds)
+        Do Until condition() OrElse Now > until
+            Pump(50)
+        Loop
+        Return condition()
+    End Function
+
     Public Sub Pump(Optional milliseconds As Integer = 300)
         Dim until As Date = Now.AddMilliseconds(milliseconds)
         Do While Now < until

@@ -392,6 +392,7 @@ Partial Public Class Form1
             txtCave.Text = ""
             txt_selectedSub.Text = ""
             btn_RemoveSelSub.Text = "Nothing to Remove"
+            lst_Songs.Items.Clear()
 
             Dim sCaveAmend As String = Main.Replace("varSubCount", lst_sublevels.Items.Count)
             txtCaveMain.Text = sCaveAmend

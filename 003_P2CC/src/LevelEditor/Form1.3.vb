@@ -538,13 +538,6 @@ Partial Public Class Form1
         SublevelProperties.cmb_music.SelectedIndex = 0
         SublevelProperties.opt_musicnormal.Checked = True
 
-        ' Moves each chosen treasure back into the combo box so it can be picked again. Items are
-        ' taken from index 0 until the list is empty.
-        While lst_treasures.Items.Count > 0
-            lst_treasures.SelectedIndex = 0
-            cmb_treasurelist.Items.Add(lst_treasures.SelectedItem)
-            lst_treasures.Items.Remove(lst_treasures.SelectedItem)
-        End While
         cmb_treasurelist.SelectedIndex = 0
         lst_treasures.Items.Clear()
         TreasureCount = 0

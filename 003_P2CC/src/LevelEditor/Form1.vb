@@ -69,78 +69,12 @@ Partial Public Class Form1
 
 
 
-            ' Opacity is zeroed before showing so the window does not appear at full strength
-            ' first. 0.08 per 20 ms tick reaches 1 after 13 ticks, about 260 ms.
-            AddEnemy.Opacity = 0
-            AddEnemy.Visible = True
-
-            'Starts the opacity animation
-            Dim t As New Timer()
-            Dim Count = 0
-            Count = 1
-            t.Interval = 20
-            t.Start()
-            ' A Forms timer raises Tick on the UI thread through the message loop. Attaching the
-            ' handler after Start still catches the first tick, and form properties can be set
-            ' directly.
-            AddHandler t.Tick,
-                Sub(sender2, e2)
-
-                    If Count = 1 Then
-                        AddEnemy.Opacity += 0.08
-                        If AddEnemy.Opacity >= 1 Then
-                            t.Stop()
-                        End If
-                    End If
-
-                End Sub
-
-            ' This form stays hidden and the button disabled while AddEnemy is open, so a second
-            ' fade cannot be started from here.
-            Me.Visible = False
-            btn_AddEnemy.Enabled = False
+            btn_AddEnemy_Click(sender, e)
         End If
 
         If _
             e.Control = True AndAlso e.Alt = True AndAlso e.KeyCode = Keys.S Then
-            Me.Cursor = Cursors.AppStarting
-            SublevelProperties.Opacity = 0
-            SublevelProperties.Visible = True
-            btn_AddEnemy.Enabled = False
-            btn_SubProperties.Enabled = False
-            'Starts the opacity animation
-            Opacity = 1
-            Dim t2 As New Timer()
-            ' This gives 100 steps of 0.01. How long the fade lasts depends on how often the Forms
-            ' timer really fires, which is well above 1 ms.
-            t2.Interval = 1
-            t2.Start()
-            AddHandler t2.Tick,
-                Sub(sender2, e2)
-                    SublevelProperties.Opacity += 0.01
-                    If SublevelProperties.Opacity >= 1 Then
-                        t2.Stop()
-                    End If
-                End Sub
-
-            Dim t As New Timer()
-            t.Interval = 1
-            t.Start()
-            AddHandler t.Tick,
-                Sub(sender2, e2)
-
-
-                    If SublevelProperties.Left - Me.Left <= 65 Then
-                        SublevelProperties.Left -= 2
-
-                    Else
-                        t.Stop()
-                    End If
-
-
-                End Sub
-
-
+            SublevelPropertiesToolStripMenuItem_Click(sender, e)
         End If
 
         If e.Control = True AndAlso e.KeyCode = Keys.M Then
@@ -169,8 +103,8 @@ Partial Public Class Form1
                     txt_totaka.Text = (txt_totaka.Text & vbTab & lst_Songs.SelectedItem & vbNewLine & "}")
 
                 End If
-                If SaveFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-                    System.IO.File.WriteAllText(SaveFileDialog1.FileName, txt_totaka.Text)
+                If SaveFileDialog4.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
+                    System.IO.File.WriteAllText(SaveFileDialog4.FileName, txt_totaka.Text)
                 End If
 
             Else
@@ -194,6 +128,7 @@ Partial Public Class Form1
                 txtCave.Text = ""
                 txt_selectedSub.Text = ""
                 btn_RemoveSelSub.Text = "Nothing to Remove"
+                lst_Songs.Items.Clear()
                 Dim sublevel1update As String
                 ' Main is a template whose "varSubCount" placeholder is filled with the list
                 ' count, 0 here after the clear.
@@ -334,260 +269,12 @@ Partial Public Class Form1
 
             ClearEverything()
             lst_Songs.Items.Clear()
+            SaveAsCheck = 0
 
         End If
 
         If e.Control = True AndAlso e.KeyCode = Keys.O Then
-
-            If OpenFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
-
-                If lst_sublevels.SelectedIndex < 0 Then
-
-                Else
-
-                    lst_sublevels.Items.Clear()
-                    lst_sublevels.SelectedIndex = -1
-                    txtCave.Text = ""
-                    txt_selectedSub.Text = ""
-                    btn_RemoveSelSub.Text = "Nothing to Remove"
-                    Dim sublevel1update As String
-                    sublevel1update = Main.Replace("varSubCount", lst_sublevels.Items.Count)
-                    txtCaveMain.Text = sublevel1update
-                    txt_FullCave.Text = txtCaveMain.Text & vbNewLine & txtCave.Text
-
-                    txt_subcounted.Text = "{" & vbNewLine & vbTab & 0
-                    SublevelCounter = 0
-                    RealSublevelCounter = 0
-                    lbl_SublevelCount.Text = SublevelCounter
-
-                End If
-
-                ' The reset runs before loading, so the loaded values are the ones left in place.
-                ClearEverything()
-                lst_Songs.Items.Clear()
-                ' An opened project already has a path, so Ctrl+S saves without asking.
-                SaveAsCheck = 2
-                Dim VariableLoad As Dictionary(Of String, String) = FileSaveTools.LoadAllSettings(OpenFileDialog1.FileName, Me)
-
-
-                ' Each key is read in its own Try. A missing key or a failed CInt leaves only that
-                ' variable at its current value and the rest still load.
-                Try
-                    UnlimitedMsgBox = VariableLoad("UnlimitedMsgBox")
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    SPtop = CInt(VariableLoad("SPtop"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    SPleft = CInt(VariableLoad("SPleft"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    enemyCountType = CInt(VariableLoad("enemyCountType"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    enemyCountTotal = CInt(VariableLoad("enemyCountTotal"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    enemyCountFinal = CInt(VariableLoad("enemyCountFinal"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    DropTreasureCount = CInt(VariableLoad("DropTreasureCount"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    TreasureCount = CInt(VariableLoad("TreasureCount"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    TreasureCountTotal = CInt(VariableLoad("TreasureCountTotal"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    GateCount = CInt(VariableLoad("GateCount"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    ODEcount = CInt(VariableLoad("ODEcount"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    SublevelCounter = CInt(VariableLoad("SublevelCounter"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    RealSublevelCounter = CInt(VariableLoad("RealSublevelCounter"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    FirstTimeTest = CInt(VariableLoad("FirstTimeTest"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    FirstTimeEditTest = CInt(VariableLoad("FirstTimeEditTest"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    FirstTimeWraithTest = CInt(VariableLoad("FirstTimeWraithTest"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    GeyserCheck = CInt(VariableLoad("GeyserCheck"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    MusicCheck = CInt(VariableLoad("MusicCheck"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    CloggedCheck = CInt(VariableLoad("CloggedCheck"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    SolidPCheck = CInt(VariableLoad("SolidPCheck"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    SeesawCheck = CInt(VariableLoad("SeesawCheck"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    DEcount = CInt(VariableLoad("DEcount"))
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    DEenemy = VariableLoad("DEenemy")
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    Gate = VariableLoad("Gate")
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    Treasure = VariableLoad("Treasure")
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    GateCode = VariableLoad("GateCode")
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    NewGate = VariableLoad("NewGate")
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    treasurename = VariableLoad("treasurename")
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    CaveMusicName = VariableLoad("CaveMusicName")
-                Catch ex As Exception
-
-                End Try
-
-
-                Try
-                    SkyboxCheck = VariableLoad("SkyboxCheck")
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    searchString = VariableLoad("searchString")
-                Catch ex As Exception
-
-                End Try
-
-                Try
-                    FirstTimeCheckSP = CInt(VariableLoad("FirstTimeCheckSP"))
-
-                Catch ex As Exception
-
-                End Try
-
-
-                Try
-
-                    Enemy = VariableLoad("Enemy")
-
-                Catch ex As Exception
-
-                End Try
-
-
-                ' The selection goes to the last sublevel and its song, and the button label is
-                ' 1-based.
-                If SublevelCounter > 0 Then
-                    lst_sublevels.SelectedIndex = lst_sublevels.Items.Count - 1
-                    lst_Songs.SelectedIndex = lst_sublevels.SelectedIndex
-
-                    btn_RemoveSelSub.Text = "Remove Sublevel " & lst_sublevels.SelectedIndex + 1
-
-                End If
-
-            End If
-
+            OpenToolStripMenuItem_Click(sender, e)
         End If
 
     End Sub
@@ -647,30 +334,7 @@ Partial Public Class Form1
         ' Only a value of 0 fades the window in and hides this form. Any other value just
         ' re-enables Done on AddEnemy.
         If OpeningFadeChecker = 0 Then
-            AddEnemy.Opacity = 0
-            AddEnemy.Visible = True
-
-            'Changes opacity for opening window animation
-            Dim t As New Timer()
-            Dim Count As Integer = 0
-            Count = 1
-            t.Interval = 20
-            t.Start()
-            AddHandler t.Tick,
-                Sub(sender2, e2)
-                    If Count = 1 Then
-                        AddEnemy.Opacity += 0.08
-                        If AddEnemy.Opacity >= 1 Then
-                            t.Stop()
-                        End If
-
-                    End If
-
-                End Sub
-
-
-            Me.Visible = False
-            btn_AddEnemy.Enabled = False
+            AddNewEnemyToolStripMenuItem_Click(sender, e)
 
         Else
 

@@ -102,7 +102,7 @@ Public Class FileSaveTools
     Private Shared Sub SaveSettingsFile(ByRef dict As Dictionary(Of String, String), ByVal filename As String)
         Dim s As New Text.StringBuilder
 
-        For i = 0 To dict.Count
+        For i = 0 To dict.Count - 1
             s.Append(dict.Keys(i) & FieldDelimiters(0) & dict.Values(i) & LineDelimiters(0))
         Next
 

@@ -4,8 +4,8 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' This stays 0 while the opening fade is running and is set to 1 once the form is fully
-    ''' opaque.
+    ''' This is 1 only while a project file is being loaded; the opening fade leaves it at 0, so
+    ''' Entities > Add opens its window.
     ''' </summary>
     Public OpeningFadeChecker As Integer = 0
     Dim FirstTimeCheck As Integer = 0
@@ -124,8 +124,10 @@ Partial Public Class Form1
             ' both lines, the first one tested wins.
             If line.Contains("Reset All Widgets Upon Adding a Sublevel = false") Then
                 chk_clearAllWidgets.Checked = False
+                ResetAllWidgetsUponAddingASublevelToolStripMenuItem.Checked = False
             ElseIf line.Contains("Reset All Widgets Upon Adding a Sublevel = true") Then
                 chk_clearAllWidgets.Checked = True
+                ResetAllWidgetsUponAddingASublevelToolStripMenuItem.Checked = True
             End If
             If line.Contains("Custom Enemy Count Enabled = false") Then
                 chk_customEnemyCount.Checked = False
@@ -155,9 +157,13 @@ Partial Public Class Form1
             If line.Contains("Displayed Code = selected") Then
                 opt_selSubOption.Checked = True
                 opt_fullcaveOption.Checked = False
+                DisplayToolStripMenuItem.Checked = True
+                FullCaveToolStripMenuItem.Checked = False
             ElseIf line.Contains("Displayed Code = full") Then
                 opt_selSubOption.Checked = False
                 opt_fullcaveOption.Checked = True
+                DisplayToolStripMenuItem.Checked = False
+                FullCaveToolStripMenuItem.Checked = True
             End If
         End If
         ' The helper windows are shown at zero opacity and then hidden. This creates and loads
@@ -216,7 +222,7 @@ Partial Public Class Form1
                                        If Me.Opacity < 1 Then
                                            Me.Opacity += 0.05
                                        Else
-                                           OpeningFadeChecker = 1
+                                           OpeningFadeChecker = 0
                                            fadeTimer.Stop()
                                        End If
                                    End Sub

@@ -174,7 +174,7 @@ Partial Public Class Form1
     ''' MusicCheck ends up the same: normal 0, none 1, rest 2. Only normal music enables the song
     ''' list.
     ''' </summary>
-    Private Sub opt_musicnormal_CheckedChanged(sender As Object, e As EventArgs)
+    Friend Sub opt_musicnormal_CheckedChanged(sender As Object, e As EventArgs)
         If SublevelProperties.opt_musicnormal.Checked = True Then
             MusicCheck = 0
             SublevelProperties.cmb_music.Enabled = True
@@ -188,7 +188,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub opt_musicrest_CheckedChanged(sender As Object, e As EventArgs)
+    Friend Sub opt_musicrest_CheckedChanged(sender As Object, e As EventArgs)
         If SublevelProperties.opt_musicnormal.Checked = True Then
             MusicCheck = 0
             SublevelProperties.cmb_music.Enabled = True
@@ -201,7 +201,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub opt_musicnone_CheckedChanged(sender As Object, e As EventArgs)
+    Friend Sub opt_musicnone_CheckedChanged(sender As Object, e As EventArgs)
         If SublevelProperties.opt_musicnormal.Checked = True Then
             MusicCheck = 0
             SublevelProperties.cmb_music.Enabled = True

@@ -19,7 +19,7 @@ Partial Public Class Form1
         ' The request below runs on the UI thread and blocks until the whole version file is read,
         ' so the wait cursor marks the freeze.
         Cursor = Cursors.WaitCursor
-        Dim HttpReq As HttpWebRequest = WebRequest.Create("https://drive.google.com/open?id=VERSION_FILE_ID")
+        Dim HttpReq As HttpWebRequest = WebRequest.Create(My.Settings.UpdateAddress)
         Dim HttpRes As HttpWebResponse = HttpReq.GetResponse()
         Dim SReader As New StreamReader(HttpRes.GetResponseStream())
         Dim Vers As String = SReader.ReadToEnd

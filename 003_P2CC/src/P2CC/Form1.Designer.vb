@@ -1571,6 +1571,7 @@ Partial Class Form1
         'txt_waterwraithtimer
         '
         Me.txt_waterwraithtimer.Location = New System.Drawing.Point(6, 63)
+        Me.txt_waterwraithtimer.Maximum = New Decimal(New Integer() {99999, 0, 0, 0})
         Me.txt_waterwraithtimer.Name = "txt_waterwraithtimer"
         Me.txt_waterwraithtimer.Size = New System.Drawing.Size(100, 20)
         Me.txt_waterwraithtimer.TabIndex = 106

@@ -399,215 +399,21 @@ Public Class SublevelProperties
     End Sub
 
     ''' <summary>
-    ''' cmb_light is hidden and holds the lighting file names. This visible list shows descriptions,
-    ''' and each description is matched by its text to a position in the hidden list.
+    ''' cmb_light is hidden and holds the lighting file names. This visible list shows descriptions
+    ''' in the same order, but for light_blue.ini (file 20), which crashes the game and is not
+    ''' offered, so descriptions from position 20 on name the next file.
     ''' </summary>
     Private Sub cmb_lightTranslated_SelectedIndexChanged(sender As Object, e As EventArgs) Handles cmb_lightTranslated.SelectedIndexChanged
+        Dim fileIndex As Integer = cmb_lightTranslated.SelectedIndex
+        If fileIndex >= 20 Then
+            fileIndex += 1
+        End If
+        cmb_light.SelectedIndex = fileIndex
 
-        If cmb_lightTranslated.SelectedItem = "Extremely Bright" Then
-            cmb_light.SelectedIndex = 0
-        End If
-        If cmb_lightTranslated.SelectedItem = "Extremely Ominous Spotlight" Then
-            cmb_light.SelectedIndex = 1
-        End If
-        If cmb_lightTranslated.SelectedItem = "Very Ominous Spotlight" Then
-            cmb_light.SelectedIndex = 2
-        End If
-        If cmb_lightTranslated.SelectedItem = "Extremely Dark Surroundings" Then
-            cmb_light.SelectedIndex = 3
-        End If
-        If cmb_lightTranslated.SelectedItem = "Very Bright" Then
-            cmb_light.SelectedIndex = 4
-        End If
-        If cmb_lightTranslated.SelectedItem = "Dull Very Bright" Then
-            cmb_light.SelectedIndex = 5
-        End If
-        If cmb_lightTranslated.SelectedItem = "Dark/Cold Spotlight" Then
-            cmb_light.SelectedIndex = 6
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Jyoou' Lv0 (Bright)" Then
-            cmb_light.SelectedIndex = 7
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Jyoou' Lv1 (Bright)" Then
-            cmb_light.SelectedIndex = 8
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Jyoou' Lv2 (Very Dark Surroundings)" Then
-            cmb_light.SelectedIndex = 9
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Jyoou' Lv3 (Very Dark Surroundings)" Then
-            cmb_light.SelectedIndex = 10
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Jyoou' Lv4/5 (Very Dark Surroundings)" Then
-            cmb_light.SelectedIndex = 11
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Jyoou' Lv6 (A Little Dark Surroundings)" Then
-            cmb_light.SelectedIndex = 12
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Key' Lv0 (Yellow w/ Dark Surroundings)" Then
-            cmb_light.SelectedIndex = 13
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Key' Lv1 (Yellow w/ Darker Surroundings)" Then
-            cmb_light.SelectedIndex = 14
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Key' (Very Very Dark Surroundings)" Then
-            cmb_light.SelectedIndex = 15
-        End If
-        If cmb_lightTranslated.SelectedItem = "Bright Orange-y Lighting" Then
-            cmb_light.SelectedIndex = 16
-        End If
-        If cmb_lightTranslated.SelectedItem = "Very Bright" Then
-            cmb_light.SelectedIndex = 17
-        End If
-        If cmb_lightTranslated.SelectedItem = "Very Bright" Then
-            cmb_light.SelectedIndex = 18
-        End If
-        If cmb_lightTranslated.SelectedItem = "Bright" Then
-            cmb_light.SelectedIndex = 19
-        End If
-        If cmb_lightTranslated.SelectedItem = "CRASHES" Then
-            cmb_light.SelectedIndex = 20
-        End If
-        If cmb_lightTranslated.SelectedItem = "Medium - Green Tint" Then
-            cmb_light.SelectedIndex = 21
-        End If
-        If cmb_lightTranslated.SelectedItem = "Darker Surroundings" Then
-            cmb_light.SelectedIndex = 22
-        End If
-        If cmb_lightTranslated.SelectedItem = "Very Dark Surroundings" Then
-            cmb_light.SelectedIndex = 23
-        End If
-        If cmb_lightTranslated.SelectedItem = "Very Very Dark Surroundings" Then
-            cmb_light.SelectedIndex = 24
-        End If
-        If cmb_lightTranslated.SelectedItem = "Very Dark Surroundings" Then
-            cmb_light.SelectedIndex = 25
-        End If
-        If cmb_lightTranslated.SelectedItem = "Pretty Dark Ominous Surroundings" Then
-            cmb_light.SelectedIndex = 26
-        End If
-        If cmb_lightTranslated.SelectedItem = "Dark Surroundings" Then
-            cmb_light.SelectedIndex = 27
-        End If
-        If cmb_lightTranslated.SelectedItem = "Very Dark Surroundings" Then
-            cmb_light.SelectedIndex = 28
-        End If
-        If cmb_lightTranslated.SelectedItem = "Very Dark Surroundings" Then
-            cmb_light.SelectedIndex = 29
-        End If
-        If cmb_lightTranslated.SelectedItem = "Very Dark Surroundings" Then
-            cmb_light.SelectedIndex = 30
-        End If
-        If cmb_lightTranslated.SelectedItem = "Very Very Dark Surroundings" Then
-            cmb_light.SelectedIndex = 31
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Normal Light'" Then
-            cmb_light.SelectedIndex = 32
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Normal' Lv0 (Dark Surroundings)" Then
-            cmb_light.SelectedIndex = 33
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Normal' Lv1 (Very Dark Surroundings)" Then
-            cmb_light.SelectedIndex = 34
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Normal' Lv2 (Very Very Dark Surroundings)" Then
-            cmb_light.SelectedIndex = 35
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Normal' Lv3 (Very Very Dark Surroundings)" Then
-            cmb_light.SelectedIndex = 36
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Normal' Lv4 (Very Very Dark Surroundings)" Then
-            cmb_light.SelectedIndex = 37
-        End If
-        If cmb_lightTranslated.SelectedItem = "Dream Den SubLv14 (Titan Dweevil)" Then
-            cmb_light.SelectedIndex = 38
-        End If
-        If cmb_lightTranslated.SelectedItem = "Empress Bulblax (VERY Very Very Dark Surroundings)" Then
-            cmb_light.SelectedIndex = 39
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Sirohana' Lv0 (Very Dark, Slight Blue Tint)" Then
-            cmb_light.SelectedIndex = 40
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Sirohana' Lv1 (Very Dark, Slight Blue Tint)" Then
-            cmb_light.SelectedIndex = 41
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Sirohana' Lv2 (Very Dark, High Saturation on Spotlight)" Then
-            cmb_light.SelectedIndex = 42
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Sirohana' Lv3 (Very Very Dark, Slight Blue Tint)" Then
-            cmb_light.SelectedIndex = 43
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Sirohana' Lv4 (Very Very Dark, Slight Blue Tint)" Then
-            cmb_light.SelectedIndex = 44
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Sirohana' Lv5 (Pretty Dark, Slight Blue Tint)" Then
-            cmb_light.SelectedIndex = 45
-        End If
-        If cmb_lightTranslated.SelectedItem = "Sniper Light (Very Dark with Dark Blue Tint)" Then
-            cmb_light.SelectedIndex = 46
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Suityu' Lv0 (Very Very Dark with Dark Blue Tint)" Then
-            cmb_light.SelectedIndex = 47
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Suityu' Lv1 (Very Very Dark and Slightly Dull)" Then
-            cmb_light.SelectedIndex = 48
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Suityu' Lv2 (Very Very Dark and Slightly Dull)" Then
-            cmb_light.SelectedIndex = 49
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Suityu' Lv3 (VERY Very Very Dark and Slightly Dull)" Then
-            cmb_light.SelectedIndex = 50
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Suityu' Lv4 (Extremely Dark and Slightly Dull)" Then
-            cmb_light.SelectedIndex = 51
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Toy Light' (Cartoon-y)" Then
-            cmb_light.SelectedIndex = 52
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Toy' Lv0 (Very Dark Surroundings)" Then
-            cmb_light.SelectedIndex = 53
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Toy' Lv1 (Very Very Dark Surroundings)" Then
-            cmb_light.SelectedIndex = 54
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Toy' Lv2 (VERY Very Very Dark Surroundings)" Then
-            cmb_light.SelectedIndex = 55
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Toy' Lv3 (VERY Very Very Dark Surroundings)" Then
-            cmb_light.SelectedIndex = 56
-        End If
-        If cmb_lightTranslated.SelectedItem = "'Toy' Lv4 (VERY Very Very Dark Surroundings)" Then
-            cmb_light.SelectedIndex = 57
-        End If
-        If cmb_lightTranslated.SelectedItem = "Emergence Cave SubLv1" Then
-            cmb_light.SelectedIndex = 58
-        End If
-        If cmb_lightTranslated.SelectedItem = "2P-Battle '10' (Bright, Purple/Pink Tint)" Then
-            cmb_light.SelectedIndex = 59
-        End If
-        If cmb_lightTranslated.SelectedItem = "2P-Battle '2' (Very Dark Surroundings, Orange-y)" Then
-            cmb_light.SelectedIndex = 60
-        End If
-        If cmb_lightTranslated.SelectedItem = "2P-Battle '6' (Bright, Orange-y)" Then
-            cmb_light.SelectedIndex = 61
-        End If
-        If cmb_lightTranslated.SelectedItem = "2P-Battle '7' (Bright/Dull, Cartoon-y)" Then
-            cmb_light.SelectedIndex = 62
-        End If
-        If cmb_lightTranslated.SelectedItem = "2P-Battle '8' (Slightly Dark Surroundings, Slight Green Tint)" Then
-            cmb_light.SelectedIndex = 63
-        End If
-        If cmb_lightTranslated.SelectedItem = "Glutton's Kitchen" Then
-            cmb_light.SelectedIndex = 64
-        End If
-        If cmb_lightTranslated.SelectedItem = "Shower Room SubLv4 (Rest Area)" Then
-            cmb_light.SelectedIndex = 65
-        End If
-
-
-        ' Both the file name and the hidden list's index are passed on. The text is read after the
-        ' index has been set, so it always names the file just chosen.
+        ' The file name goes to the cave text; the description's position is what Load selects
+        ' again.
         Form1.txt_lightfile.Text = cmb_light.Text
-        Form1.txt_lightindex.Text = cmb_light.SelectedIndex
+        Form1.txt_lightindex.Text = cmb_lightTranslated.SelectedIndex
 
     End Sub
 
@@ -617,6 +423,10 @@ Public Class SublevelProperties
     ''' them.
     ''' </summary>
     Private Sub SublevelProperties_Load(sender As Object, e As EventArgs) Handles Me.Load
+        ' Form1 turns the chosen music option into the sublevel's music code.
+        AddHandler opt_musicnormal.CheckedChanged, AddressOf Form1.opt_musicnormal_CheckedChanged
+        AddHandler opt_musicrest.CheckedChanged, AddressOf Form1.opt_musicrest_CheckedChanged
+        AddHandler opt_musicnone.CheckedChanged, AddressOf Form1.opt_musicnone_CheckedChanged
         num_enemycountTotal.Value = Form1.num_enemycountTotal.Value
         If Form1.chk_customEnemyCount.Checked = True Then
             chk_customEnemyCount.Checked = True
