@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
-# Starts the cave editor against the stand-ins: the update version file served on 127.0.0.1 by
-# Python's http.server, and stubs/bin/xdg-open for the links it opens.
+# Starts the cave editor against its stand-in: the update version file served on 127.0.0.1 by
+# Python's http.server.
 set -e
 here="$(cd "$(dirname "$0")" && pwd)"
 port="${STUB_PORT:-8711}"
@@ -9,5 +9,5 @@ bin="$here/../003_P2CC/src/bin/Debug/net48"
 sed -i "s#<value>https://drive.google.com/open?id=VERSION_FILE_ID</value>#<value>http://127.0.0.1:$port/editor-version.txt</value>#" "$bin/P2CC.exe.config"
 python3 -m http.server --bind 127.0.0.1 "$port" --directory "$here/www" >/dev/null 2>&1 &
 trap 'kill $!' EXIT
-export PATH="$here/bin:$PATH" MONO_IOMAP=all
+export MONO_IOMAP=all
 cd "$bin" && mono P2CC.exe

@@ -1,28 +1,39 @@
 ''' <summary>
-''' Answers the next modal window the code under test opens (file dialog, message box or input
-''' box): fills its text field when a text is given, then clicks the named button.
+''' Answers the modal windows the code under test opens (file dialog, message box or input box),
+''' in the order they come: fills the text field when a text is given, then clicks the named button.
 ''' </summary>
 Public Module Dialogs
     Public ReadOnly Seen As New List(Of String)
+    Private ReadOnly Answers As New Queue(Of String())
+    Private Watcher As Timer
+    Private LastAnswered As Form
 
     Public Sub AnswerNext(button As String, Optional text As String = Nothing)
-        Dim t As New Timer With {.Interval = 100}
-        AddHandler t.Tick,
-            Sub()
-                Dim dialog As Form = Nothing
-                For Each f As Form In Application.OpenForms
-                    If f.Modal Then dialog = f
-                Next
-                If dialog Is Nothing Then Return
-                t.Stop()
-                Seen.Add(dialog.Text & ": " & String.Join(" ", AllControls(dialog).OfType(Of Label)().Select(Function(l) l.Text)))
-                If text IsNot Nothing Then
-                    Dim field As Control = AllControls(dialog).FirstOrDefault(Function(c) TypeOf c Is TextBox OrElse (c.GetType() Is GetType(ComboBox) AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown))
-                    field.Text = text
-                End If
-                AllControls(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = button).PerformClick()
-            End Sub
-        t.Start()
+        Answers.Enqueue({button, text})
+        ' A new timer each time: its ticks come on the thread that runs the test.
+        If Watcher Is Nothing OrElse Not Watcher.Enabled Then
+            LastAnswered = Nothing
+            Watcher = New Timer With {.Interval = 100}
+            AddHandler Watcher.Tick, AddressOf Watcher_Tick
+            Watcher.Start()
+        End If
+    End Sub
+
+    Private Sub Watcher_Tick(sender As Object, e As EventArgs)
+        Dim dialog As Form = Nothing
+        For Each f As Form In Application.OpenForms
+            If f.Modal AndAlso f.Visible Then dialog = f
+        Next
+        ' A file dialog keeps its window between uses: it is new again once it has been closed.
+        If dialog Is Nothing Then LastAnswered = Nothing
+        If dialog Is Nothing OrElse dialog Is LastAnswered OrElse Answers.Count = 0 Then Return
+        Dim answer() As String = Answers.Dequeue()
+        If Answers.Count = 0 Then Watcher.Stop()
+        LastAnswered = dialog
+        Dim field As Control = AllControls(dialog).FirstOrDefault(Function(c) TypeOf c Is TextBox OrElse (c.GetType() Is GetType(ComboBox) AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown))
+        Seen.Add(dialog.Text & "|" & If(field Is Nothing, "", field.Text))
+        If answer(1) IsNot Nothing Then field.Text = answer(1)
+        AllControls(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = answer(0)).PerformClick()
     End Sub
 
     Private Function AllControls(parent As Control) As List(Of Control)

@@ -217,7 +217,7 @@ Public Class SublevelProperties
 
         ' The Decimal is turned into text using the current culture. Where the comma is the
         ' decimal separator, 0.25 becomes "0,25".
-        Form1.txt_ratio.Text = num_ratio.Value
+        Form1.txt_ratio.Value = num_ratio.Value
     End Sub
 
     ''' <summary>
@@ -574,7 +574,7 @@ Public Class SublevelProperties
     End Sub
 
     Private Sub num_wraithtimer_ValueChanged(sender As Object, e As EventArgs) Handles num_wraithtimer.ValueChanged
-        Form1.txt_waterwraithtimer.Text = num_wraithtimer.Value
+        Form1.txt_waterwraithtimer.Value = num_wraithtimer.Value
     End Sub
 End Class
 End Namespace
