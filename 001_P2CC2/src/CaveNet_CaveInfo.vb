@@ -379,7 +379,7 @@ Public Class CaveNet_CaveInfo
         e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(42, 42, 42)), pnl_Description.Width - 4, 0, 4, 4)
         e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(42, 42, 42)), 0, pnl_Description.Height - 4, 4, 4)
         e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(42, 42, 42)), pnl_Description.Width - 4, pnl_Description.Height - 4, 4, 4)
-        e.Graphics.FillPath(New SolidBrush(pnl_Description.BackColor), Shapes.getRoundedRectangle(0, 0, pnl_Description.Width, pnl_Description.Height, 4))
+        e.Graphics.FillPath(New SolidBrush(pnl_Description.BackColor), CaveNet_MainMenu.getRoundedRectangle(0, 0, pnl_Description.Width, pnl_Description.Height, 4))
     End Sub
 
     Private Sub pnl_Description_Layout(sender As Object, e As LayoutEventArgs) Handles pnl_Description.Layout
@@ -397,7 +397,7 @@ Public Class CaveNet_CaveInfo
     Private Sub SplitContainer1_Paint(sender As Object, e As PaintEventArgs) Handles SplitContainer1.Paint
         e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(42, 42, 42)), e.ClipRectangle)
         ' Draws a 20 px grip centred on the painted area; at width 368 it starts at x = 174.
-        e.Graphics.FillPath(New SolidBrush(Color.FromArgb(32, 32, 32)), Shapes.getRoundedRectangle(CInt(e.ClipRectangle.Width / 2 - 10), 0, 20, e.ClipRectangle.Height, 2))
+        e.Graphics.FillPath(New SolidBrush(Color.FromArgb(32, 32, 32)), CaveNet_MainMenu.getRoundedRectangle(CInt(e.ClipRectangle.Width / 2 - 10), 0, 20, e.ClipRectangle.Height, 2))
     End Sub
 
     Private Sub SplitContainer1_Panel1_Paint(sender As Object, e As PaintEventArgs) Handles SplitContainer1.Panel1.Paint
@@ -457,7 +457,7 @@ Public Class CaveNet_CaveInfo
 
         ' A 120 px bar centred horizontally, starting at the splitter; at width 368 it starts at x
         ' = 184 - 60 = 124.
-        e.Graphics.FillPath(New SolidBrush(Color.FromArgb(24, 24, 24)), Shapes.getRoundedRectangle(CInt(Convert.ToSingle(Math.Round(e.ClipRectangle.Width / 2) - (diamond_width / 2))), SplitContainer1.SplitterDistance, diamond_width, e.ClipRectangle.Height, 2))
+        e.Graphics.FillPath(New SolidBrush(Color.FromArgb(24, 24, 24)), CaveNet_MainMenu.getRoundedRectangle(CInt(Convert.ToSingle(Math.Round(e.ClipRectangle.Width / 2) - (diamond_width / 2))), SplitContainer1.SplitterDistance, diamond_width, e.ClipRectangle.Height, 2))
     End Sub
 
     Private Sub SplitContainer1_MouseLeave(sender As Object, e As EventArgs) Handles SplitContainer1.MouseLeave
@@ -477,7 +477,7 @@ Public Class CaveNet_CaveInfo
         e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(42, 42, 42)), Panel1.Width - 4, 0, 4, 4)
         e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(42, 42, 42)), 0, Panel1.Height - 4, 4, 4)
         e.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(42, 42, 42)), Panel1.Width - 4, Panel1.Height - 4, 4, 4)
-        e.Graphics.FillPath(New SolidBrush(Panel1.BackColor), Shapes.getRoundedRectangle(0, 0, Panel1.Width, Panel1.Height, 4))
+        e.Graphics.FillPath(New SolidBrush(Panel1.BackColor), CaveNet_MainMenu.getRoundedRectangle(0, 0, Panel1.Width, Panel1.Height, 4))
     End Sub
 
     Private Sub SplitContainer1_Layout(sender As Object, e As LayoutEventArgs) Handles SplitContainer1.Layout

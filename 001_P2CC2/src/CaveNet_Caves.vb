@@ -322,7 +322,7 @@ Public Class CaveNet_Caves
                                            e2.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(42, 42, 42)), cave.Width - 4, 0, 4, 4)
                                            e2.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(42, 42, 42)), 0, cave.Height - 4, 4, 4)
                                            e2.Graphics.FillRectangle(New SolidBrush(Color.FromArgb(42, 42, 42)), cave.Width - 4, cave.Height - 4, 4, 4)
-                                           e2.Graphics.FillPath(New SolidBrush(cave.BackColor), Shapes.getRoundedRectangle(0, 0, cave.Width, cave.Height, 4))
+                                           e2.Graphics.FillPath(New SolidBrush(cave.BackColor), CaveNet_MainMenu.getRoundedRectangle(0, 0, cave.Width, cave.Height, 4))
                                        End Sub
                 ' Hover, pressed and resting card greys. The Paint handler picks up whichever
                 ' BackColor is current.

@@ -208,7 +208,7 @@ Public Class CaveNet_MainMenu
         ' A radius of 50 gives 100 px arcs, matching the 100 px height, so both ends are full
         ' half-circles. For width 153 the arcs sit at x 0 and x 53, and the straight top edge runs
         ' from x 50 to x 103.
-        Dim path As Drawing2D.GraphicsPath = MainMenu.getRoundedRectangle(0, 0, 153, 100, 50)
+        Dim path As Drawing2D.GraphicsPath = getRoundedRectangle(0, 0, 153, 100, 50)
         e.Graphics.SmoothingMode = Drawing2D.SmoothingMode.HighQuality
         e.Graphics.InterpolationMode = Drawing2D.InterpolationMode.Bicubic
         e.Graphics.PixelOffsetMode = Drawing2D.PixelOffsetMode.HighQuality

@@ -1,0 +1,94 @@
+Imports System.IO.Compression
+Imports P2CC2
+
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class CaveWindowTests
+    Private Shared Function Compress(text As String) As String
+        Using output As New MemoryStream()
+            Using zip As New GZipStream(output, CompressionMode.Compress)
+                Dim bytes = System.Text.Encoding.UTF8.GetBytes(text)
+                zip.Write(bytes, 0, bytes.Length)
+            End Using
+            Return Convert.ToBase64String(output.ToArray())
+        End Using
+    End Function
+
+    ''' <summary>A project file as Cave Net's Open writes it: decompressed, then encrypted.</summary>
+    Private Shared Function ProjectFile(records As String) As String
+        Dim compressed As New clsCompressedString(System.Text.Encoding.UTF8) With {.Compressed = Compress(records)}
+        Dim file As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".p2ncc")
+        IO.File.WriteAllText(file, New Simple3Des("ENCRYPTION_KEY_PLACEHOLDER").EncryptData(compressed.UnCompressed))
+        Return file
+    End Function
+
+    <Fact>
+    Public Sub ProjectFileOpensInTheCaveWindow()
+        Dim window As New Form1()
+        window.LoadDialog.FileName = ProjectFile("txt_FullCave=story cave<n>txt_ChallengeModeCave=challenge cave<n>")
+        window.DragDroppedData()
+        Assert.Equal("Saved", window.lbl_CMsaved.Text)
+        Assert.Equal("story cave", window.txt_Cave.Text)
+        window.opt_ChallengeMode.Checked = True
+        Assert.Equal("challenge cave", window.txt_Cave.Text)
+
+        window.LoadDialog.FileName = ProjectFile("txt_FullCave=story only<n>")
+        window.DragDroppedData()
+        Assert.Equal("Not Saved", window.lbl_CMsaved.Text)
+    End Sub
+
+    <Fact>
+    Public Sub ImportWritesTheChosenCaveOverTheGameFile()
+        Dim root As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        Directory.CreateDirectory(Path.Combine(root, "user", "Mukki", "mapunits", "caveinfo"))
+        Dim target As String = Path.Combine(root, "user", "Mukki", "mapunits", "caveinfo", "tutorial_1.txt")
+        IO.File.WriteAllText(Path.Combine(root, "user", "Mukki", "mapunits", "caveinfo", "forest_1.txt"), "old")
+        IO.File.WriteAllText(target, "old")
+        Dim window As New Form1() With {.RootDirectory = root, .ProcessCaveMessage = False}
+        window.LoadDialog.FileName = ProjectFile("txt_FullCave=story cave<n>")
+        window.DragDroppedData()
+        Assert.Equal(2, window.cmb_ReplaceWith.Items.Count)
+        window.cmb_ReplaceWith.SelectedIndex = 1
+        window.ClickedImportCave()
+        Assert.Equal("story cave", IO.File.ReadAllText(target))
+    End Sub
+
+    <Fact>
+    Public Sub GetNthIndexFindsTheNthOccurrence()
+        Dim window As New Form1()
+        Assert.Equal(4, window.GetNthIndex("2018/3/14 10:00", "/"c, 1))
+        Assert.Equal(6, window.GetNthIndex("2018/3/14 10:00", "/"c, 2))
+        Assert.Equal(-1, window.GetNthIndex("2018/3/14 10:00", "/"c, 3))
+    End Sub
+
+    <Fact>
+    Public Sub DisabledLabelKeepsItsColour()
+        Dim panel As New Panel With {.Enabled = False, .Size = New Size(100, 40), .BackColor = Color.Black}
+        Dim label As New disabledLabel With {.Text = "██████", .DisabledColour = Color.Red, .Size = New Size(100, 40), .Font = New Font(FontFamily.GenericSansSerif, 20)}
+        panel.Controls.Add(label)
+        Dim picture As New Bitmap(100, 40)
+        label.DrawToBitmap(picture, New Rectangle(0, 0, 100, 40))
+        Dim red As Boolean = False
+        For x = 0 To 99
+            For y = 0 To 39
+                If picture.GetPixel(x, y).ToArgb() = Color.Red.ToArgb() Then red = True
+            Next
+        Next
+        Assert.True(red)
+    End Sub
+
+    <Fact>
+    Public Sub MainMenuButtonsOpenTheirWindows()
+        Dim menu As MainMenu = Global.P2CC2.My.MyProject.Forms.MainMenu
+        menu.Show()
+        Application.DoEvents()
+        menu.btn_Extras.PerformClick()
+        Assert.True(Global.P2CC2.My.MyProject.Forms.Extras.Visible)
+        menu.btn_CaveWindow.PerformClick()
+        Assert.True(Global.P2CC2.My.MyProject.Forms.Form1.Visible)
+        menu.Show()
+        Application.DoEvents()
+        menu.btn_CaveNet.PerformClick()
+        Assert.True(Global.P2CC2.My.MyProject.Forms.CaveNet_MainMenu.Visible)
+    End Sub
+End Class
