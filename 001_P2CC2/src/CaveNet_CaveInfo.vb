@@ -107,7 +107,7 @@ Public Class CaveNet_CaveInfo
         End If
     End Sub
 
-    Private Sub btn_Comment_Click(sender As Object, e As EventArgs)
+    Private Sub btn_Comment_Click(sender As Object, e As EventArgs) Handles btn_Comment.Click
         CaveNet_MainMenu.SetAllSizes(Size, WindowState, Location)
         ShowInTaskbar = False
         CaveNet_Comment.lbl_CaveName.Text = lbl_CaveName.Text
@@ -129,7 +129,7 @@ Public Class CaveNet_CaveInfo
         End If
     End Sub
 
-    Private Sub btn_BonusChallenge_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub btn_BonusChallenge_MouseEnter(sender As Object, e As EventArgs) Handles btn_BonusChallenge.MouseEnter
         ' Integer.Parse throws if the value is empty or not a whole number in Integer range. "N0"
         ' adds group separators, e.g. 12345 shows as "12,345" in an English culture.
         lbl_BonusChallenge.Text = Integer.Parse(CaveBonusChallenge).ToString("N0") + " Total Score"
@@ -139,11 +139,11 @@ Public Class CaveNet_CaveInfo
         pnl_BonusChallenge.Visible = True
     End Sub
 
-    Private Sub btn_BonusChallenge_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub btn_BonusChallenge_MouseMove(sender As Object, e As MouseEventArgs) Handles btn_BonusChallenge.MouseMove
         MoveMouseMessage(-30)
     End Sub
 
-    Private Sub btn_BonusChallenge_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub btn_BonusChallenge_MouseLeave(sender As Object, e As EventArgs) Handles btn_BonusChallenge.MouseLeave
         pnl_BonusChallenge.Visible = False
     End Sub
 
@@ -166,7 +166,7 @@ Public Class CaveNet_CaveInfo
         Process.Start("https://docs.google.com/forms/d/e/DIFFICULTY_FORM_ID_PLACEHOLDER/viewform?usp=pp_url&entry.1481308726=" + CaveID)
     End Sub
 
-    Private Sub btn_Flower_Click(sender As Object, e As EventArgs)
+    Private Sub btn_Flower_Click(sender As Object, e As EventArgs) Handles btn_Flower.Click
         Process.Start("https://docs.google.com/forms/d/e/FLOWER_FORM_ID_PLACEHOLDER/viewform?usp=pp_url&entry.506986580=" + CaveID)
     End Sub
 
@@ -185,7 +185,7 @@ Public Class CaveNet_CaveInfo
         End If
     End Sub
 
-    Private Sub btn_MoreInfo_Click(sender As Object, e As EventArgs)
+    Private Sub btn_MoreInfo_Click(sender As Object, e As EventArgs) Handles btn_MoreInfo.Click
         ShowInTaskbar = False
         CaveNet_CaveInfo_Details2.lbl_Description.Text = CaveDescription.Replace("Ø", ",")
         CaveNet_CaveInfo_Details2.lbl_Mode.Text = lbl_CaveMode.Text
@@ -197,17 +197,17 @@ Public Class CaveNet_CaveInfo
         CaveNet_MainMenu.SetAllSizes(Size, WindowState, Location)
     End Sub
 
-    Private Sub btn_MoreInfo_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub btn_MoreInfo_MouseEnter(sender As Object, e As EventArgs) Handles btn_MoreInfo.MouseEnter
         lbl_BonusChallenge.Text = "Description and More"
         pnl_BonusChallenge.Width = lbl_BonusChallenge.Width + 6
         pnl_BonusChallenge.Visible = True
     End Sub
 
-    Private Sub btn_MoreInfo_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub btn_MoreInfo_MouseMove(sender As Object, e As MouseEventArgs) Handles btn_MoreInfo.MouseMove
         MoveMouseMessage(20)
     End Sub
 
-    Private Sub btn_MoreInfo_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub btn_MoreInfo_MouseLeave(sender As Object, e As EventArgs) Handles btn_MoreInfo.MouseLeave
         pnl_BonusChallenge.Visible = False
     End Sub
 
@@ -229,21 +229,21 @@ Public Class CaveNet_CaveInfo
         pnl_BonusChallenge.Visible = False
     End Sub
 
-    Private Sub btn_RateCave_Click(sender As Object, e As EventArgs)
+    Private Sub btn_RateCave_Click(sender As Object, e As EventArgs) Handles btn_RateCave.Click
         btn_RateDifficulty.PerformClick()
     End Sub
 
-    Private Sub btn_RateCave_MouseEnter(sender As Object, e As EventArgs)
+    Private Sub btn_RateCave_MouseEnter(sender As Object, e As EventArgs) Handles btn_RateCave.MouseEnter
         lbl_BonusChallenge.Text = "Rate this cave's difficulty"
         pnl_BonusChallenge.Width = lbl_BonusChallenge.Width + 6
         pnl_BonusChallenge.Visible = True
     End Sub
 
-    Private Sub btn_RateCave_MouseMove(sender As Object, e As MouseEventArgs)
+    Private Sub btn_RateCave_MouseMove(sender As Object, e As MouseEventArgs) Handles btn_RateCave.MouseMove
         MoveMouseMessage(20)
     End Sub
 
-    Private Sub btn_RateCave_MouseLeave(sender As Object, e As EventArgs)
+    Private Sub btn_RateCave_MouseLeave(sender As Object, e As EventArgs) Handles btn_RateCave.MouseLeave
         pnl_BonusChallenge.Visible = False
     End Sub
 

@@ -278,8 +278,7 @@ Public Class CaveNet_Caves
             cmb_Page.SelectedIndex = 0
             cmb_cpp.SelectedIndex = 0
             firstTimeLoad = False
-        End If
-        If current > -1 Then
+        ElseIf current > -1 AndAlso current < cmb_Page.Items.Count Then
             cmb_Page.SelectedIndex = current
         End If
         updatingCount = False
@@ -356,6 +355,7 @@ Public Class CaveNet_Caves
                         Dim bytes As Byte() = Convert.FromBase64String(base64)
                         ms = New IO.MemoryStream(bytes)
                         Dim image As Image = System.Drawing.Image.FromStream(ms)
+                        caveImage.Image = image
                         caveImage.SizeMode = PictureBoxSizeMode.StretchImage
                         caveImage.Enabled = False
                         ' A thumbnail that decodes keeps the box at 100 by 80. Any failure or an
@@ -524,6 +524,8 @@ Public Class CaveNet_Caves
         INDEXER += (CavesPerPage * cmb_Page.SelectedIndex)
 
         CaveNet_CaveInfo.DownloadURL = PublicDownloadLink(INDEXER + 1)
+        ' A cave's ID is the link's text after "id=", as the ID search reads it.
+        CaveNet_CaveInfo.CaveID = PublicDownloadLink(INDEXER + 1).Substring(PublicDownloadLink(INDEXER + 1).IndexOf("id=") + 3)
         CaveNet_CaveInfo.lbl_CaveName.Text = PublicCaveName(INDEXER + 1)
         CaveNet_CaveInfo.lbl_CaveAuthor.Text = "by " & PublicUploaderName(INDEXER + 1)
         CaveNet_CaveInfo.CaveDescription = PublicDescription(INDEXER + 1)
@@ -572,7 +574,7 @@ Public Class CaveNet_Caves
         Dim day = timestamp.Substring(Form1.GetNthIndex(timestamp, "/"c, 2) + 1,
                                                 timestamp.IndexOf(" ") - (Form1.GetNthIndex(timestamp, "/"c, 2) + 1))
         Dim monthname As String = "Jan"
-        Select Case year
+        Select Case month
             Case 2
                 monthname = "Feb"
             Case 3
@@ -642,7 +644,7 @@ Public Class CaveNet_Caves
             ' only after this method returns.
             wc = New WebClient
             wc.DownloadFileAsync(
-                New Uri("https://docs.google.com/spreadsheets/d/SPREADSHEET_ID_PLACEHOLDER/export?format=tsv"),
+                New Uri(My.Settings.CavesSheetAddress),
                 System.AppDomain.CurrentDomain.BaseDirectory & "\" & "CCP_NewOnlineCaves.data")
             ' Relaxed delegate conversion lets the parameterless NewCavesDownloaded handle this
             ' event.

@@ -21,7 +21,7 @@ Public Class CaveNet_Comment
             FlowLayoutPanel1.Controls.Clear()
             btn_Refresh.Image = My.Resources.win10_white_refresh_animated
             wc = New Net.WebClient
-            wc.DownloadFileAsync(New Uri("https://docs.google.com/spreadsheets/d/YOUR_SPREADSHEET_ID/export?format=csv"), AppDomain.CurrentDomain.BaseDirectory & "\DELETE_ME_CC_NewOnlineCaveComments.data")
+            wc.DownloadFileAsync(New Uri(My.Settings.CommentsSheetAddress), AppDomain.CurrentDomain.BaseDirectory & "\DELETE_ME_CC_NewOnlineCaveComments.data")
             AddHandler wc.DownloadFileCompleted, AddressOf CommentsDownloaded
         Catch ex As Exception
             MsgBox("An error occured while trying to obtain the latest comments.")

@@ -98,7 +98,7 @@ Public Class CaveNet_MainMenu
             ' The download runs in the background. Because it was started from the UI thread,
             ' WebClient raises DownloadFileCompleted back on that thread, so the handler can touch
             ' controls directly.
-            Client.DownloadFileAsync(New Uri("https://docs.google.com/spreadsheets/d/SPREADSHEET_ID/export?format=tsv"), System.AppDomain.CurrentDomain.BaseDirectory & "\CaveNet_Validate.dat")
+            Client.DownloadFileAsync(New Uri(My.Settings.VersionSheetAddress), System.AppDomain.CurrentDomain.BaseDirectory & "\CaveNet_Validate.dat")
             AddHandler Client.DownloadFileCompleted, Sub(s As Object, args As System.ComponentModel.AsyncCompletedEventArgs)
                                                          If args.Error IsNot Nothing Then
                                                              ' Any download error ends in the same message and

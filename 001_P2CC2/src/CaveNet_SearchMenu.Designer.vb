@@ -65,7 +65,7 @@ Partial Class CaveNet_SearchMenu
         Me.cmb_SearchBy.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
         Me.cmb_SearchBy.Font = New System.Drawing.Font("Trebuchet MS", 9.75!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.cmb_SearchBy.FormattingEnabled = True
-        Me.cmb_SearchBy.Items.AddRange(New Object() {"Cave Name", "Cave Maker"})
+        Me.cmb_SearchBy.Items.AddRange(New Object() {"Cave Name", "Cave Maker", "Cave ID"})
         Me.cmb_SearchBy.Location = New System.Drawing.Point(94, 45)
         Me.cmb_SearchBy.Name = "cmb_SearchBy"
         Me.cmb_SearchBy.Size = New System.Drawing.Size(134, 26)

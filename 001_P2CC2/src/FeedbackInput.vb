@@ -181,11 +181,11 @@ Public Class FeedbackInput
     End Sub
 
     Private Sub BackgroundWorker1_DoWork(sender As System.Object, e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorker1.DoWork
-        Dim SMTP As New SmtpClient("smtp.gmail.com")
+        Dim SMTP As New SmtpClient(My.Settings.SmtpHost)
         SMTP.UseDefaultCredentials = False
-        SMTP.EnableSsl = True
+        SMTP.EnableSsl = My.Settings.SmtpSsl
         SMTP.Credentials = New Net.NetworkCredential("no@gmail.com", "You need a password to send a fucking email? No. This feature is being removed.")
-        SMTP.Port = "587"
+        SMTP.Port = My.Settings.SmtpPort
         Dim MSG As New MailMessage
         MSG.From = New MailAddress("no@gmail.com")
         ' Subject example: "bug - Player#0001".

@@ -20,7 +20,7 @@ Public Class Form3
         Try
             Dim wc As New WebClient
             wc.DownloadFileAsync(
-             New Uri("https://files.example/downloads/CaveCreatorUnits.zip"),
+             New Uri(My.Settings.UnitsArchiveAddress),
              AppDomain.CurrentDomain.BaseDirectory & "CaveCreatorUnits.zip")
             AddHandler wc.DownloadFileCompleted,
                 Sub()
