@@ -1,0 +1,38 @@
+Imports P2CC2
+
+Public Class CaveNetTests
+    Private Shared ReadOnly Stand As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/www/cavenet"))
+
+    ''' <summary>Loads the stand-in's caves sheet into the list window, as its download does.</summary>
+    Private Shared Function LoadList(Optional setUp As Action(Of CaveNet_Caves) = Nothing) As CaveNet_Caves
+        Dim list As CaveNet_Caves = Global.P2CC2.My.MyProject.Forms.CaveNet_Caves
+        If setUp IsNot Nothing Then setUp(list)
+        File.Copy(Path.Combine(Stand, "caves.tsv"), AppDomain.CurrentDomain.BaseDirectory & "\CCP_NewOnlineCaves.data", True)
+        list.firstTimeLoad = True
+        list.LoadThoseNewCaves()
+        Return list
+    End Function
+
+    <Fact>
+    Public Sub ListShowsPagesOfCavesAndFilters()
+        Dim list = LoadList(Sub(l) l.chk_Verified.Checked = False)
+        Assert.Equal(2, list.cmb_Page.Items.Count)
+
+        list = LoadList(Sub(l) l.chk_Verified.Checked = True)
+        Assert.Equal(1, list.cmb_Page.Items.Count)
+    End Sub
+
+    <Fact>
+    Public Sub OpeningACardShowsTheCave()
+        Dim list = LoadList(Sub(l) l.chk_Verified.Checked = False)
+        Dim card = list.pnl_CAVES.Controls.OfType(Of Panel)().ElementAt(3)
+        list.DownloadSelectedCave(card, EventArgs.Empty)
+        Dim view As CaveNet_CaveInfo = Global.P2CC2.My.MyProject.Forms.CaveNet_CaveInfo
+        Dim row = File.ReadAllLines(Path.Combine(Stand, "caves.tsv")).Select(Function(l) l.Split(vbTab)).First(Function(r) r(3) = view.lbl_CaveName.Text)
+        Dim month As Integer = CInt(row(0).Split("/"c)(1))
+        Assert.StartsWith("Uploaded: " & Globalization.CultureInfo.InvariantCulture.DateTimeFormat.GetAbbreviatedMonthName(month), view.lbl_UploadDate.Text)
+        Assert.Equal(If(row(8) = "", "Unverified", row(8)), view.lbl_verifier.Text)
+        Assert.Equal(row(13) <> "", view.pic_Thumbnail.Image IsNot Nothing)
+        Assert.Equal(row(5).Substring(2), view.CaveID)
+    End Sub
+End Class
