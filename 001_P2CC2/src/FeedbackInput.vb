@@ -105,7 +105,7 @@ Public Class FeedbackInput
         Opacity = 0
 
         ' FeedbackType must be set to one of these four values before the form loads; any other
-        ' value closes the form.
+        ' value closes the form before its fade-in starts.
         If FeedbackType = "bug" Then
             lbl_FeedbackTitle.Text = "Describe your awful, buggy experience"
         ElseIf FeedbackType = "request" Then
@@ -117,12 +117,14 @@ Public Class FeedbackInput
         Else
             MsgBox("You have (ironically) encountered a bug!")
             Close()
+            Exit Sub
         End If
 
         ' The counter only grows when a send completes, so the cap is 10 messages.
         If MainMenu.feedbacks >= 10 Then
             MsgBox("You've sent a lot of feedback today, how about you relax and go make a cave...")
             Close()
+            Exit Sub
         End If
 
 
