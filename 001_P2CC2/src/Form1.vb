@@ -21,12 +21,13 @@ Public Class Form1
     Friend WithEvents btn_Open As New Button With {.Text = "Open Project", .Location = New Point(10, 10), .Size = New Size(120, 30)}
     Friend WithEvents btn_Import As New Button With {.Text = "Import Cave", .Location = New Point(320, 418), .Size = New Size(150, 25)}
     Friend WithEvents btn_ReturnToMainMenu As New Button With {.Text = "Main Menu", .Location = New Point(350, 10), .Size = New Size(120, 30)}
+    Friend WithEvents btn_SublevelProperties As New Button With {.Text = "Sublevel Properties", .Location = New Point(140, 10), .Size = New Size(150, 30)}
 
     Public Sub New()
         Text = "P2CC2 - Cave"
         ClientSize = New Size(480, 455)
         AllowDrop = True
-        Controls.AddRange({txt_Cave, opt_StoryMode, opt_ChallengeMode, lbl_CMsaved, cmb_ReplaceWith, btn_Open, btn_Import, btn_ReturnToMainMenu})
+        Controls.AddRange({txt_Cave, opt_StoryMode, opt_ChallengeMode, lbl_CMsaved, cmb_ReplaceWith, btn_Open, btn_Import, btn_ReturnToMainMenu, btn_SublevelProperties})
     End Sub
 
     ''' <summary>
@@ -94,6 +95,10 @@ Public Class Form1
     Private Sub Form1_DragDrop(sender As Object, e As DragEventArgs) Handles Me.DragDrop
         LoadDialog.FileName = CType(e.Data.GetData(DataFormats.FileDrop), String())(0)
         DragDroppedData()
+    End Sub
+
+    Private Sub btn_SublevelProperties_Click(sender As Object, e As EventArgs) Handles btn_SublevelProperties.Click
+        SublevelProperties.Show()
     End Sub
 
     Private Sub btn_ReturnToMainMenu_Click(sender As Object, e As EventArgs) Handles btn_ReturnToMainMenu.Click

@@ -92,3 +92,30 @@ Public Class CaveWindowTests
         Assert.True(Global.P2CC2.My.MyProject.Forms.CaveNet_MainMenu.Visible)
     End Sub
 End Class
+
+Public Class UnitViewerTests
+    <Fact>
+    Public Sub RoomsOfTheChosenUnitAreShown()
+        Dim units As String = AppDomain.CurrentDomain.BaseDirectory & "CaveCreatorUnits"
+        Directory.CreateDirectory(Path.Combine(units, "1_metal"))
+        Directory.CreateDirectory(Path.Combine(units, "2_forest"))
+        For Each room In {"1_metal/room_a.png", "1_metal/room_b.png", "2_forest/way.png"}
+            Using picture As New Bitmap(8, 8)
+                picture.Save(Path.Combine(units, room))
+            End Using
+        Next
+        Try
+            Dim properties As SublevelProperties = Global.P2CC2.My.MyProject.Forms.SublevelProperties
+            properties.Show()
+            Application.DoEvents()
+            Assert.Equal({"1_metal", "2_forest"}, properties.cmb_unit.Items.Cast(Of String)().ToArray())
+            properties.cmb_unit.SelectedIndex = 1
+            properties.Button1.PerformClick()
+            Dim viewer As Form4 = Global.P2CC2.My.MyProject.Forms.Form4
+            Assert.True(viewer.Visible)
+            Assert.Equal({"way"}, viewer.pnl_units.Controls.Cast(Of Control)().Select(Function(c) c.Name).ToArray())
+        Finally
+            Directory.Delete(units, True)
+        End Try
+    End Sub
+End Class
