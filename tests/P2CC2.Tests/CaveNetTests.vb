@@ -35,4 +35,27 @@ Public Class CaveNetTests
         Assert.Equal(row(13) <> "", view.pic_Thumbnail.Image IsNot Nothing)
         Assert.Equal(row(5).Substring(2), view.CaveID)
     End Sub
+
+    <Fact>
+    Public Sub CommentsOfTheOpenCaveShowWithoutTheProfaneOne()
+        Dim comments = File.ReadAllLines(Path.Combine(Stand, "comments.csv"))
+        Global.P2CC2.My.MyProject.Forms.CaveNet_CaveInfo.CaveID = comments(1).Split(","c)(2)
+        File.Copy(Path.Combine(Stand, "comments.csv"), AppDomain.CurrentDomain.BaseDirectory & "\DELETE_ME_CC_NewOnlineCaveComments.data", True)
+        Dim window As CaveNet_Comment = Global.P2CC2.My.MyProject.Forms.CaveNet_Comment
+        window.CommentsDownloaded()
+        Dim shown = String.Join("|", AllTexts(window.FlowLayoutPanel1))
+        Assert.Contains("Great cave", shown)
+        Assert.Contains("Too hard for me", shown)
+        Assert.DoesNotContain("Loved the music", shown) ' another cave's
+        Assert.DoesNotContain("shit", shown)
+    End Sub
+
+    Private Shared Function AllTexts(parent As Control) As List(Of String)
+        Dim texts As New List(Of String)
+        For Each c As Control In parent.Controls
+            texts.Add(c.Text)
+            texts.AddRange(AllTexts(c))
+        Next
+        Return texts
+    End Function
 End Class

@@ -86,6 +86,10 @@ Public Class CaveWindowTests
         Assert.True(Global.P2CC2.My.MyProject.Forms.Extras.Visible)
         menu.btn_CaveWindow.PerformClick()
         Assert.True(Global.P2CC2.My.MyProject.Forms.Form1.Visible)
+        ' Cave Net reads the stand-in's version sheet, whose notice was already seen.
+        Dim sheet As String = Path.GetFullPath(Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "../../../../../stubs/www/cavenet/version.tsv"))
+        Global.P2CC2.My.MySettings.Default.Item("VersionSheetAddress") = New Uri(sheet).AbsoluteUri
+        File.WriteAllText(AppDomain.CurrentDomain.BaseDirectory & "CaveNet_Status.dat", File.ReadAllLines(sheet)(1).Split(vbTab)(1))
         menu.Show()
         Application.DoEvents()
         menu.btn_CaveNet.PerformClick()

@@ -6,10 +6,13 @@ Public Class FeedbackTests
         input.FeedbackType = type
         Try
             input.Show()
-            Application.DoEvents()
+            For i = 1 To 20
+                Application.DoEvents()
+                Threading.Thread.Sleep(10)
+            Next
         Catch ex As ObjectDisposedException ' its Load closed it
         End Try
-        Dim open As Boolean = Not input.IsDisposed
+        Dim open As Boolean = Not input.IsDisposed AndAlso input.Visible
         If open Then input.Close()
         Return open
     End Function
