@@ -7,6 +7,7 @@ Public Class CaveNetTests
     Private Shared Function LoadList(Optional setUp As Action(Of CaveNet_Caves) = Nothing) As CaveNet_Caves
         Dim list As CaveNet_Caves = Global.P2CC2.My.MyProject.Forms.CaveNet_Caves
         If setUp IsNot Nothing Then setUp(list)
+        list.pnl_CAVES.Controls.Clear() ' as before each download
         File.Copy(Path.Combine(Stand, "caves.tsv"), AppDomain.CurrentDomain.BaseDirectory & "\CCP_NewOnlineCaves.data", True)
         list.firstTimeLoad = True
         list.LoadThoseNewCaves()
@@ -48,6 +49,27 @@ Public Class CaveNetTests
         Assert.Contains("Too hard for me", shown)
         Assert.DoesNotContain("Loved the music", shown) ' another cave's
         Assert.DoesNotContain("shit", shown)
+    End Sub
+
+    <Fact>
+    Public Sub SearchFindsCavesByNameMakerAndID()
+        Dim search As CaveNet_SearchMenu = Global.P2CC2.My.MyProject.Forms.CaveNet_SearchMenu
+        Dim rows = File.ReadAllLines(Path.Combine(Stand, "caves.tsv")).Skip(1).Select(Function(l) l.Split(vbTab)).ToList()
+        Dim found As Func(Of Integer, String, Integer) =
+            Function(field, text)
+                search.cmb_SearchBy.SelectedIndex = field
+                search.txt_Search.Text = text
+                Dim list = LoadList(Sub(l)
+                                        l.SearchMode = True
+                                        l.chk_Verified.Checked = False
+                                    End Sub)
+                list.SearchMode = False
+                Return list.pnl_CAVES.Controls.OfType(Of FlowLayoutPanel)().Count()
+            End Function
+        Assert.Equal(1, found(0, "toy chest"))
+        Assert.Equal(rows.Where(Function(r) r(2) = "PebbleFan").Count(), found(1, "pebblefan"))
+        Assert.Equal(1, found(2, rows(3)(5).Substring(2)))
+        Assert.Equal(0, found(2, "nothing"))
     End Sub
 
     Private Shared Function AllTexts(parent As Control) As List(Of String)
