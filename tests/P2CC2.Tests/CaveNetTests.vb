@@ -72,6 +72,40 @@ Public Class CaveNetTests
         Assert.Equal(0, found(2, "nothing"))
     End Sub
 
+    <Fact>
+    Public Sub VersionCheckOpensCaveNetOrSendsBackToUpdate()
+        Dim sheet As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".tsv")
+        Global.P2CC2.My.MySettings.Default.Item("VersionSheetAddress") = New Uri(sheet).AbsoluteUri
+        File.Delete(AppDomain.CurrentDomain.BaseDirectory & "CaveNet_Status.dat")
+        File.WriteAllText(sheet, "Version" & vbTab & "Notice" & vbLf & Diagnostics.FileVersionInfo.GetVersionInfo(GetType(CaveNet_MainMenu).Assembly.Location).ProductVersion & vbTab & "A new notice")
+        Dialogs.AnswerNext("OK")
+        Global.P2CC2.My.MyProject.Forms.CaveNet_MainMenu.applicationExit = False
+        Global.P2CC2.My.MyProject.Forms.CaveNet_MainMenu = Nothing ' a new window checks again
+        Dim caveNet As CaveNet_MainMenu = Global.P2CC2.My.MyProject.Forms.CaveNet_MainMenu
+        caveNet.Show()
+        Assert.True(WaitUntil(Function() caveNet.btn_Upload.Enabled))
+        Assert.Equal("A new notice", File.ReadAllText(AppDomain.CurrentDomain.BaseDirectory & "CaveNet_Status.dat"))
+        caveNet.applicationExit = False
+        caveNet.Close()
+
+        File.WriteAllText(sheet, "Version" & vbTab & "Notice" & vbLf & "0.1" & vbTab & "A new notice")
+        Dialogs.AnswerNext("OK")
+        caveNet = Global.P2CC2.My.MyProject.Forms.CaveNet_MainMenu
+        caveNet.Show()
+        Assert.True(WaitUntil(Function() caveNet.IsDisposed))
+        Assert.False(caveNet.btn_Upload.Enabled)
+        Assert.True(Global.P2CC2.My.MyProject.Forms.MainMenu.Visible)
+    End Sub
+
+    Private Shared Function WaitUntil(done As Func(Of Boolean)) As Boolean
+        For i = 1 To 300
+            If done() Then Return True
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+        Return False
+    End Function
+
     Private Shared Function AllTexts(parent As Control) As List(Of String)
         Dim texts As New List(Of String)
         For Each c As Control In parent.Controls
