@@ -598,7 +598,7 @@ Public Class CaveNet_Caves
             Case 12
                 monthname = "Dec"
         End Select
-        CaveNet_CaveInfo.lbl_UploadDate.Text = "Uploaded: " & monthname & " " & month & If(Int32.Parse(month) = 1, "st ", If(Int32.Parse(month) = 2, "nd ", If(Int32.Parse(month) = 3, "rd ", "th "))) & day
+        CaveNet_CaveInfo.lbl_UploadDate.Text = "Uploaded: " & monthname & " " & day & If(Int32.Parse(day) = 1, "st ", If(Int32.Parse(day) = 2, "nd ", If(Int32.Parse(day) = 3, "rd ", "th "))) & year
         ' An empty Verified field shows as "Unverified".
         CaveNet_CaveInfo.lbl_verifier.Text = If(PublicVerified(INDEXER + 1).Length > 0,
                                             PublicVerified(INDEXER + 1), "Unverified")

@@ -30,8 +30,7 @@ Public Class CaveNetTests
         list.DownloadSelectedCave(card, EventArgs.Empty)
         Dim view As CaveNet_CaveInfo = Global.P2CC2.My.MyProject.Forms.CaveNet_CaveInfo
         Dim row = File.ReadAllLines(Path.Combine(Stand, "caves.tsv")).Select(Function(l) l.Split(vbTab)).First(Function(r) r(3) = view.lbl_CaveName.Text)
-        Dim month As Integer = CInt(row(0).Split("/"c)(1))
-        Assert.StartsWith("Uploaded: " & Globalization.CultureInfo.InvariantCulture.DateTimeFormat.GetAbbreviatedMonthName(month), view.lbl_UploadDate.Text)
+        Assert.Equal("Uploaded: Apr 6th 2019", view.lbl_UploadDate.Text)
         Assert.Equal(If(row(8) = "", "Unverified", row(8)), view.lbl_verifier.Text)
         Assert.Equal(row(13) <> "", view.pic_Thumbnail.Image IsNot Nothing)
         Assert.Equal(row(5).Substring(2), view.CaveID)
@@ -97,7 +96,7 @@ Public Class CaveNetTests
         Assert.True(Global.P2CC2.My.MyProject.Forms.MainMenu.Visible)
     End Sub
 
-    Private Shared Function WaitUntil(done As Func(Of Boolean)) As Boolean
+    Friend Shared Function WaitUntil(done As Func(Of Boolean)) As Boolean
         For i = 1 To 300
             If done() Then Return True
             Application.DoEvents()

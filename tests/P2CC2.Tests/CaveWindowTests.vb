@@ -94,6 +94,7 @@ Public Class CaveWindowTests
         Application.DoEvents()
         menu.btn_CaveNet.PerformClick()
         Assert.True(Global.P2CC2.My.MyProject.Forms.CaveNet_MainMenu.Visible)
+        Assert.True(CaveNetTests.WaitUntil(Function() Global.P2CC2.My.MyProject.Forms.CaveNet_MainMenu.btn_Upload.Enabled))
     End Sub
 End Class
 
