@@ -342,70 +342,70 @@ Partial Class CaveNet_CaveInfo
         '
         'btn_Comment
         '
-        Me.btn_Comment.Anchor = System.Windows.Forms.AnchorStyles.Bottom
+        Me.btn_Comment.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btn_Comment.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.btn_Comment.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_Comment.Font = New System.Drawing.Font("Trebuchet MS", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_Comment.ForeColor = System.Drawing.Color.White
-        Me.btn_Comment.Location = New System.Drawing.Point(34, 340)
+        Me.btn_Comment.Location = New System.Drawing.Point(94, 12)
         Me.btn_Comment.Name = "btn_Comment"
-        Me.btn_Comment.Size = New System.Drawing.Size(70, 26)
+        Me.btn_Comment.Size = New System.Drawing.Size(66, 26)
         Me.btn_Comment.TabIndex = 60
         Me.btn_Comment.Text = "Comments"
         Me.btn_Comment.UseVisualStyleBackColor = False
         '
         'btn_MoreInfo
         '
-        Me.btn_MoreInfo.Anchor = System.Windows.Forms.AnchorStyles.Bottom
+        Me.btn_MoreInfo.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btn_MoreInfo.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.btn_MoreInfo.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_MoreInfo.Font = New System.Drawing.Font("Trebuchet MS", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_MoreInfo.ForeColor = System.Drawing.Color.White
-        Me.btn_MoreInfo.Location = New System.Drawing.Point(108, 340)
+        Me.btn_MoreInfo.Location = New System.Drawing.Point(164, 12)
         Me.btn_MoreInfo.Name = "btn_MoreInfo"
-        Me.btn_MoreInfo.Size = New System.Drawing.Size(70, 26)
+        Me.btn_MoreInfo.Size = New System.Drawing.Size(62, 26)
         Me.btn_MoreInfo.TabIndex = 61
         Me.btn_MoreInfo.Text = "More Info"
         Me.btn_MoreInfo.UseVisualStyleBackColor = False
         '
         'btn_BonusChallenge
         '
-        Me.btn_BonusChallenge.Anchor = System.Windows.Forms.AnchorStyles.Bottom
+        Me.btn_BonusChallenge.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btn_BonusChallenge.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.btn_BonusChallenge.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_BonusChallenge.Font = New System.Drawing.Font("Trebuchet MS", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_BonusChallenge.ForeColor = System.Drawing.Color.White
-        Me.btn_BonusChallenge.Location = New System.Drawing.Point(182, 340)
+        Me.btn_BonusChallenge.Location = New System.Drawing.Point(230, 12)
         Me.btn_BonusChallenge.Name = "btn_BonusChallenge"
-        Me.btn_BonusChallenge.Size = New System.Drawing.Size(70, 26)
+        Me.btn_BonusChallenge.Size = New System.Drawing.Size(62, 26)
         Me.btn_BonusChallenge.TabIndex = 62
         Me.btn_BonusChallenge.Text = "Bonus"
         Me.btn_BonusChallenge.UseVisualStyleBackColor = False
         '
         'btn_Flower
         '
-        Me.btn_Flower.Anchor = System.Windows.Forms.AnchorStyles.Bottom
+        Me.btn_Flower.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btn_Flower.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.btn_Flower.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_Flower.Font = New System.Drawing.Font("Trebuchet MS", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_Flower.ForeColor = System.Drawing.Color.White
-        Me.btn_Flower.Location = New System.Drawing.Point(256, 340)
+        Me.btn_Flower.Location = New System.Drawing.Point(296, 12)
         Me.btn_Flower.Name = "btn_Flower"
-        Me.btn_Flower.Size = New System.Drawing.Size(70, 26)
+        Me.btn_Flower.Size = New System.Drawing.Size(62, 26)
         Me.btn_Flower.TabIndex = 63
         Me.btn_Flower.Text = "Flower"
         Me.btn_Flower.UseVisualStyleBackColor = False
         '
         'btn_RateCave
         '
-        Me.btn_RateCave.Anchor = System.Windows.Forms.AnchorStyles.Bottom
+        Me.btn_RateCave.Anchor = CType((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.btn_RateCave.BackColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer), CType(CType(64, Byte), Integer))
         Me.btn_RateCave.FlatStyle = System.Windows.Forms.FlatStyle.Flat
         Me.btn_RateCave.Font = New System.Drawing.Font("Trebuchet MS", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.btn_RateCave.ForeColor = System.Drawing.Color.White
-        Me.btn_RateCave.Location = New System.Drawing.Point(330, 340)
+        Me.btn_RateCave.Location = New System.Drawing.Point(362, 12)
         Me.btn_RateCave.Name = "btn_RateCave"
-        Me.btn_RateCave.Size = New System.Drawing.Size(70, 26)
+        Me.btn_RateCave.Size = New System.Drawing.Size(62, 26)
         Me.btn_RateCave.TabIndex = 64
         Me.btn_RateCave.Text = "Rate"
         Me.btn_RateCave.UseVisualStyleBackColor = False

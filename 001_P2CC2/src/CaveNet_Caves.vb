@@ -450,6 +450,7 @@ Public Class CaveNet_Caves
         PublicCaveName = CaveName.ToArray
         PublicTimestamp = Timestamp.ToArray
         PublicVerified = Verified.ToArray
+        PublicGameMode = GameMode.ToArray
         PublicUploaderName = UploaderName.ToArray
         PublicCustomContent = CustomContent.ToArray
         PublicTHISMONTH = THISMONTH.ToArray
@@ -528,6 +529,7 @@ Public Class CaveNet_Caves
         CaveNet_CaveInfo.CaveID = PublicDownloadLink(INDEXER + 1).Substring(PublicDownloadLink(INDEXER + 1).IndexOf("id=") + 3)
         CaveNet_CaveInfo.lbl_CaveName.Text = PublicCaveName(INDEXER + 1)
         CaveNet_CaveInfo.lbl_CaveAuthor.Text = "by " & PublicUploaderName(INDEXER + 1)
+        CaveNet_CaveInfo.lbl_CaveMode.Text = "Made for: " & PublicGameMode(INDEXER + 1)
         CaveNet_CaveInfo.CaveDescription = PublicDescription(INDEXER + 1)
         CaveNet_CaveInfo.CaveBonusChallenge = PublicBonusChallenge(INDEXER + 1)
         If PublicThumbnail(INDEXER + 1).Length > 0 Then

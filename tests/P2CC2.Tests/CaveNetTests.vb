@@ -32,6 +32,7 @@ Public Class CaveNetTests
         Dim row = File.ReadAllLines(Path.Combine(Stand, "caves.tsv")).Select(Function(l) l.Split(vbTab)).First(Function(r) r(3) = view.lbl_CaveName.Text)
         Assert.Equal("Uploaded: Apr 6th 2019", view.lbl_UploadDate.Text)
         Assert.Equal(If(row(8) = "", "Unverified", row(8)), view.lbl_verifier.Text)
+        Assert.Equal("Made for: " & row(1), view.lbl_CaveMode.Text)
         Assert.Equal(row(13) <> "", view.pic_Thumbnail.Image IsNot Nothing)
         Assert.Equal(row(5).Substring(2), view.CaveID)
     End Sub
