@@ -38,6 +38,17 @@ Public Class CaveNetTests
     End Sub
 
     <Fact>
+    Public Sub OpenShowsTheCaveInTheCaveWindow()
+        Dim list = LoadList(Sub(l) l.chk_Verified.Checked = False)
+        Dim card = list.pnl_CAVES.Controls.OfType(Of Panel)().First(Function(c) AllTexts(c).Contains("Frosty Depths"))
+        list.DownloadSelectedCave(card, EventArgs.Empty)
+        Dim view As CaveNet_CaveInfo = Global.P2CC2.My.MyProject.Forms.CaveNet_CaveInfo
+        Assert.Contains("/", view.CaveID) ' a Base64 digit that no file name may hold
+        view.btn_Download.PerformClick()
+        Assert.Contains("{f002} 4 5", Global.P2CC2.My.MyProject.Forms.Form1.txt_Cave.Text)
+    End Sub
+
+    <Fact>
     Public Sub CommentsOfTheOpenCaveShowWithoutTheProfaneOne()
         Dim comments = File.ReadAllLines(Path.Combine(Stand, "comments.csv"))
         Global.P2CC2.My.MyProject.Forms.CaveNet_CaveInfo.CaveID = comments(1).Split(","c)(2)
