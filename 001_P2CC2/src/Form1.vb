@@ -65,7 +65,11 @@ Public Class Form1
             Hide()
         End If
         File.WriteAllText(Path.Combine(RootDirectory, cmb_ReplaceWith.SelectedItem.ToString()), If(opt_ChallengeMode.Checked, ChallengeCave, StoryCave))
-        If ProcessCaveMessage Then ExportCaveProcess.btn_OK.Enabled = True
+        If ProcessCaveMessage Then
+            ExportCaveProcess.pgb_Process2.Value = ExportCaveProcess.pgb_Process2.Maximum
+            ExportCaveProcess.lbl_Percentage.Text = "100%"
+            ExportCaveProcess.btn_OK.Enabled = True
+        End If
     End Sub
 
     ''' <summary>The position of the n-th occurrence of the character, -1 when there is none.</summary>

@@ -44,13 +44,18 @@ Public Class CaveWindowTests
         Dim target As String = Path.Combine(root, "user", "Mukki", "mapunits", "caveinfo", "tutorial_1.txt")
         IO.File.WriteAllText(Path.Combine(root, "user", "Mukki", "mapunits", "caveinfo", "forest_1.txt"), "old")
         IO.File.WriteAllText(target, "old")
-        Dim window As New Form1() With {.RootDirectory = root, .ProcessCaveMessage = False}
+        Dim window As Form1 = Global.P2CC2.My.MyProject.Forms.Form1
+        window.RootDirectory = root
         window.LoadDialog.FileName = ProjectFile("txt_FullCave=story cave<n>")
         window.DragDroppedData()
         Assert.Equal(2, window.cmb_ReplaceWith.Items.Count)
         window.cmb_ReplaceWith.SelectedIndex = 1
         window.ClickedImportCave()
         Assert.Equal("story cave", IO.File.ReadAllText(target))
+        Dim progress As ExportCaveProcess = Global.P2CC2.My.MyProject.Forms.ExportCaveProcess
+        Assert.Equal("100%", progress.lbl_Percentage.Text)
+        progress.btn_OK.PerformClick()
+        Assert.True(window.Visible)
     End Sub
 
     <Fact>
