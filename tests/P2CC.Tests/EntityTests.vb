@@ -13,7 +13,9 @@ Public Class EntityTests
         Dim form = Editor.Start()
         Pump(2000) ' past the opening fade
         Dim window = OpenAddEnemy(form, Sub() form.btn_AddEnemy.PerformClick())
+        window.chk_treasuredrop.Checked = True
         window.btn_Add.PerformClick()
+        window.chk_treasuredrop.Checked = False
         window.chk_deadEnd.Checked = True
         window.btn_Add.PerformClick()
         window.btn_Done.PerformClick()
@@ -21,6 +23,10 @@ Public Class EntityTests
         Assert.Equal(1, form.lst_Enemies.Items.Count)
         Assert.Equal(1, form.lst_DEenemies.Items.Count)
         Assert.Equal("1 Types", form.lbl_enemycounts.Text)
+        ' The carried treasure counts with the placed one.
+        form.btn_AddTreasure.PerformClick()
+        form.btn_AddSublevel.PerformClick()
+        Assert.Contains("{f003} 4 2", form.txt_FullCave.Text)
 
         form.lst_Enemies.SelectedIndex = 0
         form.btn_RemoveEnemy.PerformClick()

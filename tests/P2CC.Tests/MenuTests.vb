@@ -10,7 +10,7 @@ Public Class MenuTests
             Dialogs.AnswerNext("OK")
             Dialogs.AnswerNext("Save", settings)
             form.CreateFileToolStripMenuItem.PerformClick()
-            IO.File.WriteAllText(settings, IO.File.ReadAllText(settings).Replace("Displayed Code = selected", "Displayed Code = full").Replace("Sublevel = false", "Sublevel = true"))
+            IO.File.WriteAllText(settings, IO.File.ReadAllText(settings).Replace("Displayed Code = selected", "Displayed Code = full").Replace("Sublevel = false", "Sublevel = true").Replace("Music Settings = normal", "Music Settings = rest"))
 
             form = Editor.Start()
             Assert.True(form.opt_fullcaveOption.Checked)
@@ -23,6 +23,7 @@ Public Class MenuTests
             form.btn_AddTreasure.PerformClick()
             form.btn_AddSublevel.PerformClick()
             Assert.Equal("0 Total", form.lbl_treasurecount.Text)
+            Assert.Contains("{f012} 4 2", form.txt_FullCave.Text)
         Finally
             IO.File.Delete(settings)
         End Try

@@ -461,6 +461,7 @@ Public Class AddEnemy
             ' After a carried treasure is used, the list moves to the next treasure to help avoid
             ' duplicates, as the help button explains. At the last item it stays put.
             If chk_treasuredrop.Checked Then
+                Form1.DropTreasureCount += count
                 If cmb_treasurelist.SelectedIndex = cmb_treasurelist.Items.Count - 1 Then
 
                 Else

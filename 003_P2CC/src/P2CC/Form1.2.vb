@@ -165,6 +165,7 @@ Partial Public Class Form1
                 DisplayToolStripMenuItem.Checked = False
                 FullCaveToolStripMenuItem.Checked = True
             End If
+            opt_musicnormal_CheckedChanged(Nothing, Nothing)
         End If
         ' The helper windows are shown at zero opacity and then hidden. This creates and loads
         ' them without a visible flash, so their controls are ready when set below.
