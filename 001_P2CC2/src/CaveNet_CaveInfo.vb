@@ -64,10 +64,9 @@ Public Class CaveNet_CaveInfo
         Dim toDecriptTextString As String = Nothing
         toDecriptTextString = szCrypto.EncryptData(tclass.UnCompressed)
 
-        ' The path is built from CaveID, whose "/" (a Base64 digit) becomes "_", and is the same one
-        ' given to Form1.LoadDialog below, so the two must change together. An earlier file for
-        ' the same cave is overwritten.
-        File.WriteAllText(AppDomain.CurrentDomain.BaseDirectory + "\" + CaveID.Replace("/", "_") + "_ProjectFile.p2ncc", toDecriptTextString)
+        ' The fixed name of the other cave download, the same one given to Form1.LoadDialog below,
+        ' so the two must change together. An earlier file is overwritten.
+        File.WriteAllText(AppDomain.CurrentDomain.BaseDirectory + "\CCPcavenetdonotusethisname.p2ncc", toDecriptTextString)
 
         btn_Download.Text = "Open"
         ' Must be cleared before the Close call below, or the Closed handler would end the program
@@ -77,7 +76,7 @@ Public Class CaveNet_CaveInfo
         Form1.Select()
         Form1.btn_ReturnToMainMenu.Enabled = True
         Hide()
-        Form1.LoadDialog.FileName = AppDomain.CurrentDomain.BaseDirectory + "\" + CaveID.Replace("/", "_") + "_ProjectFile.p2ncc"
+        Form1.LoadDialog.FileName = AppDomain.CurrentDomain.BaseDirectory + "\CCPcavenetdonotusethisname.p2ncc"
         Form1.DragDroppedData()
         Form1.Show()
 
@@ -231,7 +230,7 @@ Public Class CaveNet_CaveInfo
     End Sub
 
     Private Sub btn_RateCave_Click(sender As Object, e As EventArgs) Handles btn_RateCave.Click
-        btn_RateDifficulty.PerformClick()
+        btn_RateDifficulty_Click(sender, e)
     End Sub
 
     Private Sub btn_RateCave_MouseEnter(sender As Object, e As EventArgs) Handles btn_RateCave.MouseEnter

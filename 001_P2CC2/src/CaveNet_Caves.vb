@@ -257,6 +257,8 @@ Public Class CaveNet_Caves
         ' The page list is rebuilt from the filtered count. Any selection change made here must
         ' not trigger Reload.
         updatingCount = True
+        ' The first load shows 10 per page, so the pages are counted with that.
+        If firstTimeLoad = True Then cmb_cpp.SelectedIndex = 0
         Dim current = cmb_Page.SelectedIndex
         cmb_Page.Items.Clear()
         ' With no caves, page "1" is still offered so the combo box always has an item.
@@ -272,11 +274,10 @@ Public Class CaveNet_Caves
                 cmb_Page.Items.Add(i & "")
             Next
         End If
-        ' On the first load, the page and per-page boxes start at their first items. The per-page
-        ' handler returns early while firstTimeLoad is True.
+        ' On the first load, the page box starts at its first item. The per-page handler, set
+        ' above, returns early while firstTimeLoad is True.
         If firstTimeLoad = True Then
             cmb_Page.SelectedIndex = 0
-            cmb_cpp.SelectedIndex = 0
             firstTimeLoad = False
         ElseIf current > -1 AndAlso current < cmb_Page.Items.Count Then
             cmb_Page.SelectedIndex = current
@@ -576,7 +577,7 @@ Public Class CaveNet_Caves
         Dim day = timestamp.Substring(Form1.GetNthIndex(timestamp, "/"c, 2) + 1,
                                                 timestamp.IndexOf(" ") - (Form1.GetNthIndex(timestamp, "/"c, 2) + 1))
         Dim monthname As String = "Jan"
-        Select Case month
+        Select Case year
             Case 2
                 monthname = "Feb"
             Case 3
@@ -600,7 +601,7 @@ Public Class CaveNet_Caves
             Case 12
                 monthname = "Dec"
         End Select
-        CaveNet_CaveInfo.lbl_UploadDate.Text = "Uploaded: " & monthname & " " & day & If(Int32.Parse(day) = 1, "st ", If(Int32.Parse(day) = 2, "nd ", If(Int32.Parse(day) = 3, "rd ", "th "))) & year
+        CaveNet_CaveInfo.lbl_UploadDate.Text = "Uploaded: " & monthname & " " & month & If(Int32.Parse(month) = 1, "st ", If(Int32.Parse(month) = 2, "nd ", If(Int32.Parse(month) = 3, "rd ", "th "))) & day
         ' An empty Verified field shows as "Unverified".
         CaveNet_CaveInfo.lbl_verifier.Text = If(PublicVerified(INDEXER + 1).Length > 0,
                                             PublicVerified(INDEXER + 1), "Unverified")

@@ -88,10 +88,10 @@ Public Class CaveNet_Comment
                     Dim timedate2 As String = ln(0).Substring(ln(0).IndexOf(" ") + 1)
                     Dim DateList As New List(Of String)(timedate2.Split(":").ToList)
                     DateList.Reverse()
-                    If Integer.Parse(DateList(2)) > 12 Then
-                        timedate2 = (Integer.Parse(DateList(2)) - 12).ToString & ":" & DateList(1) & " PM"
+                    If Integer.Parse(DateList(2)) > 11 Then
+                        timedate2 = ((Integer.Parse(DateList(2)) + 11) Mod 12 + 1).ToString & ":" & DateList(1) & " PM"
                     Else
-                        timedate2 = Integer.Parse(DateList(2)).ToString & ":" & DateList(1) & " AM"
+                        timedate2 = ((Integer.Parse(DateList(2)) + 11) Mod 12 + 1).ToString & ":" & DateList(1) & " AM"
                     End If
                     CaveDate.Text = timedate1 & " at " & timedate2 & " (Eastern Time)"
                     CaveDate.Width = userwidth

@@ -176,6 +176,7 @@ Public Class CaveNet_MainMenu
         IO.File.WriteAllText(System.AppDomain.CurrentDomain.BaseDirectory & "\CaveNet_Status.data", OnlineCode)
         pnl_NewWeekly.Visible = False
         CaveNet_Caves.firstTimeLoad = True
+        CaveNet_Caves.SearchMode = False
         CaveNet_Caves.lbl_ViewType.Text = "Weekly Caves"
         CaveNet_Caves.chk_Verified.Checked = True
         CaveNet_Caves.chk_Featured.Checked = False
@@ -217,6 +218,7 @@ Public Class CaveNet_MainMenu
 
     Private Sub PictureBox3_Click(sender As Object, e As EventArgs) Handles PictureBox3.Click
         CaveNet_Caves.firstTimeLoad = True
+        CaveNet_Caves.SearchMode = False
         CaveNet_Caves.lbl_ViewType.Text = "Hall of Fame"
         CaveNet_Caves.chk_Verified.Checked = True
         CaveNet_Caves.chk_Featured.Checked = True
@@ -247,6 +249,7 @@ Public Class CaveNet_MainMenu
 
     Private Sub PictureBox5_Click(sender As Object, e As EventArgs) Handles PictureBox5.Click
         CaveNet_Caves.firstTimeLoad = True
+        CaveNet_Caves.SearchMode = False
         CaveNet_Caves.lbl_ViewType.Text = "Latest Caves"
         CaveNet_Caves.chk_Verified.Checked = False
         CaveNet_Caves.chk_Featured.Checked = False
@@ -277,6 +280,7 @@ Public Class CaveNet_MainMenu
 
     Private Sub PictureBox6_Click(sender As Object, e As EventArgs) Handles PictureBox6.Click
         CaveNet_Caves.firstTimeLoad = True
+        CaveNet_Caves.SearchMode = False
         CaveNet_Caves.lbl_ViewType.Text = "Verified Caves"
         CaveNet_Caves.chk_Verified.Checked = True
         CaveNet_Caves.chk_Featured.Checked = False

@@ -19,7 +19,6 @@ Public Class Form1
     Friend WithEvents lbl_CMsaved As New Label With {.Text = "Not Saved", .Location = New Point(260, 392), .AutoSize = True}
     Friend WithEvents cmb_ReplaceWith As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .Location = New Point(10, 420), .Size = New Size(300, 21)}
     Friend WithEvents btn_Open As New Button With {.Text = "Open Project", .Location = New Point(10, 10), .Size = New Size(120, 30)}
-    Friend WithEvents btn_Import As New Button With {.Text = "Import Cave", .Location = New Point(320, 418), .Size = New Size(150, 25)}
     Friend WithEvents btn_ReturnToMainMenu As New Button With {.Text = "Main Menu", .Location = New Point(350, 10), .Size = New Size(120, 30)}
     Friend WithEvents btn_SublevelProperties As New Button With {.Text = "Sublevel Properties", .Location = New Point(140, 10), .Size = New Size(150, 30)}
 
@@ -27,7 +26,7 @@ Public Class Form1
         Text = "P2CC2 - Cave"
         ClientSize = New Size(480, 455)
         AllowDrop = True
-        Controls.AddRange({txt_Cave, opt_StoryMode, opt_ChallengeMode, lbl_CMsaved, cmb_ReplaceWith, btn_Open, btn_Import, btn_ReturnToMainMenu, btn_SublevelProperties})
+        Controls.AddRange({txt_Cave, opt_StoryMode, opt_ChallengeMode, lbl_CMsaved, cmb_ReplaceWith, btn_Open, btn_ReturnToMainMenu, btn_SublevelProperties})
     End Sub
 
     ''' <summary>
@@ -86,10 +85,6 @@ Public Class Form1
 
     Private Sub btn_Open_Click(sender As Object, e As EventArgs) Handles btn_Open.Click
         If LoadDialog.ShowDialog() = DialogResult.OK Then DragDroppedData()
-    End Sub
-
-    Private Sub btn_Import_Click(sender As Object, e As EventArgs) Handles btn_Import.Click
-        ClickedImportCave()
     End Sub
 
     Private Sub Form1_DragEnter(sender As Object, e As DragEventArgs) Handles Me.DragEnter

@@ -18,6 +18,9 @@ Public Class CaveNetTests
     Public Sub ListShowsPagesOfCavesAndFilters()
         Dim list = LoadList(Sub(l) l.chk_Verified.Checked = False)
         Assert.Equal(2, list.cmb_Page.Items.Count)
+        ' 20 per page, then the list opened again at 10 per page.
+        list = LoadList(Sub(l) l.cmb_cpp.SelectedIndex = 1)
+        Assert.Equal(2, list.cmb_Page.Items.Count)
 
         list = LoadList(Sub(l) l.chk_Verified.Checked = True)
         Assert.Equal(1, list.cmb_Page.Items.Count)
@@ -30,7 +33,7 @@ Public Class CaveNetTests
         list.DownloadSelectedCave(card, EventArgs.Empty)
         Dim view As CaveNet_CaveInfo = Global.P2CC2.My.MyProject.Forms.CaveNet_CaveInfo
         Dim row = File.ReadAllLines(Path.Combine(Stand, "caves.tsv")).Select(Function(l) l.Split(vbTab)).First(Function(r) r(3) = view.lbl_CaveName.Text)
-        Assert.Equal("Uploaded: Apr 6th 2019", view.lbl_UploadDate.Text)
+        Assert.Equal("Uploaded: Dec 14th 2019", view.lbl_UploadDate.Text) ' 12/14/2019, as the sheet writes it
         Assert.Equal(If(row(8) = "", "Unverified", row(8)), view.lbl_verifier.Text)
         Assert.Equal("Made for: " & row(1), view.lbl_CaveMode.Text)
         Assert.Equal(row(13) <> "", view.pic_Thumbnail.Image IsNot Nothing)
@@ -40,12 +43,12 @@ Public Class CaveNetTests
     <Fact>
     Public Sub OpenShowsTheCaveInTheCaveWindow()
         Dim list = LoadList(Sub(l) l.chk_Verified.Checked = False)
-        Dim card = list.pnl_CAVES.Controls.OfType(Of Panel)().First(Function(c) AllTexts(c).Contains("Frosty Depths"))
+        Dim card = list.pnl_CAVES.Controls.OfType(Of Panel)().First(Function(c) AllTexts(c).Contains("Three Halls"))
         list.DownloadSelectedCave(card, EventArgs.Empty)
         Dim view As CaveNet_CaveInfo = Global.P2CC2.My.MyProject.Forms.CaveNet_CaveInfo
-        Assert.Contains("/", view.CaveID) ' a Base64 digit that no file name may hold
+        Assert.True(view.CaveID.Length > 255) ' longer than a file name may be
         view.btn_Download.PerformClick()
-        Assert.Contains("{f002} 4 5", Global.P2CC2.My.MyProject.Forms.Form1.txt_Cave.Text)
+        Assert.Contains("{c000} 4 3", Global.P2CC2.My.MyProject.Forms.Form1.txt_Cave.Text)
     End Sub
 
     <Fact>
@@ -60,6 +63,8 @@ Public Class CaveNetTests
         Assert.Contains("Too hard for me", shown)
         Assert.DoesNotContain("Loved the music", shown) ' another cave's
         Assert.DoesNotContain("shit", shown)
+        Assert.Contains("5/1/2019  at 12:30 PM (Eastern Time)", shown)
+        Assert.Contains("5/2/2019  at 12:10 AM (Eastern Time)", shown)
     End Sub
 
     <Fact>
@@ -74,13 +79,21 @@ Public Class CaveNetTests
                                         l.SearchMode = True
                                         l.chk_Verified.Checked = False
                                     End Sub)
-                list.SearchMode = False
                 Return list.pnl_CAVES.Controls.OfType(Of FlowLayoutPanel)().Count()
             End Function
         Assert.Equal(1, found(0, "toy chest"))
         Assert.Equal(rows.Where(Function(r) r(2) = "PebbleFan").Count(), found(1, "pebblefan"))
         Assert.Equal(1, found(2, rows(3)(5).Substring(2)))
         Assert.Equal(0, found(2, "nothing"))
+
+        ' Latest from the Cave Net menu, after the search, lists every cave.
+        Global.P2CC2.My.MySettings.Default.Item("CavesSheetAddress") = New Uri(Path.Combine(Stand, "caves.tsv")).AbsoluteUri
+        Dim latest = Global.P2CC2.My.MyProject.Forms.CaveNet_MainMenu.PictureBox5
+        GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(latest, {EventArgs.Empty})
+        Dim caves As CaveNet_Caves = Global.P2CC2.My.MyProject.Forms.CaveNet_Caves
+        Assert.True(WaitUntil(Function() caves.pnl_CAVES.Visible))
+        Assert.Equal(10, caves.pnl_CAVES.Controls.Count)
+        caves.Hide()
     End Sub
 
     <Fact>
