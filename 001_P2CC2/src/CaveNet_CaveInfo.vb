@@ -290,27 +290,23 @@ Public Class CaveNet_CaveInfo
 
         ''''DOWNLOAD CAVE'''
         Try
-            ' The completion handler is attached after the download starts. Completion is posted
-            ' back to the UI thread, so it cannot run before this method returns.
-            Dim tClient As New Net.WebClient
-            ' Every Play uses this one fixed file name, so each download replaces the last.
-            ' CaveDownloadComplete2 reads it back by the same name.
-            tClient.DownloadFileAsync(New System.Uri(DownloadURL), AppDomain.CurrentDomain.BaseDirectory + "\CCPcavenetdonotusethisname.p2ncc")
-            AddHandler tClient.DownloadFileCompleted, AddressOf CaveDownloadComplete2
+            ' DownloadURL holds the compressed cave, not an address: every Play writes it as the
+            ' project file under one fixed name, which CaveDownloadComplete2 reads back.
+            CaveNet_IMPORTER.WriteProjectFile()
+            CaveDownloadComplete2()
         Catch ex As Exception
-            ' Only errors raised while starting the download come here, such as a malformed URL.
-            MsgBox("There was an error connecting to the network.")
+            MsgBox("There was an error playing this cave.")
             Button1.Enabled = True
             btn_IMPORT.Enabled = True
             btn_Download.Enabled = True
-            Button1.Text = "Import"
+            Button1.Text = "Play Now!"
         End Try
     End Sub
 
     Public Sub CaveDownloadComplete2()
         Button1.Text = "Importing..."
 
-        Form1.RootDirectory = "C:\Users\player\Desktop\p2_usa_demo1\files"
+        Form1.RootDirectory = My.Settings.GameFilesFolder
         Form1.Opacity = 0
         Form1.Show()
         Form1.LoadDialog.FileName = AppDomain.CurrentDomain.BaseDirectory + "\CCPcavenetdonotusethisname.p2ncc"
@@ -332,13 +328,16 @@ Public Class CaveNet_CaveInfo
             Form1.ProcessCaveMessage = False
             Form1.ClickedImportCave()
             ' Form1 was hidden with opacity 0 during the load and import and is only shown again
-            ' on this path.
+            ' on this path; otherwise it is hidden.
             Form1.Opacity = 1
 
             Dim process As New Process
-            process.StartInfo.FileName = "C:\Users\player\Desktop\Dolphin-x64\Dolphin.exe"
-            process.StartInfo.Arguments = "--exec=""C:\Users\player\Desktop\p2_usa_demo1\sys\main.dol"""
+            process.StartInfo.FileName = My.Settings.EmulatorPath
+            process.StartInfo.Arguments = "--exec=""" & My.Settings.GameExecutable & """"
             process.Start()
+        Else
+            Form1.Hide()
+            Form1.Opacity = 1
         End If
 
         Button1.Text = "Play Now!"

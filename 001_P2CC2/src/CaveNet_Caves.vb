@@ -279,8 +279,9 @@ Public Class CaveNet_Caves
         If firstTimeLoad = True Then
             cmb_Page.SelectedIndex = 0
             firstTimeLoad = False
-        ElseIf current > -1 AndAlso current < cmb_Page.Items.Count Then
-            cmb_Page.SelectedIndex = current
+        ElseIf current > -1 Then
+            ' A page past the new count gives way to the last one.
+            cmb_Page.SelectedIndex = Math.Min(current, cmb_Page.Items.Count - 1)
         End If
         updatingCount = False
 
@@ -505,7 +506,13 @@ Public Class CaveNet_Caves
         End Using
     End Function
 
-    Private Sub NewCavesDownloaded()
+    Private Sub NewCavesDownloaded(sender As Object, e As AsyncCompletedEventArgs)
+        ' A cancelled download (Back) loads nothing; a failed one says so.
+        If e.Cancelled Then Return
+        If e.Error IsNot Nothing Then
+            MsgBox("An error occured while trying to download caves.")
+            Return
+        End If
         LoadThoseNewCaves()
     End Sub
 
@@ -601,7 +608,7 @@ Public Class CaveNet_Caves
             Case 12
                 monthname = "Dec"
         End Select
-        CaveNet_CaveInfo.lbl_UploadDate.Text = "Uploaded: " & monthname & " " & month & If(Int32.Parse(month) = 1, "st ", If(Int32.Parse(month) = 2, "nd ", If(Int32.Parse(month) = 3, "rd ", "th "))) & day
+        CaveNet_CaveInfo.lbl_UploadDate.Text = "Uploaded: " & monthname & " " & month & If(Int32.Parse(month) \ 10 = 1, "th ", If(Int32.Parse(month) Mod 10 = 1, "st ", If(Int32.Parse(month) Mod 10 = 2, "nd ", If(Int32.Parse(month) Mod 10 = 3, "rd ", "th ")))) & day
         ' An empty Verified field shows as "Unverified".
         CaveNet_CaveInfo.lbl_verifier.Text = If(PublicVerified(INDEXER + 1).Length > 0,
                                             PublicVerified(INDEXER + 1), "Unverified")
@@ -649,8 +656,6 @@ Public Class CaveNet_Caves
             wc.DownloadFileAsync(
                 New Uri(My.Settings.CavesSheetAddress),
                 System.AppDomain.CurrentDomain.BaseDirectory & "\" & "CCP_NewOnlineCaves.data")
-            ' Relaxed delegate conversion lets the parameterless NewCavesDownloaded handle this
-            ' event.
             AddHandler wc.DownloadFileCompleted, New System.ComponentModel.AsyncCompletedEventHandler(AddressOf NewCavesDownloaded)
         Catch ex As Exception
             MsgBox("An error occured while trying to download caves.")

@@ -14,6 +14,8 @@ Public Class CaveNet_Comment
     Dim firsttime As Boolean = False
     Public Sub RefreshComments(ByVal sorting As Integer)
         sortingvalue = sorting
+        ' A download still running fills the list itself, with this sorting.
+        If wc IsNot Nothing AndAlso wc.IsBusy Then Return
         ' The combo stays disabled while a download runs. Refresh clicks are ignored until the
         ' download completes or fails.
         cmb_Sort.Enabled = False
@@ -35,7 +37,13 @@ Public Class CaveNet_Comment
     End Sub
     Public count As Integer = 0
     Private sortingvalue As Integer = -1
-    Public Sub CommentsDownloaded()
+    Public Sub CommentsDownloaded(sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs)
+        If e.Error IsNot Nothing Then
+            MsgBox("An error occured while trying to obtain the latest comments.")
+            btn_Refresh.Image = My.Resources.win10_WHITE_Refresh_64px
+            cmb_Sort.Enabled = True
+            Return
+        End If
         Dim lines As New List(Of String)(IO.File.ReadAllLines(AppDomain.CurrentDomain.BaseDirectory & "\DELETE_ME_CC_NewOnlineCaveComments.data").ToList)
         IO.File.Delete(AppDomain.CurrentDomain.BaseDirectory & "\DELETE_ME_CC_NewOnlineCaveComments.data")
         ' This drops the CSV header row. An empty download makes this throw.
@@ -43,9 +51,9 @@ Public Class CaveNet_Comment
         ' Index 0 is "Newest first", so only that choice reverses the rows from sheet order.
         If sortingvalue = 0 Then lines.Reverse()
         For Each line In lines
-            ' Every comma splits a field, so the columns (0 timestamp, 2 cave ID, 3 name, 4 text)
-            ' line up only when no earlier field holds a comma.
-            Dim ln As List(Of String) = line.Split(",").ToList
+            ' Commas split the fields (0 timestamp, 2 cave ID, 3 name, 4 text), except inside a
+            ' field the export quotes, whose quotes are then taken off.
+            Dim ln As List(Of String) = System.Text.RegularExpressions.Regex.Split(line, ",(?=(?:[^""]*""[^""]*"")*[^""]*$)").Select(Function(f) If(f.StartsWith(""""), f.Substring(1, f.Length - 2).Replace("""""", """"), f)).ToList
             If ln(2) = CaveNet_CaveInfo.CaveID Then
                 Dim pro As Boolean = False
                 For Each word In Profanity

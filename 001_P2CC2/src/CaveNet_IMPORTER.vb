@@ -37,10 +37,10 @@ Public Class CaveNet_IMPORTER
     End Sub
 
     ''' <summary>The viewed cave as a project file, as Open writes it.</summary>
-    Private Function WriteProjectFile() As String
+    Public Shared Function WriteProjectFile() As String
         Dim tclass As New clsCompressedString(System.Text.Encoding.UTF8)
         tclass.Compressed = CaveNet_CaveInfo.DownloadURL
-        Dim file As String = AppDomain.CurrentDomain.BaseDirectory & "CCPcavenetdonotusethisname.p2ncc"
+        Dim file As String = AppDomain.CurrentDomain.BaseDirectory & "\CCPcavenetdonotusethisname.p2ncc"
         IO.File.WriteAllText(file, New Simple3Des("ENCRYPTION_KEY_PLACEHOLDER").EncryptData(tclass.UnCompressed))
         Return file
     End Function

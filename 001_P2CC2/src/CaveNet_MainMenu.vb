@@ -100,8 +100,10 @@ Public Class CaveNet_MainMenu
             ' controls directly.
             Client.DownloadFileAsync(New Uri(My.Settings.VersionSheetAddress), System.AppDomain.CurrentDomain.BaseDirectory & "\CaveNet_Validate.dat")
             AddHandler Client.DownloadFileCompleted, Sub(s As Object, args As System.ComponentModel.AsyncCompletedEventArgs)
-                                                         If args.Error IsNot Nothing Then
-                                                             ' Any download error ends in the same message and
+                                                         Dim validate As String() = If(args.Error Is Nothing, File.ReadAllLines(System.AppDomain.CurrentDomain.BaseDirectory & "\CaveNet_Validate.dat"), New String() {})
+                                                         If validate.Length < 2 OrElse Not validate(1).Contains(vbTab) Then
+                                                             ' Any download error, or a file without a second
+                                                             ' line holding a tab, ends in the same message and
                                                              ' close as a failure to start.
                                                              MsgBox("Couldn't connect to Cave Net. Make sure you have an internet connection, then try again.")
                                                              Me.Close()
@@ -110,11 +112,8 @@ Public Class CaveNet_MainMenu
                                                          ' Only the second line of the downloaded TSV is
                                                          ' read. Its first tab-separated field is the
                                                          ' required version and its second is the notice
-                                                         ' text. A file with fewer than two lines, or a line
-                                                         ' with no tab, throws here. That exception falls
-                                                         ' outside the Try below, which only covers starting
-                                                         ' the download.
-                                                         Dim lines As New List(Of String)(File.ReadAllLines(System.AppDomain.CurrentDomain.BaseDirectory & "\CaveNet_Validate.dat")(1).Split(vbTab).ToList())
+                                                         ' text.
+                                                         Dim lines As New List(Of String)(validate(1).Split(vbTab).ToList())
                                                          ' This is an exact string match against
                                                          ' Application.ProductVersion. Any difference, older
                                                          ' or newer, takes the update branch.
@@ -146,6 +145,7 @@ Public Class CaveNet_MainMenu
                                                              pic_loading.Visible = False
                                                              btn_FeaturedHelp.Enabled = True
 
+                                                             PictureBox1.Visible = True
                                                              PictureBox3.Visible = True
                                                              PictureBox5.Visible = True
                                                              PictureBox6.Visible = True

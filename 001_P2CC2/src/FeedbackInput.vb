@@ -164,13 +164,14 @@ Public Class FeedbackInput
         btn_Send.Text = "Sending..."
         btn_Send.Enabled = False
         btn_Close.Enabled = False
-        ' Locking the inputs keeps the text fixed while the worker reads it and stops the form
+        ' Locking the inputs keeps the text fixed while the worker sends it and stops the form
         ' closing mid-send.
         txt_Feedback.ReadOnly = True
         txt_Name.ReadOnly = True
 
         Try
-            BackgroundWorker1.RunWorkerAsync()
+            ' The subject and text are read here, on the form's thread, and handed to the worker.
+            BackgroundWorker1.RunWorkerAsync({FeedbackType + " - " + txt_Name.Text.ToString(), txt_Feedback.Text.ToString()})
         Catch
             ' This restores the unlocked state when the worker cannot be started.
             MsgBox("An error occured. Please check your network connection.")
@@ -191,21 +192,27 @@ Public Class FeedbackInput
         Dim MSG As New MailMessage
         MSG.From = New MailAddress("no@gmail.com")
         ' Subject example: "bug - Player#0001".
-        MSG.Subject = FeedbackType + " - " + txt_Name.Text.ToString()
-        MSG.Body = txt_Feedback.Text.ToString()
+        MSG.Subject = e.Argument(0)
+        MSG.Body = e.Argument(1)
         MSG.To.Add("no@gmail.com")
         SMTP.Send(MSG)
     End Sub
 
     Private Sub BackgroundWorker1_RunWorkerCompleted(sender As System.Object, e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles BackgroundWorker1.RunWorkerCompleted
-        ' This count is the one checked against the cap in FeedbackInput_Load.
-        MainMenu.feedbacks += 1
-        MsgBox("Thank you for your feedback!")
+        ' This count is the one checked against the cap in FeedbackInput_Load. A failed send is
+        ' not counted and leaves the form open with its text.
+        If e.Error Is Nothing Then
+            MainMenu.feedbacks += 1
+            MsgBox("Thank you for your feedback!")
+        Else
+            MsgBox("An error occured. Please check your network connection.")
+        End If
         btn_Close.Enabled = True
         btn_Send.Text = "Send"
         btn_Send.Enabled = True
         txt_Feedback.ReadOnly = False
         txt_Name.ReadOnly = False
+        If e.Error IsNot Nothing Then Return
         txt_Feedback.Text = ""
         Close()
     End Sub

@@ -30,10 +30,10 @@ Public Class FileSaveTools
         Dim lines() = data.Split(LineDelimiters, StringSplitOptions.RemoveEmptyEntries)
         For Each line As String In lines
             If line.Trim.Length = 0 Then Continue For
-            Dim line_array() = line.Split(FieldDelimiters, StringSplitOptions.RemoveEmptyEntries)
+            Dim line_array() = line.Split(FieldDelimiters, 2, StringSplitOptions.None)
             Try
-                ' The first occurrence of a key wins. A record with no value has no second field
-                ' and is skipped here too.
+                ' The first occurrence of a key wins. The value is all after the first "=", and may
+                ' be empty; a record with no "=" has no second field and is skipped here too.
                 dict.Add(line_array(0), line_array(1))
             Catch
                 'duplicated value - skip it

@@ -23,14 +23,21 @@ Public Class Form3
              New Uri(My.Settings.UnitsArchiveAddress),
              AppDomain.CurrentDomain.BaseDirectory & "CaveCreatorUnits.zip")
             AddHandler wc.DownloadFileCompleted,
-                Sub()
-                    ' Extraction errors are ignored, so the zip is still deleted and the dialog
-                    ' still closes.
+                Sub(s As Object, args As System.ComponentModel.AsyncCompletedEventArgs)
+                    If args.Error IsNot Nothing Then
+                        MsgBox("An error occured. Make sure you have an internet connection!")
+                        Me.Close()
+                        Return
+                    End If
+                    ' After an extraction error the zip is still deleted and the dialog still
+                    ' closes, but the rooms are not shown.
+                    Dim extracted As Boolean = True
                     Try
                         ZipFile.ExtractToDirectory(AppDomain.CurrentDomain.BaseDirectory & "CaveCreatorUnits.zip",
                                                AppDomain.CurrentDomain.BaseDirectory & "CaveCreatorUnits")
                     Catch ex As Exception
-
+                        extracted = False
+                        MsgBox("An error occured while unpacking the units.")
                     End Try
                     Try
                         IO.File.Delete(AppDomain.CurrentDomain.BaseDirectory & "CaveCreatorUnits.zip")
@@ -39,7 +46,7 @@ Public Class Form3
                     End Try
 
                     Me.Close()
-                    SublevelProperties.Button1.PerformClick()
+                    If extracted Then SublevelProperties.Button1.PerformClick()
                 End Sub
 
         Catch ex As Exception

@@ -74,5 +74,10 @@ Public Class EntityTests
         form.btn_AddTreasure.PerformClick()
         form.btn_TreasureClear.PerformClick()
         Assert.Equal(0, form.lst_treasures.Items.Count)
+
+        form.cmb_treasurelist.SelectedItem = "Cosmic Archive"
+        form.btn_AddTreasure.PerformClick()
+        form.btn_AddSublevel.PerformClick()
+        Assert.Contains("donutswhite 10", form.txt_FullCave.Text)
     End Sub
 End Class

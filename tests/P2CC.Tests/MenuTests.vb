@@ -57,6 +57,12 @@ Public Class MenuTests
             form.CheckForUpdateToolStripMenuItem.PerformClick()
             Assert.Equal("P2CC - Check for Update|", Dialogs.Seen.Last())
             Assert.Equal(Cursors.Default, form.Cursor)
+
+            ' Without a connection the check says so and ends.
+            listener.Close()
+            Dialogs.AnswerNext("OK")
+            form.CheckForUpdateToolStripMenuItem.PerformClick()
+            Assert.Equal(Cursors.Default, form.Cursor)
         Finally
             listener.Close()
         End Try

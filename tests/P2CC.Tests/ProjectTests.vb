@@ -20,6 +20,7 @@ Public Class ProjectTests
     Public Sub SaveAsThenOpenBringsTheProjectBack()
         Dim form = Editor.Start()
         MakeProject(form)
+        form.txt_cavename.Text = "Deep=Dark"
         Assert.Equal(1, form.lst_Enemies.Items.Count)
         Dim cave As String = form.txt_FullCave.Text
         Dim file As String = Path.GetFullPath("cave.p2ccp")
@@ -39,6 +40,7 @@ Public Class ProjectTests
         Assert.Equal(1, form.lst_Enemies.Items.Count)
         Assert.Equal(1, form.lst_Gates.Items.Count)
         Assert.Equal(500D, form.txt_waterwraithtimer.Value)
+        Assert.Equal("Deep=Dark", form.txt_cavename.Text)
 
         ' The loaded enemies stay when another is added, and Remove Selected works on them.
         Dim loaded As String = form.Enemy
@@ -65,8 +67,13 @@ Public Class ProjectTests
         ' Ctrl+S writes to the opened file without asking.
         Dim before As Date = IO.File.GetLastWriteTime(file)
         Threading.Thread.Sleep(1100)
+        form.txt_cavename.Text = ""
         Press(form, Keys.Control Or Keys.S)
         Assert.True(IO.File.GetLastWriteTime(file) > before)
+        Dialogs.AnswerNext("Open", file)
+        Press(form, Keys.Control Or Keys.O)
+        Assert.True(WaitUntil(Function() form.Enabled AndAlso form.lst_sublevels.Items.Count = 1))
+        Assert.Equal("", form.txt_cavename.Text)
     End Sub
 
     <Fact>

@@ -46,4 +46,23 @@ Public Class PropertiesTests
         Assert.Equal("yakushima_3_16x17r_light.ini", form.txt_lightfile.Text)
         Assert.Equal(CStr(window.cmb_lightTranslated.Items.Count - 1), form.txt_lightindex.Text)
     End Sub
+
+    <Fact>
+    Public Sub UnitDesignerBackButtonKeepsItsSize()
+        Editor.Start()
+        ' Shown as Sublevel Properties shows it; its button there stays disabled (WIP).
+        Dim designer As UnitDesigner = Global.My.MyProject.Forms.UnitDesigner
+        designer.Visible = True
+        Dim mouse = Sub(control As Control, name As String) GetType(Control).GetMethod("On" & name, Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(control, {New MouseEventArgs(MouseButtons.Left, 1, 0, 0, 0)})
+        Const rest As Integer = 150 ' the size the button shrinks back to
+        For Each name In {"MouseEnter", "MouseDown", "MouseUp", "MouseLeave"}
+            mouse(designer.pic_back, name)
+        Next
+        Assert.True(WaitUntil(Function() designer.pic_back.Height = rest, 3), "back shrinks after the click")
+
+        designer.Visible = True
+        mouse(designer.pic_Concrete, "MouseDown")
+        Pump(1000)
+        Assert.Equal(rest, designer.pic_back.Height)
+    End Sub
 End Class

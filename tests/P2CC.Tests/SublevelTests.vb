@@ -30,6 +30,15 @@ Public Class SublevelTests
         Press(form, Keys.Control Or Keys.R)
         Assert.Equal(1, form.lst_sublevels.Items.Count)
         Assert.Equal(1, form.lst_Songs.Items.Count)
+
+        ' The song that goes is the removed sublevel's, also when another has the same name.
+        Dim first As String = form.lst_Songs.Items(0)
+        For Each song In {"b", first}
+            form.CaveMusicName = song
+            form.btn_AddSublevel.PerformClick()
+        Next
+        form.btn_RemoveSelSub.PerformClick()
+        Assert.Equal({first, "b"}, form.lst_Songs.Items.Cast(Of String)().ToArray())
     End Sub
 
     <Fact>

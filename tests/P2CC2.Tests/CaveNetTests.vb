@@ -24,6 +24,27 @@ Public Class CaveNetTests
 
         list = LoadList(Sub(l) l.chk_Verified.Checked = True)
         Assert.Equal(1, list.cmb_Page.Items.Count)
+
+        ' Cards show their decoded thumbnails.
+        Dim thumbnails = list.pnl_CAVES.Controls.OfType(Of Panel)().SelectMany(Function(c) Dialogs.AllControls(c).OfType(Of PictureBox)()).Where(Function(p) p.Width = 100).ToList()
+        Assert.NotEmpty(thumbnails)
+        Assert.All(thumbnails, Sub(p) Assert.Equal(100, p.Image.Width))
+
+        ' On page 2, a filter that leaves one page shows that page.
+        list = LoadList(Sub(l) l.chk_Verified.Checked = False)
+        list.pnl_CAVES.Visible = False ' as Reload does, so the change below loads nothing
+        list.cmb_Page.SelectedIndex = 1
+        list.chk_Verified.Checked = True
+        File.Copy(Path.Combine(Stand, "caves.tsv"), AppDomain.CurrentDomain.BaseDirectory & "\CCP_NewOnlineCaves.data", True)
+        list.LoadThoseNewCaves()
+        Assert.Equal(1, list.cmb_Page.Items.Count)
+
+        ' A failed download says so.
+        Global.P2CC2.My.MySettings.Default.Item("CavesSheetAddress") = New Uri(Path.Combine(Stand, "missing.tsv")).AbsoluteUri
+        Dim seen As Integer = Dialogs.Seen.Count
+        Dialogs.AnswerNext("OK")
+        list.Reload()
+        Assert.True(WaitUntil(Function() Dialogs.Seen.Count > seen))
     End Sub
 
     <Fact>
@@ -55,9 +76,10 @@ Public Class CaveNetTests
     Public Sub CommentsOfTheOpenCaveShowWithoutTheProfaneOne()
         Dim comments = File.ReadAllLines(Path.Combine(Stand, "comments.csv"))
         Global.P2CC2.My.MyProject.Forms.CaveNet_CaveInfo.CaveID = comments(1).Split(","c)(2)
-        File.Copy(Path.Combine(Stand, "comments.csv"), AppDomain.CurrentDomain.BaseDirectory & "\DELETE_ME_CC_NewOnlineCaveComments.data", True)
+        Global.P2CC2.My.MySettings.Default.Item("CommentsSheetAddress") = New Uri(Path.Combine(Stand, "comments.csv")).AbsoluteUri
         Dim window As CaveNet_Comment = Global.P2CC2.My.MyProject.Forms.CaveNet_Comment
-        window.CommentsDownloaded()
+        window.RefreshComments(0)
+        Assert.True(WaitUntil(Function() window.cmb_Sort.Enabled))
         Dim shown = String.Join("|", AllTexts(window.FlowLayoutPanel1))
         Assert.Contains("Great cave", shown)
         Assert.Contains("Too hard for me", shown)
@@ -65,6 +87,50 @@ Public Class CaveNetTests
         Assert.DoesNotContain("shit", shown)
         Assert.Contains("5/1/2019  at 12:30 PM (Eastern Time)", shown)
         Assert.Contains("5/2/2019  at 12:10 AM (Eastern Time)", shown)
+        Assert.Contains("Loved it, and again", shown) ' a quoted text with a comma
+
+        ' A failed download says so and leaves the sorting usable.
+        Global.P2CC2.My.MySettings.Default.Item("CommentsSheetAddress") = New Uri(Path.Combine(Stand, "missing.csv")).AbsoluteUri
+        Dialogs.AnswerNext("OK")
+        window.RefreshComments(0)
+        Assert.True(WaitUntil(Function() window.cmb_Sort.Enabled))
+    End Sub
+
+    <Fact>
+    Public Sub PlayImportsTheCaveAndStartsTheGame()
+        Dim root As String = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
+        Dim target As String = Path.Combine(root, "files", "user", "Mukki", "mapunits", "caveinfo", "forest_1.txt")
+        Directory.CreateDirectory(Path.GetDirectoryName(target))
+        File.WriteAllText(target, "old")
+        Dim emulator As String = Path.Combine(root, "emulator.sh")
+        File.WriteAllText(emulator, "#!/bin/sh" & vbLf & "echo ""$@"" > " & Path.Combine(root, "started.txt") & vbLf)
+        Diagnostics.Process.Start("chmod", "+x " & emulator).WaitForExit()
+        Global.P2CC2.My.MySettings.Default.Item("GameFilesFolder") = Path.Combine(root, "files")
+        Global.P2CC2.My.MySettings.Default.Item("EmulatorPath") = emulator
+        Global.P2CC2.My.MySettings.Default.Item("GameExecutable") = Path.Combine(root, "sys", "main.dol")
+        Dim list = LoadList(Sub(l) l.chk_Verified.Checked = False)
+        Dim view As CaveNet_CaveInfo = Global.P2CC2.My.MyProject.Forms.CaveNet_CaveInfo
+        Dim window As Form1 = Global.P2CC2.My.MyProject.Forms.Form1
+        Dim play = Sub(name As String)
+                       list.DownloadSelectedCave(list.pnl_CAVES.Controls.OfType(Of Panel)().First(Function(c) AllTexts(c).Contains(name)), EventArgs.Empty)
+                       GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(view.Button1, {EventArgs.Empty})
+                   End Sub
+
+        play("Toy Chest") ' its challenge mode is saved
+        Assert.Equal(window.txt_Cave.Text, File.ReadAllText(target))
+        Assert.True(WaitUntil(Function() File.Exists(Path.Combine(root, "started.txt"))))
+        Assert.Equal("--exec=" & Path.Combine(root, "sys", "main.dol"), File.ReadAllText(Path.Combine(root, "started.txt")).Trim())
+        Assert.True(window.Visible AndAlso window.Opacity = 1)
+
+        ' Without challenge mode the player is asked; No imports nothing and hides the cave window.
+        File.WriteAllText(target, "old")
+        Dialogs.AnswerNext("No")
+        play("Frosty Depths")
+        Assert.Equal("old", File.ReadAllText(target))
+        Assert.False(window.Visible)
+        Assert.Equal(1.0, window.Opacity)
+        window.opt_StoryMode.Checked = True ' as the other tests find the cave window
+        window.ProcessCaveMessage = True
     End Sub
 
     <Fact>
@@ -108,6 +174,7 @@ Public Class CaveNetTests
         Dim caveNet As CaveNet_MainMenu = Global.P2CC2.My.MyProject.Forms.CaveNet_MainMenu
         caveNet.Show()
         Assert.True(WaitUntil(Function() caveNet.btn_Upload.Enabled))
+        Assert.True(caveNet.PictureBox1.Visible) ' Weekly, with the other tiles
         Assert.Equal("A new notice", File.ReadAllText(AppDomain.CurrentDomain.BaseDirectory & "CaveNet_Status.dat"))
         caveNet.applicationExit = False
         caveNet.Close()
@@ -119,6 +186,15 @@ Public Class CaveNetTests
         Assert.True(WaitUntil(Function() caveNet.IsDisposed))
         Assert.False(caveNet.btn_Upload.Enabled)
         Assert.True(Global.P2CC2.My.MyProject.Forms.MainMenu.Visible)
+
+        ' A sheet without its version line is taken as no connection.
+        File.WriteAllText(sheet, "Version" & vbTab & "Notice")
+        Dialogs.AnswerNext("OK")
+        caveNet = Global.P2CC2.My.MyProject.Forms.CaveNet_MainMenu
+        caveNet.applicationExit = False
+        caveNet.Show()
+        Assert.True(WaitUntil(Function() caveNet.IsDisposed))
+        Assert.False(caveNet.btn_Upload.Enabled)
     End Sub
 
     Friend Shared Function WaitUntil(done As Func(Of Boolean)) As Boolean

@@ -128,4 +128,18 @@ Public Class UnitViewerTests
             Directory.Delete(units, True)
         End Try
     End Sub
+
+    <Fact>
+    Public Sub FailedUnitsDownloadSaysSoAndShowsNoRooms()
+        Global.P2CC2.My.MySettings.Default.Item("UnitsArchiveAddress") = New Uri(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N") & ".zip")).AbsoluteUri
+        Dim properties As SublevelProperties = Global.P2CC2.My.MyProject.Forms.SublevelProperties
+        properties.Show()
+        Application.DoEvents()
+        Dim seen As Integer = Dialogs.Seen.Count
+        Dialogs.AnswerNext("OK")
+        properties.Button1.PerformClick()
+        Assert.True(CaveNetTests.WaitUntil(Function() Dialogs.Seen.Count > seen))
+        Assert.True(CaveNetTests.WaitUntil(Function() Not Application.OpenForms.OfType(Of Form3)().Any()))
+        Assert.False(Directory.Exists(AppDomain.CurrentDomain.BaseDirectory & "CaveCreatorUnits"))
+    End Sub
 End Class

@@ -36,7 +36,7 @@ Public Module Dialogs
         AllControls(dialog).OfType(Of Button)().First(Function(b) b.Text.Replace("&", "") = answer(0)).PerformClick()
     End Sub
 
-    Private Function AllControls(parent As Control) As List(Of Control)
+    Public Function AllControls(parent As Control) As List(Of Control)
         Dim found As New List(Of Control)
         For Each c As Control In parent.Controls
             found.Add(c)

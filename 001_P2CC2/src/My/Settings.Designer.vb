@@ -68,6 +68,30 @@ Namespace My
                 Return CType(Me("SmtpSsl"), Boolean)
             End Get
         End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("C:\Users\player\Desktop\p2_usa_demo1\files")>
+        Public ReadOnly Property GameFilesFolder() As String
+            Get
+                Return CType(Me("GameFilesFolder"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("C:\Users\player\Desktop\Dolphin-x64\Dolphin.exe")>
+        Public ReadOnly Property EmulatorPath() As String
+            Get
+                Return CType(Me("EmulatorPath"), String)
+            End Get
+        End Property
+
+        <Global.System.Configuration.ApplicationScopedSettingAttribute(),
+         Global.System.Configuration.DefaultSettingValueAttribute("C:\Users\player\Desktop\p2_usa_demo1\sys\main.dol")>
+        Public ReadOnly Property GameExecutable() As String
+            Get
+                Return CType(Me("GameExecutable"), String)
+            End Get
+        End Property
     End Class
 
     <Global.Microsoft.VisualBasic.HideModuleNameAttribute()>

@@ -56,9 +56,11 @@ Partial Public Class Form1
     Private Sub btn_TreasureClear_Click(sender As Object, e As EventArgs) Handles btn_TreasureClear.Click
         cmb_treasurelist.Enabled = True
         btn_AddTreasure.Enabled = True
-        ' Selects index 0 before each removal, so the list empties from the top.
+        ' Selects index 0 before each removal, so the list empties from the top. A treasure the
+        ' combo no longer holds goes back into it, so index 0 exists when it is selected below.
         While lst_treasures.Items.Count > 0
             lst_treasures.SelectedIndex = 0
+            If Not cmb_treasurelist.Items.Contains(lst_treasures.SelectedItem) Then cmb_treasurelist.Items.Add(lst_treasures.SelectedItem)
             lst_treasures.Items.Remove(lst_treasures.SelectedItem)
 
         End While
@@ -146,7 +148,7 @@ Partial Public Class Form1
     Private Sub btn_exportTotaka_Click(sender As Object, e As EventArgs)
 
         txt_totaka.Text = "{" & vbNewLine & vbTab & SublevelCounter & vbNewLine
-        lst_Songs.SelectedIndex = 0
+        If lst_Songs.Items.Count > 0 Then lst_Songs.SelectedIndex = 0
         ' Walks the list by moving its selection, so the selection changes while the text is
         ' built.
         While lst_Songs.SelectedIndex < lst_Songs.Items.Count - 1
@@ -252,11 +254,11 @@ Partial Public Class Form1
         SublevelProperties.chk_seesaw.Checked = False
         SublevelProperties.chk_solidplane.Checked = False
 
-        ' Moves each chosen treasure back into the combo before clearing, so index 0 exists when
-        ' it is selected below.
+        ' Moves each chosen treasure the combo no longer holds back into it before clearing, so
+        ' index 0 exists when it is selected below.
         While lst_treasures.Items.Count > 0
             lst_treasures.SelectedIndex = 0
-            cmb_treasurelist.Items.Add(lst_treasures.SelectedItem)
+            If Not cmb_treasurelist.Items.Contains(lst_treasures.SelectedItem) Then cmb_treasurelist.Items.Add(lst_treasures.SelectedItem)
             lst_treasures.Items.Remove(lst_treasures.SelectedItem)
 
         End While
@@ -278,6 +280,7 @@ Partial Public Class Form1
             txtCave.Text = ""
             txt_selectedSub.Text = ""
             btn_RemoveSelSub.Text = "Nothing to Remove"
+            lst_Songs.Items.Clear()
 
             ' The "varSubCount" placeholder in Main is filled with the current item count, which
             ' is 0 after the clear.
@@ -333,7 +336,7 @@ Partial Public Class Form1
                 Dim iCount As Integer = lst_sublevels.SelectedIndex
 
                 lst_sublevels.Items.Remove(lst_sublevels.SelectedItem)
-                lst_Songs.Items.Remove(lst_Songs.SelectedItem)
+                lst_Songs.Items.RemoveAt(iCount)
                 lst_Songs.SelectedIndex = -1
                 lst_sublevels.SelectedIndex = -1
 

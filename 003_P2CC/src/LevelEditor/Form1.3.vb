@@ -538,6 +538,13 @@ Partial Public Class Form1
         SublevelProperties.cmb_music.SelectedIndex = 0
         SublevelProperties.opt_musicnormal.Checked = True
 
+        ' Moves each chosen treasure the combo no longer holds back into it, so it can be picked
+        ' again. Items are taken from index 0 until the list is empty.
+        While lst_treasures.Items.Count > 0
+            lst_treasures.SelectedIndex = 0
+            If Not cmb_treasurelist.Items.Contains(lst_treasures.SelectedItem) Then cmb_treasurelist.Items.Add(lst_treasures.SelectedItem)
+            lst_treasures.Items.Remove(lst_treasures.SelectedItem)
+        End While
         cmb_treasurelist.SelectedIndex = 0
         lst_treasures.Items.Clear()
         TreasureCount = 0

@@ -180,10 +180,9 @@ Partial Public Class Form1
                     Dim previoussub As Integer
                     previoussub = lst_sublevels.SelectedIndex
                     lst_sublevels.Items.Remove(lst_sublevels.SelectedItem)
-                    ' Removes the song by the item it holds, not by index. This assumes the
-                    ' lst_Songs selection is on the row that matches the sublevel. With duplicate
-                    ' song names, the first equal item is the one removed.
-                    lst_Songs.Items.Remove(lst_Songs.SelectedItem)
+                    ' Removes the song at the removed sublevel's index, whatever lst_Songs has
+                    ' selected and whichever songs share its name.
+                    lst_Songs.Items.RemoveAt(previoussub)
                     lst_Songs.SelectedIndex = -1
                     lst_sublevels.SelectedIndex = -1
                     Dim i As Integer = 0

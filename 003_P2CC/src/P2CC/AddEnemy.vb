@@ -177,7 +177,7 @@ Public Class AddEnemy
         If cmb_treasurelist.SelectedItem = "Armored Nut" Then treasurename = "donguri"
         If cmb_treasurelist.SelectedItem = "Chocolate Cushion" Then treasurename = "donutschoco"
         If cmb_treasurelist.SelectedItem = "Sweet Dreamer" Then treasurename = "donutsichigo"
-        If cmb_treasurelist.SelectedItem = "Cosmic Archive" Then treasurename = "donutsichigo_s"
+        If cmb_treasurelist.SelectedItem = "Cosmic Archive" Then treasurename = "donutswhite"
         If cmb_treasurelist.SelectedItem = "Cupid's Grenade" Then treasurename = "flower_red"
         If cmb_treasurelist.SelectedItem = "Science Project" Then treasurename = "flower_blue"
         If cmb_treasurelist.SelectedItem = "Manual Honer" Then treasurename = "toy_gentle"
@@ -609,12 +609,14 @@ Public Class AddEnemy
     ''' </summary>
     Private Sub btn_EnemyClear_Click(sender As Object, e As EventArgs)
         Form1.lst_Enemies.Items.Clear()
+        Form1.lst_enemyCount.Items.Clear()
         ' Goes through the default form instance. It is the same object as Me only when this form
         ' was opened as that instance.
         My.Forms.AddEnemy.lst_Enemies.Items.Clear()
         Form1.enemyCountTotal = 0
         Form1.enemyCountType = 0
         Form1.lbl_enemycounts.Text = Form1.enemyCountType & " Types"
+        Form1.lbl_enemytotal.Text = Form1.enemyCountTotal & " Total"
         Form1.btn_RemoveEnemy.Enabled = False
         Form1.Enemy = ""
         My.Forms.AddEnemy.NewEnemy = ""
@@ -635,14 +637,16 @@ Public Class AddEnemy
     ''' </summary>
     Private Sub btn_RemoveEnemy_Click(sender As Object, e As EventArgs)
         ' The counts are taken before the loop because removing items empties SelectedItems. Each
-        ' selected entry lowers the total by 1, not by its own count.
-        Form1.enemyCountTotal -= lst_Enemies.SelectedItems.Count
+        ' selected entry lowers the total by its own count, read in the loop below.
         Form1.enemyCountType -= lst_Enemies.SelectedItems.Count
         countType -= lst_Enemies.SelectedItems.Count
 
         ' Runs from the end because each Remove shrinks SelectedItems. Going backwards keeps i
         ' pointing at an existing item.
         For i = lst_Enemies.SelectedItems.Count - 1 To 0 Step -1
+            ' Form1's count list is on the same rows as both enemy lists.
+            Form1.enemyCountTotal -= Form1.lst_enemyCount.Items(lst_Enemies.SelectedIndices(i))
+            Form1.lst_enemyCount.Items.RemoveAt(lst_Enemies.SelectedIndices(i))
             ' Relies on every entry's text being distinct through its CCID tag, so Replace removes
             ' only that entry.
             EnemyCode = EnemyCode.Replace(lst_Enemies.SelectedItems(i) & vbCrLf, "")
@@ -651,6 +655,7 @@ Public Class AddEnemy
             lst_Enemies.Items.Remove(lst_Enemies.SelectedItems(i))
         Next
         Form1.lbl_enemycounts.Text = Form1.enemyCountType & " Types"
+        Form1.lbl_enemytotal.Text = Form1.enemyCountTotal & " Total"
         lbl_enemycounts.Text = Form1.enemyCountType & " Types"
         Form1.lst_Enemies.SelectedIndex = -1
 
@@ -692,7 +697,7 @@ Public Class AddEnemy
         If cmb_treasurelist.SelectedItem = "Armored Nut" Then treasurename = "donguri"
         If cmb_treasurelist.SelectedItem = "Chocolate Cushion" Then treasurename = "donutschoco"
         If cmb_treasurelist.SelectedItem = "Sweet Dreamer" Then treasurename = "donutsichigo"
-        If cmb_treasurelist.SelectedItem = "Cosmic Archive" Then treasurename = "donutsichigo_s"
+        If cmb_treasurelist.SelectedItem = "Cosmic Archive" Then treasurename = "donutswhite"
         If cmb_treasurelist.SelectedItem = "Cupid's Grenade" Then treasurename = "flower_red"
         If cmb_treasurelist.SelectedItem = "Science Project" Then treasurename = "flower_blue"
         If cmb_treasurelist.SelectedItem = "Manual Honer" Then treasurename = "toy_gentle"

@@ -17,14 +17,14 @@ Public Class FileSaveTools
         Dim dict As New Dictionary(Of String, String)
         Dim text As String = File.ReadAllText(filename)
 
-        ' Records are separated by the literal "<n>", not newlines. Values must not contain "<n>"
-        ' or "=", or they are split.
+        ' Records are separated by the literal "<n>", not newlines. Values must not contain "<n>",
+        ' or they are split; a value is all that follows the first "=", and may be empty.
         Dim lines() As String = text.Split(LineDelimiters, StringSplitOptions.RemoveEmptyEntries)
         For Each line As String In lines
             If line.Trim.Length = 0 Then Continue For
-            Dim fields() As String = line.Split(FieldDelimiters, StringSplitOptions.RemoveEmptyEntries)
-            ' A record with no "=" or with an empty value yields one field, and a repeated key
-            ' makes Add throw; both are skipped silently, so the first occurrence of a key wins.
+            Dim fields() As String = line.Split(FieldDelimiters, 2, StringSplitOptions.None)
+            ' A record with no "=" yields one field, and a repeated key makes Add throw; both are
+            ' skipped silently, so the first occurrence of a key wins.
             Try
                 dict.Add(fields(0), fields(1))
             Catch

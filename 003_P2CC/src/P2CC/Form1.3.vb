@@ -106,7 +106,7 @@ Partial Public Class Form1
             Dim itemAmount As Integer = lst_sublevels.Items.Count
             Dim OriginalSelected As Integer = lst_sublevels.SelectedIndex
             lst_sublevels.Items.Remove(lst_sublevels.SelectedItem)
-            lst_Songs.Items.Remove(lst_Songs.SelectedItem)
+            lst_Songs.Items.RemoveAt(OriginalSelected)
             lst_Songs.SelectedIndex = -1
             lst_sublevels.SelectedIndex = -1
             Dim SelectionCounter As Integer = 0

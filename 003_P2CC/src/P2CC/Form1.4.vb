@@ -46,7 +46,7 @@ Partial Public Class Form1
         If cmb_treasurelist.SelectedItem = "Armored Nut" Then treasurename = "donguri"
         If cmb_treasurelist.SelectedItem = "Chocolate Cushion" Then treasurename = "donutschoco"
         If cmb_treasurelist.SelectedItem = "Sweet Dreamer" Then treasurename = "donutsichigo"
-        If cmb_treasurelist.SelectedItem = "Cosmic Archive" Then treasurename = "donutsichigo_s"
+        If cmb_treasurelist.SelectedItem = "Cosmic Archive" Then treasurename = "donutswhite"
         ' This uses a straight apostrophe. The list item must use the same character, or the line
         ' never matches.
         If cmb_treasurelist.SelectedItem = "Cupid's Grenade" Then treasurename = "flower_red"

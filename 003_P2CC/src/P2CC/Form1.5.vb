@@ -19,10 +19,20 @@ Partial Public Class Form1
         ' The request below runs on the UI thread and blocks until the whole version file is read,
         ' so the wait cursor marks the freeze.
         Cursor = Cursors.WaitCursor
-        Dim HttpReq As HttpWebRequest = WebRequest.Create(My.Settings.UpdateAddress)
-        Dim HttpRes As HttpWebResponse = HttpReq.GetResponse()
-        Dim SReader As New StreamReader(HttpRes.GetResponseStream())
-        Dim Vers As String = SReader.ReadToEnd
+        Dim Vers As String
+        Try
+            Dim HttpReq As HttpWebRequest = WebRequest.Create(My.Settings.UpdateAddress)
+            Using HttpRes As HttpWebResponse = HttpReq.GetResponse()
+                Using SReader As New StreamReader(HttpRes.GetResponseStream())
+                    Vers = SReader.ReadToEnd
+                End Using
+            End Using
+        Catch ex As Exception
+            ' No connection, or an error from the server: the check ends here.
+            Cursor = Cursors.Default
+            MsgBox("Couldn't check for an update. Make sure you have an internet connection, then try again.")
+            Exit Sub
+        End Try
         Dim CurrVers As String = Application.ProductVersion
         Dim Chk As Integer
         If Vers.Contains(CurrVers) Then

@@ -3,15 +3,15 @@ Public Class UnitDesigner
     ''' <summary>
     ''' Both fields are declared without a type, so they are Object and every member access on them
     ''' is late-bound. PicClick holds the tile selected last and PicNum holds the hidden label that
-    ''' carries that tile's hover state. The two are always reassigned together, at the end of a
-    ''' click's restore animation.
+    ''' carries that tile's hover state. The two are always reassigned together, when a click
+    ''' starts its restore animation.
     ''' </summary>
     Dim PicClick, PicNum
 
     Private Sub UnitDesigner_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The hidden pic_test and lbl_pictest are used as the starting pair, so the very first
         ' click has a previous tile to restore. pic_test is 18 high, so that first restore runs 29
-        ' ticks of +2 (18 to 76) before the new selection is recorded.
+        ' ticks of +2 (18 to 76).
         PicClick = pic_test
         PicNum = lbl_pictest
     End Sub
@@ -107,37 +107,35 @@ Public Class UnitDesigner
     ''' selection.
     ''' </summary>
     Private Sub pic_Concrete_MouseDown(sender As Object, e As EventArgs) Handles pic_Concrete.MouseDown
+        ' The previous selection is taken and this click recorded at once, so clicks in quick
+        ' succession each restore the tile selected before them.
+        Dim OldClick = PicClick, OldNum = PicNum
+        PicClick = pic_Concrete
+        PicNum = LabelCheck1
         Dim WaitTime63 As Integer = 0
         Dim TimerX63 As New Timer()
         Dim anon63 As EventHandler = Sub(sender63 As Object, e63 As EventArgs)
-                                         ' PicClick is read on every tick, so this grows whichever
-                                         ' tile was selected before this click, not the one being
-                                         ' clicked now.
-                                         PicClick.Height += 2
-                                         PicClick.Width += 2
-                                         PicClick.Left -= 1
-                                         PicClick.Top -= 1
+                                         ' OldClick is the tile that was selected before this
+                                         ' click, not the one being clicked now.
+                                         OldClick.Height += 2
+                                         OldClick.Width += 2
+                                         OldClick.Left -= 1
+                                         OldClick.Top -= 1
                                              WaitTime63 += 1
                                              ' A pressed tile sits at 65, so it comes back in 5
                                              ' ticks: 65, 67, 69, 71, 73, 75. It also moves back 5
                                              ' up and left. With the 3 from hover and the 8 from
                                              ' the press, that puts it exactly where the designer
                                              ' placed it.
-                                             If PicClick.Height >= 75 Then
+                                             If OldClick.Height >= 75 Then
                                                  TimerX63.Stop()
                                                  ' The old tile was disabled while it was the
                                                  ' selection, so it must be enabled again here or it
                                                  ' could never be chosen again.
-                                                 PicClick.Enabled = True
-                                            ' Order matters here. The old tile is re-enabled and
-                                            ' its label re-armed before PicClick and PicNum are
-                                            ' pointed at this tile; swapping first would re-arm
-                                            ' the tile just clicked instead of the old one.
-                                            PicClick = pic_Concrete
+                                                 OldClick.Enabled = True
                                                  ' This puts the old tile's state label back to idle
                                                  ' so hovering it grows it again.
-                                                 PicNum.text = "mouse enter"
-                                                 PicNum = LabelCheck1
+                                                 OldNum.text = "mouse enter"
                                              End If
 
                                      End Sub
@@ -151,8 +149,7 @@ Public Class UnitDesigner
         LabelCheck1.Text = "mouse click"
         lbl_themeSel.Text = "Concrete Selected"
         ' A disabled control raises no mouse events, so the selected tile cannot be hovered or
-        ' clicked again. It is re-enabled only when a later click finishes restoring it through
-        ' PicClick.
+        ' clicked again. It is re-enabled only when a later click finishes restoring it.
         pic_Concrete.Enabled = False
 
         Dim WaitTime67 As Integer = 0
@@ -237,22 +234,21 @@ Public Class UnitDesigner
     ''' this one.
     ''' </summary>
     Private Sub pic_dirt_MouseDown(sender As Object, e As EventArgs) Handles pic_Dirt.MouseDown
+        Dim OldClick = PicClick, OldNum = PicNum
+        PicClick = pic_Dirt
+        PicNum = LabelCheck2
         Dim WaitTime72 As Integer = 0
         Dim TimerX72 As New Timer()
         Dim anon72 As EventHandler = Sub(sender72 As Object, e72 As EventArgs)
-                                         PicClick.Height += 2
-                                         PicClick.Width += 2
-                                         PicClick.Left -= 1
-                                         PicClick.Top -= 1
+                                         OldClick.Height += 2
+                                         OldClick.Width += 2
+                                         OldClick.Left -= 1
+                                         OldClick.Top -= 1
                                          WaitTime72 += 1
-                                         If PicClick.Height >= 75 Then
+                                         If OldClick.Height >= 75 Then
                                              TimerX72.Stop()
-                                             PicClick.Enabled = True
-                                             ' As with Concrete, the old tile must be reset before
-                                             ' PicClick and PicNum move to this tile.
-                                             PicClick = pic_Dirt
-                                             PicNum.text = "mouse enter"
-                                             PicNum = LabelCheck2
+                                             OldClick.Enabled = True
+                                             OldNum.text = "mouse enter"
                                          End If
 
                                      End Sub
@@ -342,20 +338,21 @@ Public Class UnitDesigner
     ''' Same as the Concrete click: restore the previous tile, then press and lock this one.
     ''' </summary>
     Private Sub pic_metal_MouseDown(sender As Object, e As EventArgs) Handles pic_Metal.MouseDown
+        Dim OldClick = PicClick, OldNum = PicNum
+        PicClick = pic_Metal
+        PicNum = LabelCheck3
         Dim WaitTime81 As Integer = 0
         Dim TimerX81 As New Timer()
         Dim anon81 As EventHandler = Sub(sender81 As Object, e81 As EventArgs)
-                                         PicClick.Height += 2
-                                         PicClick.Width += 2
-                                         PicClick.Left -= 1
-                                         PicClick.Top -= 1
+                                         OldClick.Height += 2
+                                         OldClick.Width += 2
+                                         OldClick.Left -= 1
+                                         OldClick.Top -= 1
                                          WaitTime81 += 1
-                                         If PicClick.Height >= 75 Then
+                                         If OldClick.Height >= 75 Then
                                              TimerX81.Stop()
-                                             PicClick.Enabled = True
-                                             PicClick = pic_Metal
-                                             PicNum.text = "mouse enter"
-                                             PicNum = LabelCheck3
+                                             OldClick.Enabled = True
+                                             OldNum.text = "mouse enter"
                                          End If
 
                                      End Sub
@@ -445,20 +442,21 @@ Public Class UnitDesigner
     ''' Same as the Concrete click: restore the previous tile, then press and lock this one.
     ''' </summary>
     Private Sub pic_snow_MouseDown(sender As Object, e As EventArgs) Handles pic_Snow.MouseDown
+        Dim OldClick = PicClick, OldNum = PicNum
+        PicClick = pic_Snow
+        PicNum = LabelCheck4
         Dim WaitTime90 As Integer = 0
         Dim TimerX90 As New Timer()
         Dim anon90 As EventHandler = Sub(sender90 As Object, e90 As EventArgs)
-                                         PicClick.Height += 2
-                                         PicClick.Width += 2
-                                         PicClick.Left -= 1
-                                         PicClick.Top -= 1
+                                         OldClick.Height += 2
+                                         OldClick.Width += 2
+                                         OldClick.Left -= 1
+                                         OldClick.Top -= 1
                                          WaitTime90 += 1
-                                         If PicClick.Height >= 75 Then
+                                         If OldClick.Height >= 75 Then
                                              TimerX90.Stop()
-                                             PicClick.Enabled = True
-                                             PicClick = pic_Snow
-                                             PicNum.text = "mouse enter"
-                                             PicNum = LabelCheck4
+                                             OldClick.Enabled = True
+                                             OldNum.text = "mouse enter"
                                          End If
 
                                      End Sub
@@ -548,20 +546,21 @@ Public Class UnitDesigner
     ''' Same as the Concrete click: restore the previous tile, then press and lock this one.
     ''' </summary>
     Private Sub pic_brick_MouseDown(sender As Object, e As EventArgs) Handles pic_Brick.MouseDown
+        Dim OldClick = PicClick, OldNum = PicNum
+        PicClick = pic_Brick
+        PicNum = LabelCheck5
         Dim WaitTime99 As Integer = 0
         Dim TimerX99 As New Timer()
         Dim anon99 As EventHandler = Sub(sender99 As Object, e99 As EventArgs)
-                                         PicClick.Height += 2
-                                         PicClick.Width += 2
-                                         PicClick.Left -= 1
-                                         PicClick.Top -= 1
+                                         OldClick.Height += 2
+                                         OldClick.Width += 2
+                                         OldClick.Left -= 1
+                                         OldClick.Top -= 1
                                          WaitTime99 += 1
-                                         If PicClick.Height >= 75 Then
+                                         If OldClick.Height >= 75 Then
                                              TimerX99.Stop()
-                                             PicClick.Enabled = True
-                                             PicClick = pic_Brick
-                                             PicNum.text = "mouse enter"
-                                             PicNum = LabelCheck5
+                                             OldClick.Enabled = True
+                                             OldNum.text = "mouse enter"
                                          End If
 
                                      End Sub
@@ -651,20 +650,21 @@ Public Class UnitDesigner
     ''' Same as the Concrete click: restore the previous tile, then press and lock this one.
     ''' </summary>
     Private Sub pic_Tile_MouseDown(sender As Object, e As EventArgs) Handles pic_Tile.MouseDown
+        Dim OldClick = PicClick, OldNum = PicNum
+        PicClick = pic_Tile
+        PicNum = LabelCheck6
         Dim WaitTime108 As Integer = 0
         Dim TimerX108 As New Timer()
         Dim anon108 As EventHandler = Sub(sender108 As Object, e108 As EventArgs)
-                                          PicClick.Height += 2
-                                          PicClick.Width += 2
-                                          PicClick.Left -= 1
-                                          PicClick.Top -= 1
+                                          OldClick.Height += 2
+                                          OldClick.Width += 2
+                                          OldClick.Left -= 1
+                                          OldClick.Top -= 1
                                           WaitTime108 += 1
-                                          If PicClick.Height >= 75 Then
+                                          If OldClick.Height >= 75 Then
                                               TimerX108.Stop()
-                                              PicClick.Enabled = True
-                                              PicClick = pic_Tile
-                                              PicNum.text = "mouse enter"
-                                              PicNum = LabelCheck6
+                                              OldClick.Enabled = True
+                                              OldNum.text = "mouse enter"
                                           End If
 
                                       End Sub
@@ -754,20 +754,21 @@ Public Class UnitDesigner
     ''' Same as the Concrete click: restore the previous tile, then press and lock this one.
     ''' </summary>
     Private Sub pic_Garden_MouseDown(sender As Object, e As EventArgs) Handles pic_Garden.MouseDown
+        Dim OldClick = PicClick, OldNum = PicNum
+        PicClick = pic_Garden
+        PicNum = LabelCheck7
         Dim WaitTime117 As Integer = 0
         Dim TimerX117 As New Timer()
         Dim anon117 As EventHandler = Sub(sender117 As Object, e117 As EventArgs)
-                                          PicClick.Height += 2
-                                          PicClick.Width += 2
-                                          PicClick.Left -= 1
-                                          PicClick.Top -= 1
+                                          OldClick.Height += 2
+                                          OldClick.Width += 2
+                                          OldClick.Left -= 1
+                                          OldClick.Top -= 1
                                           WaitTime117 += 1
-                                          If PicClick.Height >= 75 Then
+                                          If OldClick.Height >= 75 Then
                                               TimerX117.Stop()
-                                              PicClick.Enabled = True
-                                              PicClick = pic_Garden
-                                              PicNum.text = "mouse enter"
-                                              PicNum = LabelCheck7
+                                              OldClick.Enabled = True
+                                              OldNum.text = "mouse enter"
                                           End If
 
                                       End Sub
@@ -857,20 +858,21 @@ Public Class UnitDesigner
     ''' Same as the Concrete click: restore the previous tile, then press and lock this one.
     ''' </summary>
     Private Sub pic_Toy_MouseDown(sender As Object, e As EventArgs) Handles pic_Toy.MouseDown
+        Dim OldClick = PicClick, OldNum = PicNum
+        PicClick = pic_Toy
+        PicNum = LabelCheck8
         Dim WaitTime126 As Integer = 0
         Dim TimerX126 As New Timer()
         Dim anon126 As EventHandler = Sub(sender126 As Object, e126 As EventArgs)
-                                          PicClick.Height += 2
-                                          PicClick.Width += 2
-                                          PicClick.Left -= 1
-                                          PicClick.Top -= 1
+                                          OldClick.Height += 2
+                                          OldClick.Width += 2
+                                          OldClick.Left -= 1
+                                          OldClick.Top -= 1
                                           WaitTime126 += 1
-                                          If PicClick.Height >= 75 Then
+                                          If OldClick.Height >= 75 Then
                                               TimerX126.Stop()
-                                              PicClick.Enabled = True
-                                              PicClick = pic_Toy
-                                              PicNum.text = "mouse enter"
-                                              PicNum = LabelCheck8
+                                              OldClick.Enabled = True
+                                              OldNum.text = "mouse enter"
                                           End If
 
                                       End Sub
@@ -959,23 +961,25 @@ Public Class UnitDesigner
 
     ''' <summary>
     ''' The back button first restores the last selected theme tile, like any other click, and then
-    ''' records itself in PicClick and PicNum.
+    ''' leaves the hidden starting pair in PicClick and PicNum.
     ''' </summary>
     Private Sub pic_back_MouseDown(sender As Object, e As EventArgs) Handles pic_back.MouseDown
+        Dim OldClick = PicClick, OldNum = PicNum
+        ' The back button is no selection, so no later click restores it to a tile's size.
+        PicClick = pic_test
+        PicNum = lbl_pictest
         Dim WaitTime135 As Integer = 0
         Dim TimerX135 As New Timer()
         Dim anon135 As EventHandler = Sub(sender135 As Object, e135 As EventArgs)
-                                          PicClick.Height += 2
-                                          PicClick.Width += 2
-                                          PicClick.Left -= 1
-                                          PicClick.Top -= 1
+                                          OldClick.Height += 2
+                                          OldClick.Width += 2
+                                          OldClick.Left -= 1
+                                          OldClick.Top -= 1
                                           WaitTime135 += 1
-                                          If PicClick.Height >= 75 Then
+                                          If OldClick.Height >= 75 Then
                                               TimerX135.Stop()
-                                              PicClick.Enabled = True
-                                              PicClick = pic_back
-                                              PicNum.text = "mouse enter"
-                                              PicNum = LabelCheck9
+                                              OldClick.Enabled = True
+                                              OldNum.text = "mouse enter"
                                           End If
 
                                       End Sub
@@ -1004,6 +1008,8 @@ Public Class UnitDesigner
         pic_back.Width = pic_back.Width + 4
         pic_back.Left = pic_back.Left - 2
         pic_back.Top = pic_back.Top - 2
+        ' Back to the hover state, so leaving the button shrinks it to its rest size.
+        LabelCheck9.Text = "mouse leave"
 
         ' The sublevel properties window is re-enabled and set back to full opacity as this screen
         ' goes away.
