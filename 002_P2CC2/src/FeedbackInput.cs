@@ -182,6 +182,7 @@ namespace P2CC2
             {
                 Interaction.MsgBox("You have (ironically) encountered a bug!", MsgBoxStyle.OkOnly);
                 this.Close();
+                return;
             }
 
             // A count of 10 or more closes the dialog before it fades in; the count only rises in
@@ -189,9 +190,10 @@ namespace P2CC2
             if (My.MyProject.Forms.MainMenu.feedbacks >= 10) {
                 Interaction.MsgBox("You've sent a lot of feedback today, how about you relax and go make a cave...", MsgBoxStyle.OkOnly);
                 this.Close();
+                return;
             }
 
-            // The fade timer still starts even if Close was called above.
+            // Reached only when neither check above closed the form.
             Timer timer = new Timer();
             {
                 timer.Interval = 1;
@@ -292,19 +294,27 @@ namespace P2CC2
 
 
         /// <summary>
-        /// This runs whether or not DoWork threw; e.Error is never checked, so a failed send still
-        /// counts toward the daily limit and still shows the thank-you message.
+        /// This runs whether or not DoWork threw; a failed send (e.Error set) is not counted toward
+        /// the daily limit and leaves the form open with its text.
         /// </summary>
         private void BackgroundWorker1_RunWorkerCompleted(object sender, RunWorkerCompletedEventArgs e)
         {
-            // checked arithmetic throws on int overflow instead of wrapping.
-            My.MyProject.Forms.MainMenu.feedbacks = checked(My.MyProject.Forms.MainMenu.feedbacks + 1);
-            Interaction.MsgBox("Thank you for your feedback!", MsgBoxStyle.OkOnly);
+            if (e.Error == null)
+            {
+                // checked arithmetic throws on int overflow instead of wrapping.
+                My.MyProject.Forms.MainMenu.feedbacks = checked(My.MyProject.Forms.MainMenu.feedbacks + 1);
+                Interaction.MsgBox("Thank you for your feedback!", MsgBoxStyle.OkOnly);
+            }
+            else
+            {
+                Interaction.MsgBox("An error occured. Please check your network connection.", MsgBoxStyle.OkOnly);
+            }
             btn_Close.Enabled = true;
             btn_Send.Text = "Send";
             btn_Send.Enabled = true;
             txt_Feedback.ReadOnly = false;
             txt_Name.ReadOnly = false;
+            if (e.Error != null) return;
             txt_Feedback.Text = "";
             Close();
         }
