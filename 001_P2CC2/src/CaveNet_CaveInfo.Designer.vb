@@ -40,7 +40,7 @@ Partial Class CaveNet_CaveInfo
         Me.pnl_Description = New System.Windows.Forms.Panel()
         Me.lbl_Description = New System.Windows.Forms.Label()
         Me.ToolTip1 = New System.Windows.Forms.ToolTip(Me.components)
-        Me.BunifuImageButton1 = New System.Windows.Forms.Button()
+        Me.btn_Back = New System.Windows.Forms.Button()
         Me.pnl_BonusChallenge = New System.Windows.Forms.Panel()
         Me.lbl_BonusChallenge = New System.Windows.Forms.Label()
         Me.btn_RateDifficulty = New System.Windows.Forms.Button()
@@ -270,23 +270,23 @@ Partial Class CaveNet_CaveInfo
         Me.lbl_Description.TabIndex = 23
         Me.lbl_Description.Text = "Description"
         '
-        'BunifuImageButton1
+        'btn_Back
         '
-        Me.BunifuImageButton1.BackgroundImage = My.Resources.Resources.win10_white_Left_64px
-        Me.BunifuImageButton1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
-        Me.BunifuImageButton1.Cursor = System.Windows.Forms.Cursors.Hand
-        Me.BunifuImageButton1.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer))
-        Me.BunifuImageButton1.FlatAppearance.BorderSize = 0
-        Me.BunifuImageButton1.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer))
-        Me.BunifuImageButton1.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer))
-        Me.BunifuImageButton1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
-        Me.BunifuImageButton1.Location = New System.Drawing.Point(12, 12)
-        Me.BunifuImageButton1.Name = "BunifuImageButton1"
-        Me.BunifuImageButton1.Size = New System.Drawing.Size(30, 30)
-        Me.BunifuImageButton1.TabIndex = 35
-        Me.BunifuImageButton1.TabStop = False
-        Me.ToolTip1.SetToolTip(Me.BunifuImageButton1, "Back to Cave List")
-        Me.BunifuImageButton1.UseVisualStyleBackColor = False
+        Me.btn_Back.BackgroundImage = My.Resources.Resources.win10_white_Left_64px
+        Me.btn_Back.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Zoom
+        Me.btn_Back.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btn_Back.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer))
+        Me.btn_Back.FlatAppearance.BorderSize = 0
+        Me.btn_Back.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer))
+        Me.btn_Back.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer), CType(CType(42, Byte), Integer))
+        Me.btn_Back.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btn_Back.Location = New System.Drawing.Point(12, 12)
+        Me.btn_Back.Name = "btn_Back"
+        Me.btn_Back.Size = New System.Drawing.Size(30, 30)
+        Me.btn_Back.TabIndex = 35
+        Me.btn_Back.TabStop = False
+        Me.ToolTip1.SetToolTip(Me.btn_Back, "Back to Cave List")
+        Me.btn_Back.UseVisualStyleBackColor = False
         '
         'pnl_BonusChallenge
         '
@@ -490,7 +490,7 @@ Partial Class CaveNet_CaveInfo
         Me.Controls.Add(Me.pnl_BonusChallenge)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.btn_RateDifficulty)
-        Me.Controls.Add(Me.BunifuImageButton1)
+        Me.Controls.Add(Me.btn_Back)
         Me.Controls.Add(Me.btn_Report)
         Me.Controls.Add(Me.btn_CopyCaveID)
         Me.Controls.Add(Me.lbl_UploadDate)
@@ -547,7 +547,7 @@ Partial Class CaveNet_CaveInfo
     Friend WithEvents pnl_Description As Panel
     Friend WithEvents lbl_Description As Label
     Friend WithEvents ToolTip1 As ToolTip
-    Friend WithEvents BunifuImageButton1 As Button
+    Friend WithEvents btn_Back As Button
     Friend WithEvents pnl_BonusChallenge As Panel
     Friend WithEvents lbl_BonusChallenge As Label
     Friend WithEvents btn_RateDifficulty As Button

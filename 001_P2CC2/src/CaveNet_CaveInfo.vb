@@ -1,5 +1,4 @@
 Imports System.IO
-Imports Microsoft.WindowsAPICodePack.Taskbar
 Imports System.Drawing.Drawing2D
 Public Class CaveNet_CaveInfo
     Public DownloadURL As String
@@ -57,16 +56,15 @@ Public Class CaveNet_CaveInfo
 
         ' DownloadURL holds compressed text here, not an address. It is expanded, passed through
         ' EncryptData and written as the project file.
-        Dim tclass As New clsCompressedString(System.Text.Encoding.UTF8)
-        tclass.Compressed = DownloadURL
+        Dim cave As New clsCompressedString(System.Text.Encoding.UTF8)
+        cave.Compressed = DownloadURL
 
-        Dim szCrypto As New Simple3Des("ENCRYPTION_KEY_PLACEHOLDER")
-        Dim toDecriptTextString As String = Nothing
-        toDecriptTextString = szCrypto.EncryptData(tclass.UnCompressed)
+        Dim crypto As New Simple3Des("ENCRYPTION_KEY_PLACEHOLDER")
+        Dim encryptedProject As String = crypto.EncryptData(cave.UnCompressed)
 
         ' The fixed name of the other cave download, the same one given to Form1.LoadDialog below,
         ' so the two must change together. An earlier file is overwritten.
-        File.WriteAllText(AppDomain.CurrentDomain.BaseDirectory + "\CCPcavenetdonotusethisname.p2ncc", toDecriptTextString)
+        File.WriteAllText(AppDomain.CurrentDomain.BaseDirectory + "\CCPcavenetdonotusethisname.p2ncc", encryptedProject)
 
         btn_Download.Text = "Open"
         ' Must be cleared before the Close call below, or the Closed handler would end the program
@@ -119,7 +117,7 @@ Public Class CaveNet_CaveInfo
         CaveNet_Comment.Show()
     End Sub
 
-    Private Sub BunifuImageButton1_Click(sender As Object, e As EventArgs) Handles BunifuImageButton1.Click
+    Private Sub btn_Back_Click(sender As Object, e As EventArgs) Handles btn_Back.Click
         If btn_Download.Text <> "Please wait..." Then
             Hide()
             tClient.CancelAsync()
@@ -456,7 +454,7 @@ Public Class CaveNet_CaveInfo
 
         ' A 120 px bar centred horizontally, starting at the splitter; at width 368 it starts at x
         ' = 184 - 60 = 124.
-        e.Graphics.FillPath(New SolidBrush(Color.FromArgb(24, 24, 24)), CaveNet_MainMenu.getRoundedRectangle(CInt(Convert.ToSingle(Math.Round(e.ClipRectangle.Width / 2) - (diamond_width / 2))), SplitContainer1.SplitterDistance, diamond_width, e.ClipRectangle.Height, 2))
+        e.Graphics.FillPath(New SolidBrush(Color.FromArgb(24, 24, 24)), CaveNet_MainMenu.getRoundedRectangle(CInt(Math.Round(e.ClipRectangle.Width / 2) - (diamond_width / 2)), SplitContainer1.SplitterDistance, diamond_width, e.ClipRectangle.Height, 2))
     End Sub
 
     Private Sub SplitContainer1_MouseLeave(sender As Object, e As EventArgs) Handles SplitContainer1.MouseLeave

@@ -38,10 +38,10 @@ Public Class CaveNet_IMPORTER
 
     ''' <summary>The viewed cave as a project file, as Open writes it.</summary>
     Public Shared Function WriteProjectFile() As String
-        Dim tclass As New clsCompressedString(System.Text.Encoding.UTF8)
-        tclass.Compressed = CaveNet_CaveInfo.DownloadURL
+        Dim cave As New clsCompressedString(System.Text.Encoding.UTF8)
+        cave.Compressed = CaveNet_CaveInfo.DownloadURL
         Dim file As String = AppDomain.CurrentDomain.BaseDirectory & "\CCPcavenetdonotusethisname.p2ncc"
-        IO.File.WriteAllText(file, New Simple3Des("ENCRYPTION_KEY_PLACEHOLDER").EncryptData(tclass.UnCompressed))
+        IO.File.WriteAllText(file, New Simple3Des("ENCRYPTION_KEY_PLACEHOLDER").EncryptData(cave.UnCompressed))
         Return file
     End Function
 

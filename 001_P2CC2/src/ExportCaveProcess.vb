@@ -1,7 +1,6 @@
 Option Explicit On
 Option Infer Off
 
-Imports Microsoft.WindowsAPICodePack.Dialogs
 Imports System.Xml.Serialization
 Imports P2CC2.Form1
 
