@@ -54,7 +54,6 @@ Public Class CaveNet_Caves
     ''' Set while cmb_Page's items are rebuilt so its change handler does not start another reload.
     ''' </summary>
     Private updatingCount As Boolean = False
-    Private seccounter As Integer = 0
     Protected Overrides ReadOnly Property CreateParams As CreateParams
         Get
             Dim cp As CreateParams = MyBase.CreateParams
@@ -64,7 +63,7 @@ Public Class CaveNet_Caves
             Return cp
         End Get
     End Property
-    Private Sub ONLINE_CAVES_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub CaveNet_Caves_Load(sender As Object, e As EventArgs) Handles Me.Load
         SetStyle(ControlStyles.UserPaint, True)
         SetStyle(ControlStyles.AllPaintingInWmPaint, True)
         SetStyle(ControlStyles.DoubleBuffer, True)
@@ -80,7 +79,6 @@ Public Class CaveNet_Caves
     ''' each call needs a fresh download first.
     ''' </summary>
     Sub LoadThoseNewCaves()
-        Dim AllPath As String() = IO.File.ReadAllLines(System.AppDomain.CurrentDomain.BaseDirectory & "\" & "CCP_NewOnlineCaves.data")
         Dim Timestamp As New List(Of String)
         Dim UploaderName As New List(Of String)
         Dim CaveName As New List(Of String)
@@ -93,12 +91,12 @@ Public Class CaveNet_Caves
         Dim Description As New List(Of String)
         Dim Thumbnail As New List(Of String)
         Dim BonusChallenge As New List(Of String)
-        For Each lol As String In IO.File.ReadAllLines(System.AppDomain.CurrentDomain.BaseDirectory & "\" & "CCP_NewOnlineCaves.data")
+        For Each line As String In IO.File.ReadAllLines(System.AppDomain.CurrentDomain.BaseDirectory & "\" & "CCP_NewOnlineCaves.data")
             ' The header row is recognised by its leading "Timestamp" and skipped.
-            If lol.StartsWith("Timestamp") = False Then
+            If line.StartsWith("Timestamp") = False Then
                 ' Every data row needs at least 14 tab-separated fields (indexes 0 to 13), or the
                 ' indexing below throws. Columns 4 and 6 are not read.
-                Dim row As New List(Of String)(lol.Split(vbTab).ToList)
+                Dim row As New List(Of String)(line.Split(vbTab).ToList)
                 Timestamp.Add(row(0))
                 GameMode.Add(row(1))
                 UploaderName.Add(row(2))
@@ -305,11 +303,11 @@ Public Class CaveNet_Caves
         If DownloadLink.Count > 0 Then
             ' Shows indexes CavesPerPage * page through CavesPerPage * (page + 1) - 1. For
             ' example, page index 2 at 10 per page shows 20 to 29.
-            Dim counte As Integer = CavesPerPage * cmb_Page.SelectedIndex
-            Do While counte <= CavesPerPage + ((CavesPerPage * (cmb_Page.SelectedIndex))) - 1
+            Dim caveIndex As Integer = CavesPerPage * cmb_Page.SelectedIndex
+            Do While caveIndex <= CavesPerPage + ((CavesPerPage * (cmb_Page.SelectedIndex))) - 1
                 Dim cave As New FlowLayoutPanel With
                  {.BackColor = Color.FromArgb(24, 24, 24), .Size = New Size(pnl_CAVES.Width - 30, 400),
-                 .Margin = If(counte = CavesPerPage + ((CavesPerPage * (cmb_Page.SelectedIndex))) - 1, New Padding(0),
+                 .Margin = If(caveIndex = CavesPerPage + ((CavesPerPage * (cmb_Page.SelectedIndex))) - 1, New Padding(0),
                          New Padding(0, 0, 0, 20)), .AutoSize = True, .Cursor = Cursors.Hand}
 
                 AddHandler cave.Paint, Sub(s, e2)
@@ -337,7 +335,7 @@ Public Class CaveNet_Caves
                              .SizeMode = PictureBoxSizeMode.Zoom,
                              .Size = New Size(10, 10)}
                 ' The tooltip shows the Verified field's own text.
-                ToolTip1.SetToolTip(VerifiedCheck, Verified(counte))
+                ToolTip1.SetToolTip(VerifiedCheck, Verified(caveIndex))
 
                 Dim RightSideLayoutPanel As New FlowLayoutPanel With
                 {.AutoSize = False, .Size = New Size(cave.Width - 110, 80), .Enabled = False}
@@ -350,12 +348,11 @@ Public Class CaveNet_Caves
                 ' The thumbnail is stored as text. Only the part after the first comma is decoded,
                 ' and spaces are turned back into '+'. The replace keeps the length, so the comma
                 ' index from the original string is still valid.
-                If Thumbnail(counte) <> "" Then
+                If Thumbnail(caveIndex) <> "" Then
                     Try
-                        Dim ms As New IO.MemoryStream
-                        Dim base64 As String = Thumbnail(counte).Replace(" ", "+").Substring(Thumbnail(counte).IndexOf(",") + 1)
+                        Dim base64 As String = Thumbnail(caveIndex).Replace(" ", "+").Substring(Thumbnail(caveIndex).IndexOf(",") + 1)
                         Dim bytes As Byte() = Convert.FromBase64String(base64)
-                        ms = New IO.MemoryStream(bytes)
+                        Dim ms As New IO.MemoryStream(bytes)
                         Dim image As Image = System.Drawing.Image.FromStream(ms)
                         caveImage.Image = image
                         caveImage.SizeMode = PictureBoxSizeMode.StretchImage
@@ -376,9 +373,9 @@ Public Class CaveNet_Caves
 
                 Dim caveNameLabel As New disabledLabel With
                 {.DisabledColour = Color.White, .AutoSize = True, .Size = New Size(180, 50),
-                 .Text = (CaveName(counte).ToString), .ForeColor = Color.White, .Font = lbl_ViewType.Font}
+                 .Text = CaveName(caveIndex), .ForeColor = Color.White, .Font = lbl_ViewType.Font}
                 Dim caveAuthorLabel As New disabledLabel With
-                {.DisabledColour = Color.White, .AutoSize = True, .Text = ("by " & UploaderName(counte).ToString),
+                {.DisabledColour = Color.White, .AutoSize = True, .Text = "by " & UploaderName(caveIndex),
                  .Size = New Size(180, 47), .ForeColor = Color.White,
                  .Font = New Font(FontFamily.GenericSansSerif, 10)
                 }
@@ -391,7 +388,7 @@ Public Class CaveNet_Caves
                 ' an image 100 wide (margin 20) and a name 200 wide: 887 - 100 - 20 - 200 - 16 =
                 ' 551.
                 Dim rightPanel As New Panel With {.Size = New Size((((cave.Width - caveImage.Width) - (If(Not caveImage.Image Is Nothing, 20, 14))) - caveNameLabel.Width) - 16, 10)}
-                If Verified(counte).Length > 0 Then
+                If Verified(caveIndex).Length > 0 Then
                     RightSideLayoutPanel.Controls.AddRange(New Control() {VerifiedCheck, rightPanel})
                     ' The Layout handler reads this tag to choose between resizing the spacer and
                     ' pinning the label widths.
@@ -434,10 +431,10 @@ Public Class CaveNet_Caves
 
                 ' After the final cave the counter jumps past any page end, so a short last page
                 ' stops the loop.
-                If counte = DownloadLink.Count - 1 Then
-                    counte = 999999999
+                If caveIndex = DownloadLink.Count - 1 Then
+                    caveIndex = 999999999
                 End If
-                counte += 1
+                caveIndex += 1
             Loop
         End If
 
@@ -542,10 +539,9 @@ Public Class CaveNet_Caves
         CaveNet_CaveInfo.CaveBonusChallenge = PublicBonusChallenge(INDEXER + 1)
         If PublicThumbnail(INDEXER + 1).Length > 0 Then
             Try
-                Dim ms As New IO.MemoryStream
                 Dim base64 As String = PublicThumbnail(INDEXER + 1).Replace(" ", "+").Substring(PublicThumbnail(INDEXER + 1).IndexOf(",") + 1)
                 Dim bytes As Byte() = Convert.FromBase64String(base64)
-                ms = New IO.MemoryStream(bytes)
+                Dim ms As New IO.MemoryStream(bytes)
                 Dim image As Image = System.Drawing.Image.FromStream(ms)
                 CaveNet_CaveInfo.pic_Thumbnail.Image = image
                 CaveNet_CaveInfo.lbl_NoThumb.Visible = False
@@ -562,8 +558,8 @@ Public Class CaveNet_Caves
         CaveNet_CaveInfo.lbl_CaveName.Font = New Font("Trebuchet MS", underneathFontsize, FontStyle.Bold Or FontStyle.Underline)
         CaveNet_CaveInfo.lbl_CaveName.Location =
             New Point(CaveNet_CaveInfo.lbl_CaveName.Location.X,
-                      (CaveNet_CaveInfo.BunifuImageButton1.Location.Y +
-                     (CaveNet_CaveInfo.BunifuImageButton1.Height / 2)) - CaveNet_CaveInfo.lbl_CaveName.Height / 2)
+                      (CaveNet_CaveInfo.btn_Back.Location.Y +
+                     (CaveNet_CaveInfo.btn_Back.Height / 2)) - CaveNet_CaveInfo.lbl_CaveName.Height / 2)
         ' Any non-empty custom content field is turned into a download link from the text after
         ' its first "id=".
         If PublicCustomContent(INDEXER + 1) > "" Then
@@ -577,14 +573,14 @@ Public Class CaveNet_Caves
         Dim timestamp = PublicTimestamp(INDEXER + 1)
         ' The date parts are cut at the '/' positions from Form1.GetNthIndex and at the first
         ' space.
-        Dim year = timestamp.Substring(0, Form1.GetNthIndex(timestamp, "/"c, 1))
-        Dim month = timestamp.Substring(Form1.GetNthIndex(timestamp, "/"c, 1) + 1,
+        Dim month = timestamp.Substring(0, Form1.GetNthIndex(timestamp, "/"c, 1))
+        Dim day = timestamp.Substring(Form1.GetNthIndex(timestamp, "/"c, 1) + 1,
                                                  Form1.GetNthIndex(timestamp, "/"c, 2) -
                                                  (Form1.GetNthIndex(timestamp, "/"c, 1) + 1))
-        Dim day = timestamp.Substring(Form1.GetNthIndex(timestamp, "/"c, 2) + 1,
+        Dim year = timestamp.Substring(Form1.GetNthIndex(timestamp, "/"c, 2) + 1,
                                                 timestamp.IndexOf(" ") - (Form1.GetNthIndex(timestamp, "/"c, 2) + 1))
         Dim monthname As String = "Jan"
-        Select Case year
+        Select Case month
             Case 2
                 monthname = "Feb"
             Case 3
@@ -608,7 +604,7 @@ Public Class CaveNet_Caves
             Case 12
                 monthname = "Dec"
         End Select
-        CaveNet_CaveInfo.lbl_UploadDate.Text = "Uploaded: " & monthname & " " & month & If(Int32.Parse(month) \ 10 = 1, "th ", If(Int32.Parse(month) Mod 10 = 1, "st ", If(Int32.Parse(month) Mod 10 = 2, "nd ", If(Int32.Parse(month) Mod 10 = 3, "rd ", "th ")))) & day
+        CaveNet_CaveInfo.lbl_UploadDate.Text = "Uploaded: " & monthname & " " & day & If(Int32.Parse(day) \ 10 = 1, "th ", If(Int32.Parse(day) Mod 10 = 1, "st ", If(Int32.Parse(day) Mod 10 = 2, "nd ", If(Int32.Parse(day) Mod 10 = 3, "rd ", "th ")))) & year
         ' An empty Verified field shows as "Unverified".
         CaveNet_CaveInfo.lbl_verifier.Text = If(PublicVerified(INDEXER + 1).Length > 0,
                                             PublicVerified(INDEXER + 1), "Unverified")
@@ -635,7 +631,7 @@ Public Class CaveNet_Caves
         If SearchMode = True Then SearchMode = False
     End Sub
 
-    Private Sub BunifuImageButton1_Click(sender As Object, e As EventArgs) Handles btn_Refresh.Click
+    Private Sub btn_Refresh_Click(sender As Object, e As EventArgs) Handles btn_Refresh.Click
         If Not pnl_CAVES.Visible Then Exit Sub
         Try
             Reload()
@@ -705,7 +701,7 @@ Public Class CaveNet_Caves
         DownloadTheCaves()
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles chk_Verified.CheckedChanged
+    Private Sub chk_Verified_CheckedChanged(sender As Object, e As EventArgs) Handles chk_Verified.CheckedChanged
         If Not pnl_CAVES.Visible Then Exit Sub
         Reload()
     End Sub
@@ -719,7 +715,7 @@ Public Class CaveNet_Caves
         Reload()
     End Sub
 
-    Private Sub ONLINE_CAVES_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
+    Private Sub CaveNet_Caves_Closing(sender As Object, e As CancelEventArgs) Handles Me.Closing
         CaveNet_MainMenu.Show()
     End Sub
 
@@ -737,7 +733,7 @@ Public Class CaveNet_Caves
         CaveNet_MainMenu.applicationExit = True
     End Sub
 
-    Private Sub ONLINE_CAVES_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+    Private Sub CaveNet_Caves_Shown(sender As Object, e As EventArgs) Handles Me.Shown
         lbl_ViewType.Location = New Point(Me.Width / 2 - (lbl_ViewType.Width / 2), lbl_ViewType.Location.Y)
     End Sub
 
@@ -770,14 +766,13 @@ Public Class CaveNet_Caves
         Return New Size(maxheight * (img.Width / img.Height), maxheight)
     End Function
 
-    Private Sub ONLINE_CAVES_Layout(sender As Object, e As LayoutEventArgs) Handles Me.Layout
-        Dim temp = 0
+    Private Sub CaveNet_Caves_Layout(sender As Object, e As LayoutEventArgs) Handles Me.Layout
     End Sub
 
-    Private Sub ONLINE_CAVES_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
+    Private Sub CaveNet_Caves_ResizeEnd(sender As Object, e As EventArgs) Handles Me.ResizeEnd
     End Sub
 
-    Private Sub ONLINE_CAVES_Resize(sender As Object, e As EventArgs) Handles Me.Resize
+    Private Sub CaveNet_Caves_Resize(sender As Object, e As EventArgs) Handles Me.Resize
         ResizeStuff()
     End Sub
 

@@ -353,7 +353,7 @@ Public Class CaveNet_MainMenu
 
     End Function
 
-    Private Sub BunifuImageButton1_Click(sender As Object, e As EventArgs) Handles btn_Upload.Click
+    Private Sub btn_Upload_Click(sender As Object, e As EventArgs) Handles btn_Upload.Click
         Process.Start("https://docs.google.com/forms/d/e/FORM_ID/viewform")
     End Sub
 
