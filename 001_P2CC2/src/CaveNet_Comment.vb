@@ -53,73 +53,72 @@ Public Class CaveNet_Comment
         For Each line In lines
             ' Commas split the fields (0 timestamp, 2 cave ID, 3 name, 4 text), except inside a
             ' field the export quotes, whose quotes are then taken off.
-            Dim ln As List(Of String) = System.Text.RegularExpressions.Regex.Split(line, ",(?=(?:[^""]*""[^""]*"")*[^""]*$)").Select(Function(f) If(f.StartsWith(""""), f.Substring(1, f.Length - 2).Replace("""""", """"), f)).ToList
-            If ln(2) = CaveNet_CaveInfo.CaveID Then
-                Dim pro As Boolean = False
+            Dim fields As List(Of String) = System.Text.RegularExpressions.Regex.Split(line, ",(?=(?:[^""]*""[^""]*"")*[^""]*$)").Select(Function(f) If(f.StartsWith(""""), f.Substring(1, f.Length - 2).Replace("""""", """"), f)).ToList
+            If fields(2) = CaveNet_CaveInfo.CaveID Then
+                Dim profane As Boolean = False
                 For Each word In Profanity
                     ' Matching is a case-sensitive substring test, so a listed word inside a
                     ' longer word also hides the comment.
-                    If ln(4).Contains(word) Then pro = True
+                    If fields(4).Contains(word) Then profane = True
                 Next
                 Dim userwidth As Integer = FlowLayoutPanel1.Width - 23
-                If pro = False Then
-                    Dim CaveName As New Label
-                    CaveName.AutoSize = True
-                    CaveName.Font = New Font(FontFamily.GenericSansSerif, 12, FontStyle.Bold)
-                    CaveName.ForeColor = Color.White
-                    CaveName.Text = ln(3)
-                    CaveName.BackColor = Color.Transparent
-                    Dim CaveText As New Label
-                    CaveText.Text = ln(4)
-                    CaveText.AutoSize = True
-                    CaveText.MaximumSize = New Size(userwidth, 0)
-                    CaveText.Font = New Font(FontFamily.GenericSansSerif, 10)
-                    CaveText.ForeColor = Color.White
-                    CaveText.BackColor = Color.Transparent
-                    CaveText.Visible = False
-                    Controls.Add(CaveText)
+                If profane = False Then
+                    Dim CommenterName As New Label
+                    CommenterName.AutoSize = True
+                    CommenterName.Font = New Font(FontFamily.GenericSansSerif, 12, FontStyle.Bold)
+                    CommenterName.ForeColor = Color.White
+                    CommenterName.Text = fields(3)
+                    CommenterName.BackColor = Color.Transparent
+                    Dim CommentText As New Label
+                    CommentText.Text = fields(4)
+                    CommentText.AutoSize = True
+                    CommentText.MaximumSize = New Size(userwidth, 0)
+                    CommentText.Font = New Font(FontFamily.GenericSansSerif, 10)
+                    CommentText.ForeColor = Color.White
+                    CommentText.BackColor = Color.Transparent
+                    CommentText.Visible = False
+                    Controls.Add(CommentText)
                     ' The label is briefly added, hidden, to the form so AutoSize can measure its
                     ' wrapped height under MaximumSize. It is then removed so that height can size
                     ' the comment's panel.
-                    Dim CaveTextSize As Integer = Controls(Controls.Count - 1).Size.Height
+                    Dim CommentTextHeight As Integer = Controls(Controls.Count - 1).Size.Height
                     Controls.RemoveAt(Controls.Count - 1)
-                    CaveText.Visible = True
-                    CaveText.AutoSize = True
-                    CaveText.Size = New Size(userwidth, CaveTextSize)
-                    Dim CaveDate As New Label
+                    CommentText.Visible = True
+                    CommentText.AutoSize = True
+                    CommentText.Size = New Size(userwidth, CommentTextHeight)
+                    Dim CommentDate As New Label
 
-                    Dim timedate As String = ""
                     ' The timestamp is split at its first space into date and time. The time must
                     ' have three colon parts. For example, "14:05:09" reversed gives hour "14" at
                     ' index 2 and minutes "05" at index 1, shown as "2:05 PM".
-                    Dim timedate1 As String = ln(0).Substring(0, ln(0).IndexOf(" ") + 1)
-                    Dim timedate2 As String = ln(0).Substring(ln(0).IndexOf(" ") + 1)
-                    Dim DateList As New List(Of String)(timedate2.Split(":").ToList)
-                    DateList.Reverse()
-                    If Integer.Parse(DateList(2)) > 11 Then
-                        timedate2 = ((Integer.Parse(DateList(2)) + 11) Mod 12 + 1).ToString & ":" & DateList(1) & " PM"
+                    Dim datePart As String = fields(0).Substring(0, fields(0).IndexOf(" ") + 1)
+                    Dim timePart As String = fields(0).Substring(fields(0).IndexOf(" ") + 1)
+                    Dim timeParts As New List(Of String)(timePart.Split(":").ToList)
+                    timeParts.Reverse()
+                    If Integer.Parse(timeParts(2)) > 11 Then
+                        timePart = ((Integer.Parse(timeParts(2)) + 11) Mod 12 + 1).ToString & ":" & timeParts(1) & " PM"
                     Else
-                        timedate2 = ((Integer.Parse(DateList(2)) + 11) Mod 12 + 1).ToString & ":" & DateList(1) & " AM"
+                        timePart = ((Integer.Parse(timeParts(2)) + 11) Mod 12 + 1).ToString & ":" & timeParts(1) & " AM"
                     End If
-                    CaveDate.Text = timedate1 & " at " & timedate2 & " (Eastern Time)"
-                    CaveDate.Width = userwidth
-                    CaveDate.Font = New Font(FontFamily.GenericSansSerif, 8, FontStyle.Underline)
-                    CaveDate.ForeColor = Color.White
-                    CaveDate.BackColor = Color.Transparent
-                    Dim fp As New FlowLayoutPanel
-                    fp.AutoSize = True
-                    fp.AutoSizeMode = AutoSizeMode.GrowAndShrink
-                    fp.Height = CaveName.Height + CaveTextSize + CaveDate.Height + 11
-                    fp.BackColor = Color.FromArgb(64, 64, 64)
+                    CommentDate.Text = datePart & " at " & timePart & " (Eastern Time)"
+                    CommentDate.Width = userwidth
+                    CommentDate.Font = New Font(FontFamily.GenericSansSerif, 8, FontStyle.Underline)
+                    CommentDate.ForeColor = Color.White
+                    CommentDate.BackColor = Color.Transparent
+                    Dim commentPanel As New FlowLayoutPanel
+                    commentPanel.AutoSize = True
+                    commentPanel.AutoSizeMode = AutoSizeMode.GrowAndShrink
+                    commentPanel.Height = CommenterName.Height + CommentTextHeight + CommentDate.Height + 11
+                    commentPanel.BackColor = Color.FromArgb(64, 64, 64)
                     Dim spacer As New Label
                     spacer.Text = ""
                     spacer.AutoSize = True
                     spacer.Font = New Font(FontFamily.GenericSansSerif, 8)
-                    FlowLayoutPanel1.Controls.Add(fp)
-                    fp.Controls.Add(CaveName)
-                    fp.Controls.Add(CaveDate)
-                    fp.Controls.Add(CaveText)
-                    fp.Controls.Add(spacer)
+                    FlowLayoutPanel1.Controls.Add(commentPanel)
+                    commentPanel.Controls.Add(CommenterName)
+                    commentPanel.Controls.Add(CommentDate)
+                    commentPanel.Controls.Add(CommentText)
+                    commentPanel.Controls.Add(spacer)
                 End If
             End If
         Next
@@ -173,12 +172,12 @@ Public Class CaveNet_Comment
     End Sub
 
     Private Sub CaveNet_Comment_Resize(sender As Object, e As EventArgs) Handles Me.Resize
-        For Each lbl In FlowLayoutPanel1.Controls
-            lbl.width = Me.FlowLayoutPanel1.Width - 24
+        For Each commentPanel In FlowLayoutPanel1.Controls
+            commentPanel.width = Me.FlowLayoutPanel1.Width - 24
             ' Index 2 is the comment text, because each panel's children are added as name, date,
             ' text, spacer. Changing that order breaks resizing.
-            lbl.controls(2).minimumsize = New Size(FlowLayoutPanel1.Width - 50, 0)
-            lbl.controls(2).maximumsize = New Size(FlowLayoutPanel1.Width - 50, 0)
+            commentPanel.controls(2).minimumsize = New Size(FlowLayoutPanel1.Width - 50, 0)
+            commentPanel.controls(2).maximumsize = New Size(FlowLayoutPanel1.Width - 50, 0)
         Next
     End Sub
 
