@@ -53,17 +53,17 @@ Public Class Extras
 
         ' Interval 1 asks for ticks as fast as the message loop allows. Starting before AddHandler
         ' still works because Tick is raised on this thread only after this handler returns.
-        Dim fadeOutCloseProgramTimer As New Timer
-        fadeOutCloseProgramTimer.Interval = 1
-        fadeOutCloseProgramTimer.Start()
+        Dim fadeOutTimer As New Timer
+        fadeOutTimer.Interval = 1
+        fadeOutTimer.Start()
 
-        AddHandler fadeOutCloseProgramTimer.Tick, Sub()
+        AddHandler fadeOutTimer.Tick, Sub()
                                                       Me.Select()
                                                       ' From full opacity, 0.16 per tick goes below zero
                                                       ' on the seventh tick.
                                                       Me.Opacity -= 0.16
                                                       If Me.Opacity <= 0.00 Then
-                                                          fadeOutCloseProgramTimer.Stop()
+                                                          fadeOutTimer.Stop()
                                                           Me.Opacity = 0.00
                                                           Me.Close()
                                                       End If

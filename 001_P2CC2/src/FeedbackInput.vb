@@ -171,7 +171,7 @@ Public Class FeedbackInput
 
         Try
             ' The subject and text are read here, on the form's thread, and handed to the worker.
-            BackgroundWorker1.RunWorkerAsync({FeedbackType + " - " + txt_Name.Text.ToString(), txt_Feedback.Text.ToString()})
+            BackgroundWorker1.RunWorkerAsync({FeedbackType + " - " + txt_Name.Text, txt_Feedback.Text})
         Catch
             ' This restores the unlocked state when the worker cannot be started.
             MsgBox("An error occured. Please check your network connection.")

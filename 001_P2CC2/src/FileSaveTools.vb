@@ -5,8 +5,7 @@
 Public Class FileSaveTools
 
     ''' <summary>
-    ''' Values must not contain "&lt;n&gt;" or "=": a record splits on both, and any text after a
-    ''' second "=" is dropped.
+    ''' Values must not contain "&lt;n&gt;": records split on it, and each record at its first "=".
     ''' </summary>
     Private Shared LineDelimiters() As String = New String() {"<n>"}
     Private Shared FieldDelimiters() As String = New String() {"="}
@@ -63,7 +62,7 @@ Public Class FileSaveTools
                 ' restored.
                 Case "ListBox"
                     Dim l As ListBox = CType(ctl, ListBox)
-                    Dim newitems As String = GetSetting(dict, ctl.Name & ".Items", "").ToString
+                    Dim newitems As String = GetSetting(dict, ctl.Name & ".Items", "")
                     ' An empty saved list leaves the designer's items in place.
                     If newitems.Length > 0 Then
                         l.Items.Clear()
