@@ -534,31 +534,31 @@ Public Class AddEnemy
 
         ' Tick is raised on the UI thread, so it cannot fire before the handler below is attached,
         ' even though Start comes first.
-        Dim x As New Timer
-        Dim i As Integer
-        ' With i = 1, the first tick (after about 20 ms) starts the fade. After that, i only goes
-        ' negative, so this outer handler does nothing more.
-        i = 1
-        x.Interval = 20
-        x.Start()
+        Dim fadeTimer As New Timer
+        Dim ticksLeft As Integer
+        ' With ticksLeft = 1, the first tick (after about 20 ms) starts the fade. After that,
+        ' ticksLeft only goes negative, so this outer handler does nothing more.
+        ticksLeft = 1
+        fadeTimer.Interval = 20
+        fadeTimer.Start()
 
-        AddHandler x.Tick,
+        AddHandler fadeTimer.Tick,
         Sub()
-            i -= 1
-            If i = 0 Then
+            ticksLeft -= 1
+            If ticksLeft = 0 Then
 
-                x.Stop()
-                x.Interval = 20
-                x.Start()
+                fadeTimer.Stop()
+                fadeTimer.Interval = 20
+                fadeTimer.Start()
 
                 ' The second handler stays attached alongside the first. Opacity rises by 0.1
                 ' every 20 ms and the timer stops once it reads 1.
-                AddHandler x.Tick,
+                AddHandler fadeTimer.Tick,
                 Sub()
                     Form1.Opacity += 0.1
                     If Form1.Opacity = 1 Then
 
-                        x.Stop()
+                        fadeTimer.Stop()
                         Me.Visible = False
                         Form1.btn_AddEnemy.Enabled = True
 

@@ -37,20 +37,20 @@ Public Class FileSaveTools
     Public Shared Function LoadAllSettings(ByVal filename As String, ByVal frm As Form) As Dictionary(Of String, String)
         ' Returns Nothing and leaves the form as designed when no settings file exists yet.
         If IO.File.Exists(filename) = False Then Return Nothing
-        Dim s As Dictionary(Of String, String) = LoadSettingsFile(filename)
+        Dim dict As Dictionary(Of String, String) = LoadSettingsFile(filename)
 
         ' Bounds are applied before WindowState so a form restored as maximized returns to these
         ' saved normal bounds. The stored strings convert implicitly to Integer, and a non-numeric
         ' value throws InvalidCastException.
-        frm.SetBounds(GetSetting(s, "FormLeft", CStr(frm.Left)),
-                      GetSetting(s, "FormTop", CStr(frm.Top)),
-                      GetSetting(s, "FormWidth", CStr(frm.Width)),
-                      GetSetting(s, "FormHeight", CStr(frm.Height)))
-        Dim winState As Integer = GetSetting(s, "FormWindowState", CStr(frm.WindowState))
+        frm.SetBounds(GetSetting(dict, "FormLeft", CStr(frm.Left)),
+                      GetSetting(dict, "FormTop", CStr(frm.Top)),
+                      GetSetting(dict, "FormWidth", CStr(frm.Width)),
+                      GetSetting(dict, "FormHeight", CStr(frm.Height)))
+        Dim winState As Integer = GetSetting(dict, "FormWindowState", CStr(frm.WindowState))
         frm.WindowState = CType(winState, FormWindowState)
 
-        LoadChildSettings(s, frm)
-        Return s
+        LoadChildSettings(dict, frm)
+        Return dict
     End Function
 
     Public Shared Sub LoadChildSettings(ByVal dict As Dictionary(Of String, String), ByVal parent As Control)
@@ -77,7 +77,7 @@ Public Class FileSaveTools
                 Case "ListBox"
                     Dim lst As ListBox = CType(ctrl, ListBox)
                     ' An empty or missing item list leaves the designer's items in place.
-                    Dim items As String = GetSetting(dict, ctrl.Name & ".Items", "").ToString
+                    Dim items As String = GetSetting(dict, ctrl.Name & ".Items", "")
                     If items.Length > 0 Then
                         lst.Items.Clear()
                         For Each i As String In items.Split(New Char() {";"c}, StringSplitOptions.RemoveEmptyEntries)
@@ -100,13 +100,13 @@ Public Class FileSaveTools
     End Sub
 
     Private Shared Sub SaveSettingsFile(ByRef dict As Dictionary(Of String, String), ByVal filename As String)
-        Dim s As New Text.StringBuilder
+        Dim sb As New Text.StringBuilder
 
         For i = 0 To dict.Count - 1
-            s.Append(dict.Keys(i) & FieldDelimiters(0) & dict.Values(i) & LineDelimiters(0))
+            sb.Append(dict.Keys(i) & FieldDelimiters(0) & dict.Values(i) & LineDelimiters(0))
         Next
 
-        File.WriteAllText(filename, s.ToString)
+        File.WriteAllText(filename, sb.ToString)
     End Sub
 
     Public Shared Sub SaveAllSettings(ByVal filename As String, ByVal frm As Form, ByRef dict As Dictionary(Of String, String))
@@ -150,12 +150,12 @@ Public Class FileSaveTools
                     SaveSetting(dict, ctrl.Name, CStr(nud.Value))
                 Case "ListBox"
                     Dim lst As ListBox = CType(ctrl, ListBox)
-                    Dim s As String = ""
+                    Dim items As String = ""
                     ' Every item must be a String, and items must not contain ";".
-                    For Each i As String In lst.Items
-                        s += i & ";"
+                    For Each item As String In lst.Items
+                        items += item & ";"
                     Next
-                    SaveSetting(dict, ctrl.Name & ".Items", s)
+                    SaveSetting(dict, ctrl.Name & ".Items", items)
                     SaveSetting(dict, ctrl.Name, ctrl.Text)
             End Select
 

@@ -349,10 +349,10 @@ Partial Public Class Form1
                     ' Every sublevel item must contain "{f002}": everything before its first
                     ' occurrence is swapped for a fresh header, and IndexOf returns -1 without it,
                     ' which makes Substring throw.
-                    Dim xSet As String = sLine.Substring(0, sLine.IndexOf("{f002}"))
+                    Dim oldHeader As String = sLine.Substring(0, sLine.IndexOf("{f002}"))
                     ' Renumbers by position, so the second remaining sublevel gets "{f000} 4 1"
                     ' and "{f001} 4 1" whatever number it had before the removal.
-                    sLine = sLine.Replace(xSet, "{" & vbNewLine & vbTab & "{f000} 4 " & ix & vbNewLine & vbTab & "{f001} 4 " & ix & vbNewLine & vbTab)
+                    sLine = sLine.Replace(oldHeader, "{" & vbNewLine & vbTab & "{f000} 4 " & ix & vbNewLine & vbTab & "{f001} 4 " & ix & vbNewLine & vbTab)
                     txtCave.Text = txtCave.Text & vbNewLine & sLine
 
                     ix += 1
@@ -416,7 +416,7 @@ Partial Public Class Form1
         ' Keys are literal strings, so renaming a field leaves its saved key unchanged. Integer
         ' fields are converted to strings to fit the dictionary. Main, Sublevel and SettingsFile
         ' are not included.
-        Dim xData As New Dictionary(Of String, String) From {
+        Dim projectData As New Dictionary(Of String, String) From {
             {"FirstTimeCheck", FirstTimeCheck},
             {"UnlimitedMsgBox", UnlimitedMsgBox},
             {"FirstTimeCheckSP", FirstTimeCheckSP},
@@ -459,7 +459,7 @@ Partial Public Class Form1
             }
         ' Reads SaveFileDialog2.FileName, so a file must already have been chosen in that dialog
         ' before this runs.
-        Call FileSaveTools.SaveAllSettings(SaveFileDialog2.FileName, Me, xData)
+        Call FileSaveTools.SaveAllSettings(SaveFileDialog2.FileName, Me, projectData)
     End Sub
 
 

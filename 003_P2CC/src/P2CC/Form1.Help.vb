@@ -34,14 +34,14 @@ Partial Public Class Form1
             Exit Sub
         End Try
         Dim CurrVers As String = Application.ProductVersion
-        Dim Chk As Integer
+        Dim answer As Integer
         If Vers.Contains(CurrVers) Then
             MsgBox("You currently have the latest version of Cave Creator.")
         Else
             ' No is the default button, so pressing Enter never starts a download.
-            Chk = MessageBox.Show("There is a new version available. Would you like to download it now?", "P2CC - Check for Update",
+            answer = MessageBox.Show("There is a new version available. Would you like to download it now?", "P2CC - Check for Update",
                                   MessageBoxButtons.YesNo, MessageBoxIcon.Exclamation, MessageBoxDefaultButton.Button2)
-            If Chk = System.Windows.Forms.DialogResult.Yes Then
+            If answer = System.Windows.Forms.DialogResult.Yes Then
                 Process.Start("https://drive.google.com/uc?export=download&id=DOWNLOAD_FILE_ID")
             End If
         End If

@@ -10,8 +10,8 @@ Partial Public Class Form1
         Cursor = Cursors.WaitCursor
         Me.Panel5.Visible = False
         ' The title panel's own position is kept here and restored at the end of the load.
-        Dim tmpX As Integer = pnl_Title.Left
-        Dim tmpY As Integer = pnl_Title.Top
+        Dim titleLeft As Integer = pnl_Title.Left
+        Dim titleTop As Integer = pnl_Title.Top
         ' Centres the panel with integer division. A 800-wide form and a 200-wide panel give Left
         ' = 300.
         pnl_Title.Location = New Point((Me.Width - pnl_Title.Width) \ 2, (Me.Height - pnl_Title.Height) \ 2)
@@ -277,25 +277,25 @@ Partial Public Class Form1
         btn_RemoveSelSub.Visible = True
         btn_nextSub.Visible = True
         btn_prevSub.Visible = True
-        pnl_Title.Left = tmpX
-        pnl_Title.Top = tmpY
+        pnl_Title.Left = titleLeft
+        pnl_Title.Top = titleTop
         ' Points the save dialog at the file just opened.
         SaveFileDialog2.FileName = OpenFileDialog1.FileName
     End Sub
     Private Sub OpenToolStripMenuItem_Click(ByVal sender As Object, ByVal e As EventArgs) Handles OpenToolStripMenuItem.Click
-        ' 1 is DialogResult.OK. Any other result, including Cancel, aborts the open.
-        If OpenFileDialog1.ShowDialog() <> 1 Then
+        ' Any result but OK, including Cancel, aborts the open.
+        If OpenFileDialog1.ShowDialog() <> DialogResult.OK Then
             Exit Sub
         End If
-        Dim tmp3 As String = My.Computer.FileSystem.ReadAllText(OpenFileDialog1.FileName)
+        Dim projectText As String = My.Computer.FileSystem.ReadAllText(OpenFileDialog1.FileName)
         ' The text "EnemyCode" anywhere in the file is taken as the mark of the current project
         ' format.
-        If tmp3.Contains("EnemyCode") = True Then
+        If projectText.Contains("EnemyCode") = True Then
             LoadProjectFile()
         Else
             ' Button2 (No) is the default, so pressing Enter cancels the load.
-            Dim param1 As Integer = MessageBox.Show("This project file is from an older version of Cave Creator. For it to load, the entities lists must be cleared. Your sublevels will be completely unaffected." & vbCrLf & vbCrLf & "Continue?", "P2CC - Outdated Project File", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
-            If param1 = DialogResult.Yes Then
+            Dim answer As Integer = MessageBox.Show("This project file is from an older version of Cave Creator. For it to load, the entities lists must be cleared. Your sublevels will be completely unaffected." & vbCrLf & vbCrLf & "Continue?", "P2CC - Outdated Project File", MessageBoxButtons.YesNo, MessageBoxIcon.Warning, MessageBoxDefaultButton.Button2)
+            If answer = DialogResult.Yes Then
                 LoadProjectFile()
                 ' The clear runs after loading, so sublevels from the old file stay and its entity
                 ' lists are dropped.
@@ -309,7 +309,7 @@ Partial Public Class Form1
         ' 0 means the project has no file yet, so a path is asked for first. 1 and 2 save straight
         ' away.
         If SaveAsCheck = 0 Then
-            If SaveFileDialog2.ShowDialog() <> 1 Then
+            If SaveFileDialog2.ShowDialog() <> DialogResult.OK Then
                 Exit Sub
             Else
                 SaveVariablesToValue()
@@ -373,7 +373,7 @@ Partial Public Class Form1
         ' The created file is written wherever the user picks. The message says it is only read
         ' when it sits next to the program.
         MsgBox("This file must be in the same location as Cave Creator to be read.")
-        If SaveFileDialog3.ShowDialog() <> 1 Then
+        If SaveFileDialog3.ShowDialog() <> DialogResult.OK Then
             Exit Sub
         End If
         System.IO.File.WriteAllText(SaveFileDialog3.FileName, SettingsFile)

@@ -52,7 +52,7 @@ Partial Public Class Form1
             ' existing file.
             If SublevelCounter < 1 Then
 
-                Dim nomedirr As MsgBoxResult = MsgBox("There are no sublevels.")
+                MsgBox("There are no sublevels.")
 
             Else
 
@@ -109,7 +109,7 @@ Partial Public Class Form1
 
             Else
 
-                Dim nomedirr As MsgBoxResult = MsgBox("There are no sublevels. Therefore, there is no music.")
+                MsgBox("There are no sublevels. Therefore, there is no music.")
 
             End If
 
