@@ -195,17 +195,15 @@ namespace P2CC2
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(btn_Close_Click);
-				Bunifu.Framework.UI.BunifuImageButton bunifuImageButton = this._btn_Close;
-				if (bunifuImageButton != null)
+				EventHandler handler = new EventHandler(btn_Close_Click);
+				if (this._btn_Close != null)
 				{
-					bunifuImageButton.Click -= value2;
+					this._btn_Close.Click -= handler;
 				}
 				this._btn_Close = value;
-				bunifuImageButton = this._btn_Close;
-				if (bunifuImageButton != null)
+				if (this._btn_Close != null)
 				{
-					bunifuImageButton.Click += value2;
+					this._btn_Close.Click += handler;
 				}
 			}
 		}
@@ -219,17 +217,15 @@ namespace P2CC2
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(btn_Search_Click);
-				Bunifu.Framework.UI.BunifuImageButton bunifuImageButton = this._btn_Search;
-				if (bunifuImageButton != null)
+				EventHandler handler = new EventHandler(btn_Search_Click);
+				if (this._btn_Search != null)
 				{
-					bunifuImageButton.Click -= value2;
+					this._btn_Search.Click -= handler;
 				}
 				this._btn_Search = value;
-				bunifuImageButton = this._btn_Search;
-				if (bunifuImageButton != null)
+				if (this._btn_Search != null)
 				{
-					bunifuImageButton.Click += value2;
+					this._btn_Search.Click += handler;
 				}
 			}
 		}
@@ -256,20 +252,18 @@ namespace P2CC2
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				EventHandler value2 = new EventHandler(cmb_SearchBy_SelectedIndexChanged);
-				EventHandler value3 = new EventHandler(cmb_SearchBy_DropDownClosed);
-				ComboBox comboBox = this._cmb_SearchBy;
-				if (comboBox != null)
+				EventHandler selectedIndexChangedHandler = new EventHandler(cmb_SearchBy_SelectedIndexChanged);
+				EventHandler dropDownClosedHandler = new EventHandler(cmb_SearchBy_DropDownClosed);
+				if (this._cmb_SearchBy != null)
 				{
-					comboBox.SelectedIndexChanged -= value2;
-					comboBox.DropDownClosed -= value3;
+					this._cmb_SearchBy.SelectedIndexChanged -= selectedIndexChangedHandler;
+					this._cmb_SearchBy.DropDownClosed -= dropDownClosedHandler;
 				}
 				this._cmb_SearchBy = value;
-				comboBox = this._cmb_SearchBy;
-				if (comboBox != null)
+				if (this._cmb_SearchBy != null)
 				{
-					comboBox.SelectedIndexChanged += value2;
-					comboBox.DropDownClosed += value3;
+					this._cmb_SearchBy.SelectedIndexChanged += selectedIndexChangedHandler;
+					this._cmb_SearchBy.DropDownClosed += dropDownClosedHandler;
 				}
 			}
 		}
@@ -283,20 +277,18 @@ namespace P2CC2
 			[MethodImpl(MethodImplOptions.Synchronized)]
 			set
 			{
-				KeyEventHandler value2 = new KeyEventHandler(txt_Search_KeyDown);
-				EventHandler value3 = new EventHandler(txt_Search_LostFocus);
-				TextBox textBox = this._txt_Search;
-				if (textBox != null)
+				KeyEventHandler keyDownHandler = new KeyEventHandler(txt_Search_KeyDown);
+				EventHandler lostFocusHandler = new EventHandler(txt_Search_LostFocus);
+				if (this._txt_Search != null)
 				{
-					textBox.KeyDown -= value2;
-					textBox.LostFocus -= value3;
+					this._txt_Search.KeyDown -= keyDownHandler;
+					this._txt_Search.LostFocus -= lostFocusHandler;
 				}
 				this._txt_Search = value;
-				textBox = this._txt_Search;
-				if (textBox != null)
+				if (this._txt_Search != null)
 				{
-					textBox.KeyDown += value2;
-					textBox.LostFocus += value3;
+					this._txt_Search.KeyDown += keyDownHandler;
+					this._txt_Search.LostFocus += lostFocusHandler;
 				}
 			}
 		}
@@ -329,15 +321,11 @@ namespace P2CC2
 
 		public void MoveForm_MouseDown(object sender, MouseEventArgs e)
 		{
-			bool flag = e.Button == MouseButtons.Left;
-			checked
+			if (e.Button == MouseButtons.Left)
 			{
-				if (flag)
-				{
-					this.MoveForm = true;
-					this.Cursor = Cursors.NoMove2D;
-					this.MoveForm_MousePosition = e.Location;
-				}
+				this.MoveForm = true;
+				this.Cursor = Cursors.NoMove2D;
+				this.MoveForm_MousePosition = e.Location;
 			}
 		}
 
@@ -345,24 +333,16 @@ namespace P2CC2
 		{
 			if (this.MoveForm)
 			{
-				this.Location = new Point
-				{
-					X = this.Location.X,
-					Y = this.Location.Y
-				} + new Size(e.Location - new Size(this.MoveForm_MousePosition));
+				this.Location = this.Location + (Size)e.Location - (Size)this.MoveForm_MousePosition;
 			}
 		}
 
 		public void MoveForm_MouseUp(object sender, MouseEventArgs e)
 		{
-			bool flag = e.Button == MouseButtons.Left;
-			checked
+			if (e.Button == MouseButtons.Left)
 			{
-				if (flag)
-				{
-					this.MoveForm = false;
-					this.Cursor = Cursors.Default;
-				}
+				this.MoveForm = false;
+				this.Cursor = Cursors.Default;
 			}
 		}
 
@@ -373,13 +353,9 @@ namespace P2CC2
 
 		private void CaveNet_SearchMenu_Load(object sender, EventArgs e)
 		{
-			bool flag = this.cmb_SearchBy.SelectedIndex < 0;
-			checked
+			if (this.cmb_SearchBy.SelectedIndex < 0)
 			{
-				if (flag)
-				{
-					this.cmb_SearchBy.SelectedIndex = 0;
-				}
+				this.cmb_SearchBy.SelectedIndex = 0;
 			}
 		}
 
@@ -390,13 +366,11 @@ namespace P2CC2
 
 		public void Search()
 		{
-			bool flag = Operators.CompareString(this.txt_Search.Text, "", false) == 0;
-			if (!flag)
+			if (this.txt_Search.Text != "")
 			{
 				this.Close();
 				MyProject.Forms.ONLINE_CAVES.lbl_ViewType.Text = "Cave Search";
-				bool @checked = this.chk_Verified.Checked;
-				if (@checked)
+				if (this.chk_Verified.Checked)
 				{
 					MyProject.Forms.ONLINE_CAVES.chk_Verified.Checked = true;
 				}
@@ -416,8 +390,7 @@ namespace P2CC2
 
 		private void txt_Search_KeyDown(object sender, KeyEventArgs e)
 		{
-			bool flag = e.KeyCode == Keys.Return;
-			if (flag)
+			if (e.KeyCode == Keys.Return)
 			{
 				this.Search();
 			}
@@ -425,8 +398,7 @@ namespace P2CC2
 
 		private void txt_Search_LostFocus(object sender, EventArgs e)
 		{
-			bool flag = !this.cmb_SearchBy.Focused;
-			if (flag)
+			if (!this.cmb_SearchBy.Focused)
 			{
 				this.txt_Search.Select();
 			}
