@@ -280,13 +280,13 @@ namespace P2CC2
             set
             {
                 EventHandler handler = btn_Upload_Click;
-                if (_btn_Upload is object)
+                if (_btn_Upload != null)
                 {
                     _btn_Upload.Click -= handler;
                 }
 
                 _btn_Upload = value;
-                if (_btn_Upload is object)
+                if (_btn_Upload != null)
                 {
                     _btn_Upload.Click += handler;
                 }
@@ -304,13 +304,13 @@ namespace P2CC2
             set
             {
                 EventHandler handler = btn_Featured_Click;
-                if (_btn_Featured is object)
+                if (_btn_Featured != null)
                 {
                     _btn_Featured.Click -= handler;
                 }
 
                 _btn_Featured = value;
-                if (_btn_Featured is object)
+                if (_btn_Featured != null)
                 {
                     _btn_Featured.Click += handler;
                 }
@@ -328,13 +328,13 @@ namespace P2CC2
             set
             {
                 EventHandler handler = btn_Verified_Click;
-                if (_btn_Verified is object)
+                if (_btn_Verified != null)
                 {
                     _btn_Verified.Click -= handler;
                 }
 
                 _btn_Verified = value;
-                if (_btn_Verified is object)
+                if (_btn_Verified != null)
                 {
                     _btn_Verified.Click += handler;
                 }
@@ -352,13 +352,13 @@ namespace P2CC2
             set
             {
                 EventHandler handler = btn_All_Click;
-                if (_btn_All is object)
+                if (_btn_All != null)
                 {
                     _btn_All.Click -= handler;
                 }
 
                 _btn_All = value;
-                if (_btn_All is object)
+                if (_btn_All != null)
                 {
                     _btn_All.Click += handler;
                 }
@@ -376,13 +376,13 @@ namespace P2CC2
             set
             {
                 EventHandler handler = btn_Close_Click;
-                if (_btn_Close is object)
+                if (_btn_Close != null)
                 {
                     _btn_Close.Click -= handler;
                 }
 
                 _btn_Close = value;
-                if (_btn_Close is object)
+                if (_btn_Close != null)
                 {
                     _btn_Close.Click += handler;
                 }
@@ -400,13 +400,13 @@ namespace P2CC2
             set
             {
                 EventHandler handler = btn_Search_Click;
-                if (_btn_Search is object)
+                if (_btn_Search != null)
                 {
                     _btn_Search.Click -= handler;
                 }
 
                 _btn_Search = value;
-                if (_btn_Search is object)
+                if (_btn_Search != null)
                 {
                     _btn_Search.Click += handler;
                 }
@@ -424,13 +424,13 @@ namespace P2CC2
             set
             {
                 EventHandler handler = btn_FeaturedHelp_Click;
-                if (_btn_FeaturedHelp is object)
+                if (_btn_FeaturedHelp != null)
                 {
                     _btn_FeaturedHelp.Click -= handler;
                 }
 
                 _btn_FeaturedHelp = value;
-                if (_btn_FeaturedHelp is object)
+                if (_btn_FeaturedHelp != null)
                 {
                     _btn_FeaturedHelp.Click += handler;
                 }
@@ -448,13 +448,13 @@ namespace P2CC2
             set
             {
                 EventHandler handler = btn_HallOfFameHelp_Click;
-                if (_btn_HallOfFameHelp is object)
+                if (_btn_HallOfFameHelp != null)
                 {
                     _btn_HallOfFameHelp.Click -= handler;
                 }
 
                 _btn_HallOfFameHelp = value;
-                if (_btn_HallOfFameHelp is object)
+                if (_btn_HallOfFameHelp != null)
                 {
                     _btn_HallOfFameHelp.Click += handler;
                 }

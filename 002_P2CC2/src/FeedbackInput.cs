@@ -2,7 +2,6 @@ using System;
 using System.ComponentModel;
 using System.Drawing;
 using Microsoft.VisualBasic;
-using Microsoft.VisualBasic.CompilerServices;
 using System.Net.Mail;
 using System.Windows.Forms;
 
@@ -105,7 +104,7 @@ namespace P2CC2
         private void txt_Name_TextChanged(object sender, EventArgs e)
         {
             // 50 must match txt_Name.MaxLength; with that limit the result stays between 0 and 50.
-            int currentChars = checked(50 - txt_Name.TextLength);
+            int currentChars = 50 - txt_Name.TextLength;
             lbl_NameChars.Text = currentChars.ToString() + " characters remaining";
             if (currentChars == 0)
             {
@@ -210,7 +209,7 @@ namespace P2CC2
         private void txt_Feedback_TextChanged(object sender, EventArgs e)
         {
             // 300 must match txt_Feedback.MaxLength, keeping the count between 0 and 300.
-            int currentChars = checked(300 - txt_Feedback.TextLength);
+            int currentChars = 300 - txt_Feedback.TextLength;
             lbl_FeedbackChars.Text = currentChars.ToString() + " characters remaining";
             if (currentChars == 0)
             {
@@ -253,16 +252,14 @@ namespace P2CC2
                 // instead.
                 BackgroundWorker1.RunWorkerAsync();
             }
-            catch (Exception ex)
+            catch (Exception)
             {
-                ProjectData.SetProjectError(ex);
                 Interaction.MsgBox("An error occured. Please check your network connection.", MsgBoxStyle.OkOnly);
                 btn_Send.Text = "Send";
                 btn_Send.Enabled = true;
                 txt_Feedback.ReadOnly = false;
                 txt_Name.ReadOnly = false;
                 btn_Close.Enabled = true;
-                ProjectData.ClearProjectError();
             }
         }
 
@@ -279,13 +276,13 @@ namespace P2CC2
                 // The second argument is used as the account password, so sending succeeds only if
                 // it is accepted by the Gmail server for that account.
                 smtp.Credentials = new System.Net.NetworkCredential("feedback@mail.example", "You need a password to send a fucking email? No. This feature is being removed.");
-                smtp.Port = Conversions.ToInteger("587");
+                smtp.Port = 587;
             }
             var msg = new MailMessage();
             {
                 msg.From = new MailAddress("feedback@mail.example");
-                msg.Subject = FeedbackType + " - " + txt_Name.Text.ToString();
-                msg.Body = txt_Feedback.Text.ToString();
+                msg.Subject = FeedbackType + " - " + txt_Name.Text;
+                msg.Body = txt_Feedback.Text;
                 msg.To.Add("feedback@mail.example");
             }
             smtp.Send(msg);
@@ -301,8 +298,7 @@ namespace P2CC2
         {
             if (e.Error == null)
             {
-                // checked arithmetic throws on int overflow instead of wrapping.
-                My.MyProject.Forms.MainMenu.feedbacks = checked(My.MyProject.Forms.MainMenu.feedbacks + 1);
+                My.MyProject.Forms.MainMenu.feedbacks = My.MyProject.Forms.MainMenu.feedbacks + 1;
                 Interaction.MsgBox("Thank you for your feedback!", MsgBoxStyle.OkOnly);
             }
             else
