@@ -11,7 +11,6 @@ Public Class CaveNet_CaveInfo
     Public Flowers As Integer
 
     Private tClient As New Net.WebClient
-    Private wc As New Net.WebClient
 
     ''' <summary>
     ''' True by default, so closing this window ends the program unless a caller sets it to False
@@ -251,9 +250,6 @@ Public Class CaveNet_CaveInfo
     Private Sub CaveNet_CaveInfo_Load(sender As Object, e As EventArgs) Handles MyBase.Load
     End Sub
 
-    Dim currentSize As Size = Me.Size
-    Dim switchedAnchor As Boolean = False
-
     Sub ShowFormEvents()
         ' Every "Ø" is shown as a comma. The details view does the same so both texts match.
         txt_Description.Text = CaveDescription.Replace("Ø", ",")
@@ -270,10 +266,9 @@ Public Class CaveNet_CaveInfo
     End Sub
 
     Private Sub CaveNet_CaveInfo_Closed(sender As Object, e As EventArgs) Handles MyBase.Closed
-        ' The condition reads as (ForceClose = True) = False, so it holds only when ForceClose is
-        ' False. In that case the close only resets the flag; otherwise End stops the whole
+        ' With ForceClose False the close only resets the flag; otherwise End stops the whole
         ' application.
-        If ForceClose = True = False Then
+        If Not ForceClose Then
             ForceClose = True
         Else
             End
