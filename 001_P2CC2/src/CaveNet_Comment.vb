@@ -152,10 +152,10 @@ Public Class CaveNet_Comment
 
     End Sub
 
-    Private Sub CaveNet_Comment_Shown(sender As Object, e As EventArgs) Handles Me.Shown
-        ' The first Shown is skipped because Load has already triggered a load by selecting index
-        ' 0.
-        If firsttime Then
+    Private Sub CaveNet_Comment_VisibleChanged(sender As Object, e As EventArgs) Handles Me.VisibleChanged
+        ' Shown is raised only the first time, so each showing is taken here. The first is skipped
+        ' because Load has already triggered a load by selecting index 0; hiding loads nothing.
+        If firsttime AndAlso Visible Then
             FlowLayoutPanel1.Height = Me.ClientSize.Height - (FlowLayoutPanel1.Location.Y + 10)
             ' Setting 0 when already 0 raises no change event. Passing through -1 forces a reload
             ' each time the form is shown again.

@@ -94,6 +94,19 @@ Public Class CaveNetTests
         Dialogs.AnswerNext("OK")
         window.RefreshComments(0)
         Assert.True(WaitUntil(Function() window.cmb_Sort.Enabled))
+
+        ' Shown again from another cave's view after Back, the window lists that cave's comments only.
+        Global.P2CC2.My.MySettings.Default.Item("CommentsSheetAddress") = New Uri(Path.Combine(Stand, "comments.csv")).AbsoluteUri
+        Dim view As CaveNet_CaveInfo = Global.P2CC2.My.MyProject.Forms.CaveNet_CaveInfo
+        Dim click = GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic)
+        click.Invoke(view.btn_Comment, {EventArgs.Empty})
+        Assert.True(WaitUntil(Function() AllTexts(window.FlowLayoutPanel1).Contains("Great cave")))
+        window.btn_Close.PerformClick()
+        view.CaveID = comments(3).Split(","c)(2)
+        click.Invoke(view.btn_Comment, {EventArgs.Empty})
+        Assert.True(WaitUntil(Function() window.cmb_Sort.Enabled AndAlso AllTexts(window.FlowLayoutPanel1).Contains("Loved the music")))
+        Assert.DoesNotContain("Great cave", AllTexts(window.FlowLayoutPanel1))
+        window.Hide()
     End Sub
 
     <Fact>
